@@ -1,0 +1,540 @@
+Partial Public Class dsGenClaim
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tblGenClaimDetailDataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblGenClaimDetailRow)
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        Private columnFK_HeaderID As Global.System.Data.DataColumn
+        
+        Private columnnLineNo As Global.System.Data.DataColumn
+        
+        Private columntDepNo As Global.System.Data.DataColumn
+        
+        Private columntDepName As Global.System.Data.DataColumn
+        
+        Private columndServIn As Global.System.Data.DataColumn
+        
+        Private columndServOut As Global.System.Data.DataColumn
+        
+        Private columntTariffCode As Global.System.Data.DataColumn
+        
+        Private columnnUnits As Global.System.Data.DataColumn
+        
+        Private columntOperator As Global.System.Data.DataColumn
+        
+        Private columntFlagModifier As Global.System.Data.DataColumn
+        
+        Private columntModifier As Global.System.Data.DataColumn
+        
+        Private columntFlagHosp As Global.System.Data.DataColumn
+        
+        Private columntICDCode As Global.System.Data.DataColumn
+        
+        Private columntICD As Global.System.Data.DataColumn
+        
+        Private columnTCPTCode As Global.System.Data.DataColumn
+        
+        Private columntAuthCode As Global.System.Data.DataColumn
+        
+        Private columntRefNo As Global.System.Data.DataColumn
+        
+        Private columntToothNo As Global.System.Data.DataColumn
+        
+        Private columntLineAmt As Global.System.Data.DataColumn
+        
+        Private columntFlagPMB As Global.System.Data.DataColumn
+        
+        Private columntStatus As Global.System.Data.DataColumn
+        
+        Private columntFlagMed As Global.System.Data.DataColumn
+        
+        Private columntUser As Global.System.Data.DataColumn
+        
+        Private columndUpdateDate As Global.System.Data.DataColumn
+        
+        Private columnbErr As Global.System.Data.DataColumn
+        
+        Private columnImportBatchDescriptor As Global.System.Data.DataColumn
+        
+        Private columnnLineAmt_Member As Global.System.Data.DataColumn
+        
+        Private columnnLineAmt_Benefit As Global.System.Data.DataColumn
+        
+        Private columnnDepAge As Global.System.Data.DataColumn
+        
+        Private columndDepBirthdate As Global.System.Data.DataColumn
+        
+        Private columntError_Clinical As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dServInColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndServIn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dServOutColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndServOut
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tTariffCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntTariffCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnUnits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tOperatorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntOperator
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tFlagModifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntFlagModifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tModifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntModifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tFlagHospColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntFlagHosp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tICDCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntICDCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tICDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntICD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TCPTCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTCPTCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tAuthCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntAuthCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tRefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntRefNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tToothNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntToothNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tLineAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntLineAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tFlagPMBColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntFlagPMB
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tFlagMedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntFlagMed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tUserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntUser
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dUpdateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndUpdateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property bErrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbErr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ImportBatchDescriptorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImportBatchDescriptor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nLineAmt_MemberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnLineAmt_Member
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nLineAmt_BenefitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnLineAmt_Benefit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nDepAgeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnDepAge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dDepBirthdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndDepBirthdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tError_ClinicalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntError_Clinical
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tblGenClaimDetailRow
+            Get
+                Return CType(Me.Rows(index),tblGenClaimDetailRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblGenClaimDetailRowChanging As tblGenClaimDetailRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblGenClaimDetailRowChanged As tblGenClaimDetailRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblGenClaimDetailRowDeleting As tblGenClaimDetailRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event tblGenClaimDetailRowDeleted As tblGenClaimDetailRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddtblGenClaimDetailRow(ByVal row As tblGenClaimDetailRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddtblGenClaimDetailRow(ByVal parenttblGenClaimHeaderRowByFK_tblGenClaimDetail_tblGenClaimHeader1 As tblGenClaimHeaderRow, ByVal nLineNo As Long, ByVal tDepNo As Short, ByVal tDepName As String, ByVal dServIn As Date, ByVal dServOut As Date, ByVal tTariffCode As String, ByVal nUnits As Decimal, ByVal tOperator As String, ByVal tFlagModifier As String, ByVal tModifier As String, ByVal tFlagHosp As String, ByVal tICDCode As String, ByVal tICD As String, ByVal TCPTCode As String, ByVal tAuthCode As String, ByVal tRefNo As String, ByVal tToothNo As String, ByVal tLineAmt As Decimal, ByVal tFlagPMB As String, ByVal tStatus As String, ByVal tFlagMed As String, ByVal tUser As String, ByVal dUpdateDate As Date, ByVal bErr As Short, ByVal ImportBatchDescriptor As String, ByVal nLineAmt_Member As Decimal, ByVal nLineAmt_Benefit As Decimal, ByVal nDepAge As Short, ByVal dDepBirthdate As Date, ByVal tError_Clinical As String) As tblGenClaimDetailRow
+            Dim rowtblGenClaimDetailRow As tblGenClaimDetailRow = CType(Me.NewRow,tblGenClaimDetailRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, nLineNo, tDepNo, tDepName, dServIn, dServOut, tTariffCode, nUnits, tOperator, tFlagModifier, tModifier, tFlagHosp, tICDCode, tICD, TCPTCode, tAuthCode, tRefNo, tToothNo, tLineAmt, tFlagPMB, tStatus, tFlagMed, tUser, dUpdateDate, bErr, ImportBatchDescriptor, nLineAmt_Member, nLineAmt_Benefit, nDepAge, dDepBirthdate, tError_Clinical}
+            If (Not (parenttblGenClaimHeaderRowByFK_tblGenClaimDetail_tblGenClaimHeader1) Is Nothing) Then
+                columnValuesArray(1) = parenttblGenClaimHeaderRowByFK_tblGenClaimDetail_tblGenClaimHeader1(0)
+            End If
+            rowtblGenClaimDetailRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtblGenClaimDetailRow)
+            Return rowtblGenClaimDetailRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByid(ByVal id As Long) As tblGenClaimDetailRow
+            Return CType(Me.Rows.Find(New Object() {id}),tblGenClaimDetailRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblGenClaimDetailDataTable = CType(MyBase.Clone,tblGenClaimDetailDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblGenClaimDetailDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnid = MyBase.Columns("id")
+            Me.columnFK_HeaderID = MyBase.Columns("FK_HeaderID")
+            Me.columnnLineNo = MyBase.Columns("nLineNo")
+            Me.columntDepNo = MyBase.Columns("tDepNo")
+            Me.columntDepName = MyBase.Columns("tDepName")
+            Me.columndServIn = MyBase.Columns("dServIn")
+            Me.columndServOut = MyBase.Columns("dServOut")
+            Me.columntTariffCode = MyBase.Columns("tTariffCode")
+            Me.columnnUnits = MyBase.Columns("nUnits")
+            Me.columntOperator = MyBase.Columns("tOperator")
+            Me.columntFlagModifier = MyBase.Columns("tFlagModifier")
+            Me.columntModifier = MyBase.Columns("tModifier")
+            Me.columntFlagHosp = MyBase.Columns("tFlagHosp")
+            Me.columntICDCode = MyBase.Columns("tICDCode")
+            Me.columntICD = MyBase.Columns("tICD")
+            Me.columnTCPTCode = MyBase.Columns("TCPTCode")
+            Me.columntAuthCode = MyBase.Columns("tAuthCode")
+            Me.columntRefNo = MyBase.Columns("tRefNo")
+            Me.columntToothNo = MyBase.Columns("tToothNo")
+            Me.columntLineAmt = MyBase.Columns("tLineAmt")
+            Me.columntFlagPMB = MyBase.Columns("tFlagPMB")
+            Me.columntStatus = MyBase.Columns("tStatus")
+            Me.columntFlagMed = MyBase.Columns("tFlagMed")
+            Me.columntUser = MyBase.Columns("tUser")
+            Me.columndUpdateDate = MyBase.Columns("dUpdateDate")
+            Me.columnbErr = MyBase.Columns("bErr")
+            Me.columnImportBatchDescriptor = MyBase.Columns("ImportBatchDescriptor")
+            Me.columnnLineAmt_Member = MyBase.Columns("nLineAmt_Member")
+            Me.columnnLineAmt_Benefit = MyBase.Columns("nLineAmt_Benefit")
+            Me.columnnDepAge = MyBase.Columns("nDepAge")
+            Me.columndDepBirthdate = MyBase.Columns("dDepBirthdate")
+            Me.columntError_Clinical = MyBase.Columns("tError_Clinical")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
+            Me.columnFK_HeaderID = New Global.System.Data.DataColumn("FK_HeaderID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFK_HeaderID)
+            Me.columnnLineNo = New Global.System.Data.DataColumn("nLineNo", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnLineNo)
+            Me.columntDepNo = New Global.System.Data.DataColumn("tDepNo", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntDepNo)
+            Me.columntDepName = New Global.System.Data.DataColumn("tDepName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntDepName)
+            Me.columndServIn = New Global.System.Data.DataColumn("dServIn", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndServIn)
+            Me.columndServOut = New Global.System.Data.DataColumn("dServOut", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndServOut)
+            Me.columntTariffCode = New Global.System.Data.DataColumn("tTariffCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntTariffCode)
+            Me.columnnUnits = New Global.System.Data.DataColumn("nUnits", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnUnits)
+            Me.columntOperator = New Global.System.Data.DataColumn("tOperator", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntOperator)
+            Me.columntFlagModifier = New Global.System.Data.DataColumn("tFlagModifier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntFlagModifier)
+            Me.columntModifier = New Global.System.Data.DataColumn("tModifier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntModifier)
+            Me.columntFlagHosp = New Global.System.Data.DataColumn("tFlagHosp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntFlagHosp)
+            Me.columntICDCode = New Global.System.Data.DataColumn("tICDCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntICDCode)
+            Me.columntICD = New Global.System.Data.DataColumn("tICD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntICD)
+            Me.columnTCPTCode = New Global.System.Data.DataColumn("TCPTCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTCPTCode)
+            Me.columntAuthCode = New Global.System.Data.DataColumn("tAuthCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntAuthCode)
+            Me.columntRefNo = New Global.System.Data.DataColumn("tRefNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntRefNo)
+            Me.columntToothNo = New Global.System.Data.DataColumn("tToothNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntToothNo)
+            Me.columntLineAmt = New Global.System.Data.DataColumn("tLineAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntLineAmt)
+            Me.columntFlagPMB = New Global.System.Data.DataColumn("tFlagPMB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntFlagPMB)
+            Me.columntStatus = New Global.System.Data.DataColumn("tStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntStatus)
+            Me.columntFlagMed = New Global.System.Data.DataColumn("tFlagMed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntFlagMed)
+            Me.columntUser = New Global.System.Data.DataColumn("tUser", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntUser)
+            Me.columndUpdateDate = New Global.System.Data.DataColumn("dUpdateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndUpdateDate)
+            Me.columnbErr = New Global.System.Data.DataColumn("bErr", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbErr)
+            Me.columnImportBatchDescriptor = New Global.System.Data.DataColumn("ImportBatchDescriptor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImportBatchDescriptor)
+            Me.columnnLineAmt_Member = New Global.System.Data.DataColumn("nLineAmt_Member", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnLineAmt_Member)
+            Me.columnnLineAmt_Benefit = New Global.System.Data.DataColumn("nLineAmt_Benefit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnLineAmt_Benefit)
+            Me.columnnDepAge = New Global.System.Data.DataColumn("nDepAge", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnDepAge)
+            Me.columndDepBirthdate = New Global.System.Data.DataColumn("dDepBirthdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndDepBirthdate)
+            Me.columntError_Clinical = New Global.System.Data.DataColumn("tError_Clinical", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntError_Clinical)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
+            Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
+            Me.columnid.AllowDBNull = false
+            Me.columnid.ReadOnly = true
+            Me.columnid.Unique = true
+            Me.columntDepName.MaxLength = 50
+            Me.columntTariffCode.MaxLength = 8
+            Me.columntOperator.MaxLength = 5
+            Me.columntFlagModifier.MaxLength = 1
+            Me.columntModifier.MaxLength = 50
+            Me.columntFlagHosp.MaxLength = 1
+            Me.columntICDCode.MaxLength = 1
+            Me.columntICD.MaxLength = 50
+            Me.columnTCPTCode.MaxLength = 1
+            Me.columntAuthCode.MaxLength = 15
+            Me.columntRefNo.MaxLength = 50
+            Me.columntToothNo.MaxLength = 2147483647
+            Me.columntFlagPMB.MaxLength = 1
+            Me.columntStatus.MaxLength = 10
+            Me.columntFlagMed.MaxLength = 1
+            Me.columntUser.MaxLength = 2147483647
+            Me.columnImportBatchDescriptor.MaxLength = 50
+            Me.columntError_Clinical.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewtblGenClaimDetailRow() As tblGenClaimDetailRow
+            Return CType(Me.NewRow,tblGenClaimDetailRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblGenClaimDetailRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblGenClaimDetailRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblGenClaimDetailRowChanged(Me, New tblGenClaimDetailRowChangeEvent(CType(e.Row,tblGenClaimDetailRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblGenClaimDetailRowChanging(Me, New tblGenClaimDetailRowChangeEvent(CType(e.Row,tblGenClaimDetailRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblGenClaimDetailRowDeleted(Me, New tblGenClaimDetailRowChangeEvent(CType(e.Row,tblGenClaimDetailRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblGenClaimDetailRowDeleting(Me, New tblGenClaimDetailRowChangeEvent(CType(e.Row,tblGenClaimDetailRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemovetblGenClaimDetailRow(ByVal row As tblGenClaimDetailRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmMember
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TblMemSchemeTableAdapter1 As RenvaTro.dsMemberTableAdapters.tblMemSchemeTableAdapter
+    Friend WithEvents TblMemDetailsTableAdapter1 As RenvaTro.dsMemberTableAdapters.tblMemDetailsTableAdapter
+    Friend WithEvents DsMember As RenvaTro.dsMember
+    Friend WithEvents TblMemSchemeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblMemSchemeBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TblMemSchemeBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TMemNumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TDes1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TMM_SurnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TMM_NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TMM_InitialsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TMM_TitleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TblMemSchemetblValueListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblValueListTableAdapter As RenvaTro.dsMemberTableAdapters.tblValueListTableAdapter
+    Friend WithEvents IdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TblMemDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Id_MainMember As System.Windows.Forms.TextBox
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TblMemOrthodonticsTableAdapter1 As RenvaTro.dsMemberTableAdapters.tblMemOrthodonticsTableAdapter
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents TblMemOrthodonticsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FKTariffIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents TblAuthorityBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblAuthorityTableAdapter1 As RenvaTro.dsMemberTableAdapters.tblAuthorityTableAdapter
+    Friend WithEvents LstAuthorityDetailsTableAdapter As RenvaTro.dsMemberTableAdapters.lstAuthorityDetailsTableAdapter
+    Friend WithEvents TblSchemeTableTableAdapter1 As RenvaTro.dsMemberTableAdapters.tblSchemeTableTableAdapter
+    Friend WithEvents BindingNaviatorEditItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Friend WithEvents DsClaims As RenvaTro.dsClaims
+    Friend WithEvents TblClaimHeaderBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblClaimHeaderTableAdapter As RenvaTro.dsClaimsTableAdapters.tblClaimHeaderTableAdapter
+    Friend WithEvents tbDisplayScheme As System.Windows.Forms.TextBox
+    Friend WithEvents DsValueListsBindingSource As System.Windows.Forms.BindingSource
+
+End Class
