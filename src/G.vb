@@ -1,0 +1,31 @@
+''' <summary>
+''' Values the screens hand each other: the finders set them, the forms that opened the finders
+''' read them.
+''' </summary>
+Public Module G
+    Public xHCPNo As String
+    Public xHCPDesc As String
+    Public xHCPID As Object
+    Public xMemberID As String
+    Public xMem_SchemeID As Long?
+    Public xTariffCode As String
+    Public xCurrentTariff As String
+    Public xOrthoID As Integer
+    Public xSchemeID As Object
+    Public xMemberNo As String
+    Public varBatchNo As String
+
+    ''' <summary>
+    ''' DBNull becomes an empty string; the same rule as RenvaTro_Class.MNS.
+    ''' </summary>
+    Public Function MNS(ByVal s As Object) As String
+        Return RenvaTro_Class.MNS(s)
+    End Function
+End Module
+
+''' <summary>
+''' The claim that the claim selector (frmFind) picked.
+''' </summary>
+Public Class ClaimVariables
+    Public Shared xClaimID As Integer
+End Class
