@@ -404,7 +404,7 @@ Partial Public Class dsMember
         Me.Relations.Add(Me.relationtblMemDetails_tblMemScheme)
         Me.relationtblMemScheme_tblValueList = New Global.System.Data.DataRelation("tblMemScheme_tblValueList", New Global.System.Data.DataColumn() {Me.tabletblMemScheme.FK_SchemeIDColumn}, New Global.System.Data.DataColumn() {Me.tabletblValueList.idColumn}, false)
         Me.Relations.Add(Me.relationtblMemScheme_tblValueList)
-        Me.relationtblMemDetails_tblMemOrthodontics = New Global.System.Data.DataRelation("tblMemDetails_tblMemOrthodontics", New Global.System.Data.DataColumn() {Me.tabletblMemDetails.idColumn, Me.tabletblMemDetails.nDepIdColumn}, New Global.System.Data.DataColumn() {Me.tabletblMemOrthodontics.FK_MemberIDColumn, Me.tabletblMemOrthodontics.FK_DependantIDColumn}, false)
+        Me.relationtblMemDetails_tblMemOrthodontics = New Global.System.Data.DataRelation("tblMemDetails_tblMemOrthodontics", New Global.System.Data.DataColumn() {Me.tabletblMemDetails.FK_MemberIDColumn, Me.tabletblMemDetails.idColumn}, New Global.System.Data.DataColumn() {Me.tabletblMemOrthodontics.FK_MemberIDColumn, Me.tabletblMemOrthodontics.FK_DependantIDColumn}, false)
         Me.Relations.Add(Me.relationtblMemDetails_tblMemOrthodontics)
         Me.relationFK_tblMemOrthodontics_tblMemScheme = New Global.System.Data.DataRelation("FK_tblMemOrthodontics_tblMemScheme", New Global.System.Data.DataColumn() {Me.tabletblMemScheme.idColumn}, New Global.System.Data.DataColumn() {Me.tabletblMemOrthodontics.FK_MemberIDColumn}, false)
         Me.Relations.Add(Me.relationFK_tblMemOrthodontics_tblMemScheme)
@@ -412,6 +412,7 @@ Partial Public Class dsMember
         Me.Relations.Add(Me.relationFK_tblMemScheme_tblSchemeTable)
         Me.relationFK_tblMemScheme_tblSchemeTable1 = New Global.System.Data.DataRelation("FK_tblMemScheme_tblSchemeTable1", New Global.System.Data.DataColumn() {Me.tabletblSchemeTable.idColumn}, New Global.System.Data.DataColumn() {Me.tabletblMemScheme.FK_SchemeIDColumn}, false)
         Me.Relations.Add(Me.relationFK_tblMemScheme_tblSchemeTable1)
+        Me.tabletblMemOrthodontics.DependantColumn.Expression = "Parent(tblMemDetails_tblMemOrthodontics).tNames"
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
