@@ -142,13 +142,28 @@ Friend Class RENVATRO_Main
         End If
         ' The ids must match those registered in Load. A registration lives with this window
         ' handle, so it is removed while the handle still exists.
-        UnregisterHotKey(Handle, 100)
-        UnregisterHotKey(Handle, 200)
+        If HotKeysRegistered Then
+            UnregisterHotKey(Handle, 100)
+            UnregisterHotKey(Handle, 200)
+        End If
 
 
     End Sub
 
     Public xCounter As Integer
+    Private HotKeysRegistered As Boolean
+
+    ''' <summary>
+    ''' Where User32's hotkeys can't be registered, Alt+N and Alt+C reach WndProc as WM_HOTKEY
+    ''' with the ids Load would have registered.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If Not HotKeysRegistered AndAlso (keyData = (Keys.Alt Or Keys.N) OrElse keyData = (Keys.Alt Or Keys.C)) Then
+            WndProc(Message.Create(Handle, WM_HOTKEY, New IntPtr(If(keyData = (Keys.Alt Or Keys.N), 100, 200)), IntPtr.Zero))
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 
     Protected Overrides Sub WndProc(ByRef m As Message)
 
@@ -320,8 +335,13 @@ Friend Class RENVATRO_Main
         ' Asc("N") is 78, which is also the virtual-key code of the N key. The id 100 is what
         ' WndProc and FormClosing match on. The return value is ignored, so a combination already
         ' taken elsewhere fails silently.
-        RegisterHotKey(Handle, 100, MOD_ALT, Asc("N"))	' Sets the shortcut keystroke to Alt-N
-        RegisterHotKey(Handle, 200, MOD_ALT, Asc("C"))	' Sets the shortcut keystroke to Alt-C
+        Try
+            RegisterHotKey(Handle, 100, MOD_ALT, Asc("N"))	' Sets the shortcut keystroke to Alt-N
+            RegisterHotKey(Handle, 200, MOD_ALT, Asc("C"))	' Sets the shortcut keystroke to Alt-C
+            HotKeysRegistered = True
+        Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+            ' No User32 here (Mono): ProcessCmdKey turns the same keys into WM_HOTKEY.
+        End Try
 
         ' The designer leaves the strip hidden. It is shown only after both permission passes, so
         ' the unfiltered menu never appears.

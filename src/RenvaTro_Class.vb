@@ -308,7 +308,7 @@ Public Class RenvaTro_Class
     ''' String.Empty when no row matches and Nothing after an error.
     ''' </summary>
     Public Shared Function bdQuickFind(ByVal xConStr As String, ByVal xField As String, ByVal xValue As String, _
-                                        ByVal xTable As String, ByVal xField1 As String, ByVal xValue1 As String, _
+                                        ByVal xTable As String, Optional ByVal xField1 As String = Nothing, Optional ByVal xValue1 As String = Nothing, _
                                         Optional ByVal yField As String = Nothing, Optional ByVal yField1 As String = Nothing) As String
         Dim xfield_Val As String = Nothing
         Dim yfield_Val As String = Nothing

@@ -1,0 +1,2 @@
+Public Class AboutBox1
+End Class

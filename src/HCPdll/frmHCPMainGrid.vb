@@ -1,0 +1,4 @@
+Namespace Global.HCPdll
+    Public Class frmHCPMainGrid
+    End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace ITooth_Reports
+    Public Class frmReportSelector
+    End Class
+End Namespace

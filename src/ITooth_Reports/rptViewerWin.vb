@@ -1,0 +1,4 @@
+Namespace ITooth_Reports
+    Public Class rptViewerWin
+    End Class
+End Namespace

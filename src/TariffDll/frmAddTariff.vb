@@ -1,0 +1,4 @@
+Namespace TariffDll
+    Public Class frmAddTariff
+    End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TariffDll
+    Public Class frmTariffGroup
+    End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TariffDll
+    Public Class frmViewTariff_New
+    End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace da_itoothproject_Claims
+    Public Class frmClaimViewer
+    End Class
+End Namespace

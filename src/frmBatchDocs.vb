@@ -1,0 +1,2 @@
+Public Class frmBatchDocs
+End Class

@@ -1,0 +1,2 @@
+Public Class frmMedAdd
+End Class

@@ -1,0 +1,2 @@
+Public Class frmNotes
+End Class

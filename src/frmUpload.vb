@@ -1,0 +1,2 @@
+Public Class frmUpload
+End Class

@@ -1,0 +1,2 @@
+Public Class frmValueList
+End Class

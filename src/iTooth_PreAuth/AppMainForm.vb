@@ -1,0 +1,4 @@
+Namespace iTooth_PreAuth
+    Public Class AppMainForm
+    End Class
+End Namespace
