@@ -1,0 +1,48 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the modal dialogs (MsgBox, InputBox, a form's ShowDialog) that a job shows, as a user
+''' would, and keeps what they said. Use: Using d As New Dialogs(...) ... End Using.
+''' </summary>
+Public Class Dialogs
+    Implements IDisposable
+    Private WithEvents Ticker As New Timer With {.Interval = 50}
+    ''' <summary>The text of each message box answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As DialogResult
+    ''' <summary>Typed into an InputBox, one per box; an empty string when they run out.</summary>
+    Public ReadOnly Inputs As New Queue(Of String)
+    ''' <summary>Called with any other modal form before it is closed with Answer.</summary>
+    Public OnForm As Action(Of Form)
+
+    Public Sub New(ByVal answer As DialogResult, ByVal ParamArray inputs() As String)
+        Me.Answer = answer
+        For Each s As String In inputs
+            Me.Inputs.Enqueue(s)
+        Next
+        Ticker.Start()
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim textField = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If textField IsNot Nothing Then
+                Messages.Add(CStr(textField.GetValue(f)))
+                Dim buttons = CType(f.GetType.GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+                f.DialogResult = If(buttons.Any(Function(b) b IsNot Nothing AndAlso b.DialogResult = Answer), Answer, buttons.First(Function(b) b IsNot Nothing).DialogResult)
+            ElseIf f.GetType Is GetType(Form) AndAlso f.AcceptButton IsNot Nothing AndAlso f.Controls.OfType(Of TextBox).Count = 1 Then
+                f.Controls.OfType(Of TextBox).First.Text = If(Inputs.Count > 0, Inputs.Dequeue, "")
+                CType(f.AcceptButton, Button).PerformClick()
+            Else
+                If OnForm IsNot Nothing Then OnForm(f)
+                If f.Visible Then f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ticker.Stop()
+        Ticker.Dispose()
+    End Sub
+End Class
