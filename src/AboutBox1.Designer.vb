@@ -4,12 +4,62 @@ Partial Class AboutBox1
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.LabelProductName = New System.Windows.Forms.Label
+        Me.LabelVersion = New System.Windows.Forms.Label
+        Me.LabelCopyright = New System.Windows.Forms.Label
+        Me.LabelCompanyName = New System.Windows.Forms.Label
+        Me.TextBoxDescription = New System.Windows.Forms.TextBox
+        Me.OKButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
+        Me.LabelProductName.Location = New System.Drawing.Point(12, 12)
+        Me.LabelProductName.Name = "LabelProductName"
+        Me.LabelProductName.Size = New System.Drawing.Size(376, 17)
+        Me.LabelVersion.Location = New System.Drawing.Point(12, 35)
+        Me.LabelVersion.Name = "LabelVersion"
+        Me.LabelVersion.Size = New System.Drawing.Size(376, 17)
+        Me.LabelCopyright.Location = New System.Drawing.Point(12, 58)
+        Me.LabelCopyright.Name = "LabelCopyright"
+        Me.LabelCopyright.Size = New System.Drawing.Size(376, 17)
+        Me.LabelCompanyName.Location = New System.Drawing.Point(12, 81)
+        Me.LabelCompanyName.Name = "LabelCompanyName"
+        Me.LabelCompanyName.Size = New System.Drawing.Size(376, 17)
+        Me.TextBoxDescription.Location = New System.Drawing.Point(12, 104)
+        Me.TextBoxDescription.Multiline = True
+        Me.TextBoxDescription.Name = "TextBoxDescription"
+        Me.TextBoxDescription.ReadOnly = True
+        Me.TextBoxDescription.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBoxDescription.Size = New System.Drawing.Size(376, 100)
+        Me.TextBoxDescription.TabStop = False
+        Me.OKButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.OKButton.Location = New System.Drawing.Point(313, 215)
+        Me.OKButton.Name = "OKButton"
+        Me.OKButton.TabIndex = 0
+        Me.OKButton.Text = "&OK"
+        Me.AcceptButton = Me.OKButton
+        Me.CancelButton = Me.OKButton
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 250)
+        Me.Controls.Add(Me.OKButton)
+        Me.Controls.Add(Me.TextBoxDescription)
+        Me.Controls.Add(Me.LabelCompanyName)
+        Me.Controls.Add(Me.LabelCopyright)
+        Me.Controls.Add(Me.LabelVersion)
+        Me.Controls.Add(Me.LabelProductName)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
         Me.Name = "AboutBox1"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "About"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
     End Sub
+    Friend WithEvents LabelProductName As System.Windows.Forms.Label
+    Friend WithEvents LabelVersion As System.Windows.Forms.Label
+    Friend WithEvents LabelCopyright As System.Windows.Forms.Label
+    Friend WithEvents LabelCompanyName As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDescription As System.Windows.Forms.TextBox
+    Friend WithEvents OKButton As System.Windows.Forms.Button
 End Class

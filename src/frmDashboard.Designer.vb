@@ -74,7 +74,7 @@ Partial Class frmDashboard
         'ViewLastBackupBindingSource
         '
         Me.ViewLastBackupBindingSource.DataMember = "ViewLastBackup"
-        Me.ViewLastBackupBindingSource.DataSource = Me.DsDashBoardBindingSource
+        Me.ViewLastBackupBindingSource.DataSource = Me.DsDashBoard
         '
         'DsDashBoardBindingSource
         '
@@ -294,7 +294,7 @@ Partial Class frmDashboard
         'LstMemberNumbersBindingSource3
         '
         Me.LstMemberNumbersBindingSource3.DataMember = "lstMemberNumbers"
-        Me.LstMemberNumbersBindingSource3.DataSource = Me.DsDashBoardBindingSource
+        Me.LstMemberNumbersBindingSource3.DataSource = Me.DsDashBoard
         '
         'frmDashboard
         '

@@ -56,6 +56,8 @@ Public Class frmDashboard
 
         For Each row As DataGridViewRow In DataGridView2.Rows
             Dim intTimeDiff As Integer
+            ' A table with no dates yet (Max gives NULL) leaves its row header as it is.
+            If CStr(row.Cells(1).Value) = "" Then Continue For
             Dim XdateFromDB As DateTime = row.Cells(1).Value
             ' DateDiff with Day counts midnights crossed, not elapsed hours. For example, 23:59
             ' yesterday to 00:01 today gives 1.

@@ -27,7 +27,7 @@ Partial Class frmLabPrtocol
         Me.DsLabProtcol = New RenvaTro.dsLabProtcol
         Me.taLab = New RenvaTro.dsLabProtcolTableAdapters.tblLabProtocolTableAdapter
         Me.LstDistinctLabProtocolTableAdapter = New RenvaTro.dsLabProtcolTableAdapters.lstDistinctLabProtocolTableAdapter
-        Me.DataGridView2 = New System.Windows.Forms.DataGridView
+        Me.DataGridView2 = New RenvaTro.RowValidatingDataGridView
         Me.TTariffCodeDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.tComboCode = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.tPrimaryIndicator = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -172,7 +172,7 @@ Partial Class frmLabPrtocol
     Friend WithEvents LstDistinctLabProtocolTableAdapter As RenvaTro.dsLabProtcolTableAdapters.lstDistinctLabProtocolTableAdapter
     Friend WithEvents TTariffCodeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents tTariffDesc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView2 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents bs_LabProtocol As System.Windows.Forms.BindingSource
     Friend WithEvents TTariffCodeDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents tComboCode As System.Windows.Forms.DataGridViewTextBoxColumn

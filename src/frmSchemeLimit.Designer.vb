@@ -31,7 +31,7 @@ Partial Class frmSchemeLimit
         Me.Label2 = New System.Windows.Forms.Label()
         Me.TblSchemeLimitBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblSchemeTableTableAdapter1 = New RenvaTro.dsSchemeLimitTableAdapters.tblSchemeTableTableAdapter()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New RenvaTro.RowValidatingDataGridView()
         Me.IDSchemeLimitDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.FK_SchemeID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.tSchemeCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -106,7 +106,7 @@ Partial Class frmSchemeLimit
         'TblSchemeLimitBindingSource
         '
         Me.TblSchemeLimitBindingSource.DataMember = "tblSchemeLimit"
-        Me.TblSchemeLimitBindingSource.DataSource = Me.DsSchemeLimit1BindingSource
+        Me.TblSchemeLimitBindingSource.DataSource = Me.DsSchemeLimit1
         '
         'TblSchemeTableTableAdapter1
         '
@@ -302,7 +302,7 @@ Partial Class frmSchemeLimit
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents TblSchemeLimitBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblSchemeTableTableAdapter1 As RenvaTro.dsSchemeLimitTableAdapters.tblSchemeTableTableAdapter
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents LstDistinctTariffTableAdapter1 As RenvaTro.dsSchemeLimitTableAdapters.lstDistinctTariffTableAdapter
     Friend WithEvents IDSchemeLimitDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents FK_SchemeID As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -36,6 +36,13 @@ Public Class DataAccessTests
             Dim adapter As Object = Activator.CreateInstance(t)
             For Each m As MethodInfo In t.GetMethods.Where(Function(x) x.Name.StartsWith("Fill") AndAlso x.GetParameters.Length > 0 AndAlso GetType(DataTable).IsAssignableFrom(x.GetParameters(0).ParameterType))
                 Dim table = CType(Activator.CreateInstance(m.GetParameters(0).ParameterType), DataTable)
+                ' The SQL against the schema is what is checked here, not the rows other tests left.
+                table.PrimaryKey = Nothing
+                table.Constraints.Clear()
+                For Each c As DataColumn In table.Columns
+                    c.AllowDBNull = True
+                    If c.DataType Is GetType(String) Then c.MaxLength = -1
+                Next
                 Dim args = m.GetParameters.Select(Function(p, i) If(i = 0, CObj(table), ArgFor(p.ParameterType))).ToArray
                 Try
                     count += 1
