@@ -17,14 +17,16 @@ INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRN
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRNormalMsg', '417', 'Maximum');
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRNormalMsg', '443', 'Not together with');
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRNormalMsg', '448', 'Tooth number required');
--- Clinical rule types (frmClinRule FillClinRules): tDes1 = tblClinRule.tCRType, tValue = the panel the screen opens.
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'Age', 'Age Restriction');
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'Combo', 'Combination validations');
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'QtyRes', 'Quantity Restrictions');
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'Other', 'Other Restrictions');
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'Req', 'Requirement validation');
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'Lab Codes', 'Laboratory Restrictions');
-INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRType', 'TarPerType', 'TariffPerType');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRNormalMsg', '460', 'Laboratory restriction');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('CRNormalMsg', '484', 'Tariff per type');
+-- Clinical rule types (frmClinRule FillClinRules, tDescriptor 'ClinRules'): tDes1 = tblClinRule.tCRType, tValue = the panel the screen opens.
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'Age', 'Age Restriction');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'Combo', 'Combination validations');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'QtyRes', 'Quantity Restrictions');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'Other', 'Other Restrictions');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'Req', 'Requirement validation');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'Lab Codes', 'Laboratory Restrictions');
+INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'TarPerType', 'TariffPerType');
 -- Scheme limit message codes (frmSchemeLimit FillBySLOnly, checked against tDes1).
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('SLNormalMsg', '417', 'Maximum');
 -- Member screen combo lists: dependant type (tblMemDetails.tMemType) and marital status (tMarStatus).
@@ -36,4 +38,8 @@ INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('Mar
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('MarStatus', 'Married', 'Married');
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('MarStatus', 'Divorced', 'Divorced');
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('MarStatus', 'Widowed', 'Widowed');
+GO
+-- General claim import type (frmUpload): its tImpConv_ columns name the file's columns for account, practice,
+-- referring practice, member and reference; a batch is tExcelloIndicator and nLastBatchNo + 1.
+INSERT INTO [dbo].[tblGenDefaults] ([tImpType], [nLastBatchNo], [tImpConv_Account], [tImpConv_Practice], [tImpConv_RefPractice], [tImpConv_MemberNo], [tImpConv_BatchNo], [tExcelloIndicator]) VALUES ('Excello', 0, 'Account', 'Practice', 'RefPractice', 'MemberNo', 'Reference', 'EX');
 GO

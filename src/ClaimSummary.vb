@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Public Class ClaimSummary
+    Public ProgForm As ClaimSummaryMaker
     ''' <summary>
     ''' Year as four digits followed by the day of the year as three digits. For example, 1 March
     ''' 2013 gives 2013 and 060, so 2013060.
@@ -51,8 +52,8 @@ Public Class ClaimSummary
             ' RecCount / 100 is a Double, and its text parses as an Integer only for multiples of
             ' 100. The label therefore updates every 100 rows.
             If Integer.TryParse(CStr(RecCount / 100), 0) Then
-                ClaimSummaryMaker.Label5.Text = "Record " & RecCount & " of " & ds.Tables("ErrTable").Rows.Count - 1
-                ClaimSummaryMaker.Label5.Refresh()
+                ProgForm.Label5.Text = "Record " & RecCount & " of " & ds.Tables("ErrTable").Rows.Count - 1
+                ProgForm.Label5.Refresh()
             End If
         Next
         ' This writes the last group, which the loop never flushes.
@@ -117,7 +118,6 @@ Public Class ClaimSummary
         adapter.FillSchema(ds, SchemaType.Source, "ClaimSummary")
         adapter.Fill(ds, "ClaimSummary")
         ClaimSummaryTable = ds.Tables("ClaimSummary")
-        Dim ProgForm As New ClaimSummaryMaker
         ProgForm.Label1.Text = "of " & ds.Tables("AllClaims").Rows.Count
         Dim xCurHeaderID As Integer
         Dim xCurDepNo As Integer

@@ -1,5 +1,5 @@
 Public Class ClaimSummaryMaker
-    Dim xClaims As New ClaimSummary
+    Dim xClaims As New ClaimSummary With {.ProgForm = Me}
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         xClaims.CreateErrorString()
     End Sub

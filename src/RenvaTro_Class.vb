@@ -415,7 +415,7 @@ Public Class RenvaTro_Class
             Dim q_TariffCode As String = ds.Tables("tblPADetail").Rows(IndexP)("tTariffCode")
             Dim q_ServDate As Date = ds.Tables("tblPADetail").Rows(IndexP)("dServIN")
             Dim q_PAUnits As Integer = ds.Tables("tblPADetail").Rows(IndexP)("nUnits")
-            Dim qTooth As String = ds.Tables("tblPADetail").Rows(IndexP)("tToothNo")
+            Dim qTooth As String = ds.Tables("tblPADetail").Rows(IndexP)("tToothNo").ToString
             Dim regexTest As Object = Nothing
             ' PA teeth are a comma list. Each entry is trimmed, so "11, 12" matches a claim tooth
             ' of "12".

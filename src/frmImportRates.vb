@@ -113,7 +113,7 @@ Public Class frmImportRates
             Dim fk_Hitteration As Integer = DsTariffAdd1.tblTariff.Rows(myRowCount - 1).Item("fk_Hitteration")
 
             ' New rows get a fixed validity range and three zero amounts.
-            TblTariffTableAdapter1.Insert(xTariff, tTariffDesc, nTariffUnit, CDate("01/01/2009"), CDate("31/12/2009"), tTariffFeeStructure, tTafiffPriceStructure, TextBox2.Text, xRate, 0, 0, 0, fUnits, fMod, fHosp, fTooth, fGender, fAge, fPay, fSensitive, fCharge, fk_id_rule, fk_itteration, fk_id_Drule, fk_Ditteration, fk_id_Hrule, fk_Hitteration, fMeds)
+            TblTariffTableAdapter1.Insert(xTariff, tTariffDesc, nTariffUnit, #1/1/2009#, #12/31/2009#, tTariffFeeStructure, tTafiffPriceStructure, TextBox2.Text, xRate, 0, 0, 0, fUnits, fMod, fHosp, fTooth, fGender, fAge, fPay, fSensitive, fCharge, fk_id_rule, fk_itteration, fk_id_Drule, fk_Ditteration, fk_id_Hrule, fk_Hitteration, fMeds)
 
             xCounter = xCounter + 1
         Else

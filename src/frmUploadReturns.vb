@@ -31,7 +31,7 @@ Public Class frmUploadReturns
      End Sub
     Private Sub ImportFile(ByVal xFileName As String)
         Dim xString As String = TextBox1.Text.ToString
-        Dim xArray = xString.Split("\")
+        Dim xArray = xString.Split("\"c, "/"c)
         Dim xlast As Integer
         xlast = xArray.length - 1
         Dim xShortFileName As String = xArray(xlast)
@@ -139,7 +139,7 @@ Public Class frmUploadReturns
         Dim xFileArray() As String = Nothing
         Dim xFile2() As String
         xEndFileFound = False
-        xFile2 = xFile.Split("\")
+        xFile2 = xFile.Split("\"c, "/"c)
         'Open the file with a streamreader, read each line and move it to the new file.
         Dim path As String = xFile
         Dim i As Integer, y As Integer
