@@ -136,7 +136,7 @@ Partial Public Class dsClaims
             Me.columntSchemeName.MaxLength = 50
             Me.columntOption.MaxLength = 8
             Me.columntMainMemberCode.MaxLength = 1
-            Me.columntStatus.MaxLength = 3
+            Me.columntStatus.MaxLength = 10
             Me.columntOtionName.MaxLength = 50
             Me.columntUser.MaxLength = 50
             Me.columntLogMachine.MaxLength = 50

@@ -201,7 +201,7 @@ Partial Public Class dsRules
             Me.columntSchemeName.MaxLength = 50
             Me.columntOption.MaxLength = 8
             Me.columntOtionName.MaxLength = 50
-            Me.columntStatus.MaxLength = 3
+            Me.columntStatus.MaxLength = 10
             Me.columntMainMemberCode.MaxLength = 1
             Me.columntUser.MaxLength = 50
             Me.columntType.MaxLength = 2147483647

@@ -224,7 +224,7 @@ Partial Class frmAddRule
         '
         'tbService
         '
-        Me.tbService.DataPropertyName = "tbService"
+        Me.tbService.DataPropertyName = "tbServiceNo"
         Me.tbService.HeaderText = "Service"
         Me.tbService.Name = "tbService"
         '

@@ -11,7 +11,11 @@ Public Class frmAddRule
         ' Constraints are turned off before the fill so rows that break the typed DataSet's keys
         ' or null rules still load instead of throwing.
         Me.DsRules.EnforceConstraints = False
+        ' Mono's grid mistakes its new-row line for the fill's first row, and drops rows typed there: no
+        ' new-row line while filling, nor on Mono (Add New Records adds the rows).
+        DataGridView1.AllowUserToAddRows = False
         Me.LstRuleDetailsTableAdapter1.Fill(Me.DsRules.lstRuleDetails)
+        DataGridView1.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.Location = New Point(0, 0)
         ' Copied text then holds cell values only, with no header line for the paste handler to
         ' skip.
@@ -22,7 +26,7 @@ Public Class frmAddRule
     ''' Both status labels are hidden while no auto-filter is active and shown with the filter text
     ''' otherwise.
     ''' </summary>
-    Private Sub dataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs)
+    Private Sub dataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
         ' You can optionally add your own handler for this event to customize filter status.
         Dim filterStatus As String = DataGridViewAutoFilter.DataGridViewAutoFilterColumnHeaderCell.GetFilterStatus(DataGridView1)
         If String.IsNullOrEmpty(filterStatus) Then
@@ -39,7 +43,7 @@ Public Class frmAddRule
     ''' The context menu opens only for a right click on a row header, at the screen position of the
     ''' mouse.
     ''' </summary>
-    Private Sub DataGridView1_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub DataGridView1_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseClick
         Dim ht As DataGridView.HitTestInfo = DataGridView1.HitTest(e.X, e.Y)
         If e.Button = MouseButtons.Right Then
             If ht.Type = DataGridViewHitTestType.RowHeader Then
@@ -87,9 +91,10 @@ Public Class frmAddRule
     Private Sub cmiCopy_Click1(sender As System.Object, e As System.EventArgs) Handles cmiCopy.Click
         Dim row As DataGridViewRow
         Try
-            If DataGridView1.GetCellCount(DataGridViewElementStates.Selected) <= 0 Then Exit Sub
+            If DataGridView1.SelectedCells.Count <= 0 Then Exit Sub
             For Each row In DataGridView1.SelectedRows
-                Clipboard.SetDataObject(DataGridView1.GetClipboardContent())
+                ' Mono copies hidden cells too, and drops data not copied: the rows' shown cells, copied.
+                Clipboard.SetDataObject(String.Join(vbCrLf, DataGridView1.SelectedRows.Cast(Of DataGridViewRow).OrderBy(Function(r) r.Index).Select(Function(r) String.Join(vbTab, r.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Select(Function(c) c.FormattedValue)))), True)
             Next
         Catch ex As Exception
 
@@ -213,7 +218,7 @@ Public Class frmAddRule
                 Dim xID_Details As Integer = currentrow.Item("ID_Details")
 
                 'Main Rule Header Table
-                Me.TblRuleHeaderTableAdapter1.UpdateNew(xtbRuleCode, xtbRuleName, xRulePlan, xActiveDate, xInActiveDate, xFK_SchemeID, xserviceCode, xServiceName, xSubRule, xSubRuleName, xId)
+                Me.TblRuleHeaderTableAdapter1.UpdateNew(xtbRuleCode, xtbRuleName, xRulePlan, xActiveDate, xInActiveDate, xFK_SchemeID, xServiceName, xserviceCode, xSubRule, xSubRuleName, xId)
 
                 'Main Rule Detail Table
                 Me.TblRuleDetailTableAdapter1.Update(xId, currentrow.Item("tbSchemeBen"), currentrow.Item("tbClaimMax"),
@@ -255,7 +260,7 @@ Public Class frmAddRule
 
                         ' GetLastId must follow this insert directly, so the detail row links to
                         ' this header.
-                        Me.TblRuleHeaderTableAdapter1.Insert(xtbRuleCode, xtbRuleName, xRulePlan, xActiveDate, xInActiveDate, xFK_SchemeID, xserviceCode, xServiceName, xSubRule, xSubRuleName)
+                        Me.TblRuleHeaderTableAdapter1.Insert(xtbRuleCode, xtbRuleName, xRulePlan, xActiveDate, xInActiveDate, xFK_SchemeID, xServiceName, xserviceCode, xSubRule, xSubRuleName)
 
                         'Gets last inserted ID. Used as foreign key in child table.
                         Dim xID As Integer = Me.TblRuleHeaderTableAdapter1.GetLastId()

@@ -13,11 +13,13 @@ Partial Public Class frmRuleMainGrid
         LstRuleViewTableAdapter.Fill(DsRules.lstRuleView)
 
         'Fill first view a table is selected
-        Dim row As DataRow = CType(bsScheme.Current, DataRowView).Row
-        Dim sId As String = row("id")
-        ' Loads the grid with the rules of the scheme that is current in bsScheme, keyed by its id
-        ' column.
-        LstRuleViewTableAdapter.FillByScheme(DsRules.lstRuleView, sId)
+        If bsScheme.Current IsNot Nothing Then
+            Dim row As DataRow = CType(bsScheme.Current, DataRowView).Row
+            Dim sId As String = row("id")
+            ' Loads the grid with the rules of the scheme that is current in bsScheme, keyed by its id
+            ' column.
+            LstRuleViewTableAdapter.FillByScheme(DsRules.lstRuleView, sId)
+        End If
 
         Me.Location = New Point(0, 0)
     End Sub
@@ -69,10 +71,8 @@ Partial Public Class frmRuleMainGrid
         Dim row, col As Integer
         For row = 0 To DataGridView3.Rows.Count() - 1 Step 1
             For col = 0 To DataGridView3.Columns.Count() - 1 Step 1
-                ' The last grid row is never exported. For example, 3 data rows plus the new-row
-                ' placeholder give a count of 4, and grid rows 0 to 2 land on sheet rows 2 to 4.
-                ' If the grid has no placeholder row, this drops a real row.
-                If row < rowCount - 1 Then
+                ' The new-row placeholder, if the grid has one, is not exported.
+                If Not DataGridView3.Rows(row).IsNewRow Then
                     ' Data starts on sheet row 2, under the header row. Each value is written as
                     ' its ToString text.
                     xlSheet.Cells(row + 2, col + 1).value = DataGridView3.Item(col, row).Value.ToString

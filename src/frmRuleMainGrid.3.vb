@@ -208,14 +208,14 @@ Partial Public Class frmRuleMainGrid
         ' the two picker dates.
         If iRowstate = DataRowState.Detached Then
             Dim xRule As Integer = rowv("ID_RuleDetail")
-            Dim xScheme As Integer = DataGridView2.CurrentRow.Cells(0).Value
+            Dim xScheme As Integer = bsScheme.Current("id")
             rowv("FK_SchemeID") = xScheme
             rowv("ID_RuleHeader") = rowv("FK_RuleHeaderID")
             rowv("dActiveDate") = DActiveDateDateTimePicker.Value
             rowv("dInActiveDate") = DInActiveDateDateTimePicker.Value
         End If
 
-        Dim x1 As Integer = ValidationFunctions.MandatoryField(DataGridView3.Rows.Item(xRow).Cells(1).ToString)
+        Dim x1 As Integer = ValidationFunctions.MandatoryField(DataGridView3.Rows.Item(xRow).Cells(3).FormattedValue)
         If x1 > 0 Then
             ' A nonzero result leaves ErrorText set, which RowValidated treats as "do not save".
             DataGridView3.Rows(xRow).ErrorText = "Duplicate Record"

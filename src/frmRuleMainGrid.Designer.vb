@@ -678,8 +678,8 @@ Partial Class frmRuleMainGrid
         DataGridViewCellStyle6.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView2.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle6
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tDescriptor, Me.tDes1, Me.tValue, Me.FKRuleHeaderIDDataGridViewTextBoxColumn1, Me.TbRuleCodeDataGridViewTextBoxColumn1, Me.TbRuleNameDataGridViewTextBoxColumn1, Me.TbProvPlanDataGridViewTextBoxColumn, Me.DActiveDateDataGridViewTextBoxColumn1, Me.DInActiveDateDataGridViewTextBoxColumn1, Me.TbSchemeBenDataGridViewTextBoxColumn1, Me.TbClaimMaxDataGridViewTextBoxColumn1, Me.TbItemMaxDataGridViewTextBoxColumn1, Me.TbDepMaxDataGridViewTextBoxColumn1, Me.TbLevyPercentageDataGridViewTextBoxColumn1, Me.TbLevyAmtDataGridViewTextBoxColumn1, Me.TbLevyMinDataGridViewTextBoxColumn1, Me.TbLevyMaxDataGridViewTextBoxColumn1, Me.TbDiscountDataGridViewTextBoxColumn1, Me.TbMedDiscountDataGridViewTextBoxColumn1, Me.TbFlagErrorDataGridViewTextBoxColumn1, Me.TbErrNoDataGridViewTextBoxColumn1, Me.TbFlagMotivationDataGridViewTextBoxColumn1, Me.TbFlagProrataDataGridViewTextBoxColumn1, Me.TbServiceNameDataGridViewTextBoxColumn1, Me.TbSubRuleNameDataGridViewTextBoxColumn1, Me.TbServiceNoDataGridViewTextBoxColumn1, Me.TbSubRuleDataGridViewTextBoxColumn1, Me.FKSchemeIdDataGridViewTextBoxColumn, Me.IDRuleHeaderDataGridViewTextBoxColumn, Me.IDRuleDetailDataGridViewTextBoxColumn})
-        Me.DataGridView2.DataSource = Me.LstRuleViewBindingSource1
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tDescriptor, Me.tDes1, Me.tValue})
+        Me.DataGridView2.DataSource = Me.bsScheme
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -804,7 +804,7 @@ Partial Class frmRuleMainGrid
         '
         'TbSchemeBenTextBox
         '
-        Me.TbSchemeBenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblRuleDetailBindingSource, "tbSchemeBen", True))
+        Me.TbSchemeBenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LstRuleViewBindingSource1, "tbSchemeBen", True))
         Me.TbSchemeBenTextBox.Location = New System.Drawing.Point(251, 299)
         Me.TbSchemeBenTextBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.TbSchemeBenTextBox.Name = "TbSchemeBenTextBox"

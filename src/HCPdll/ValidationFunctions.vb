@@ -10,9 +10,9 @@ Namespace Global.HCPdll
             MandatoryCharacters = 2
         End Enum
 
-        ''' <summary>OK for "Y" or "N"; anything else, blank included, is MandatoryCharacters.</summary>
+        ''' <summary>OK for Y or N in either case (the callers store UCase); anything else, blank included, is MandatoryCharacters.</summary>
         Public Shared Function CheckYN(ByVal value As String) As iValidation
-            If value = "Y" OrElse value = "N" Then Return iValidation.OK
+            If UCase(value) = "Y" OrElse UCase(value) = "N" Then Return iValidation.OK
             Return iValidation.MandatoryCharacters
         End Function
 
