@@ -136,7 +136,8 @@ Public Class AdminRulesTests
                     TypeIn(g, r, kv.Split("="c)(0), kv.Split("="c)(1))
                 Next
                 PickScheme(a, r, s)
-                g.CurrentCell = g.Rows(0).Cells(a.TbRuleCodeDataGridViewTextBoxColumn.Index)
+                ' Moving to another row saves the row left; a second new row is one to move to.
+                a.tsmiAddNew.PerformClick()
                 Assert.AreEqual("Copied record saved", d.Messages.Single)
             End Using
         End Using
