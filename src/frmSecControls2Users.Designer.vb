@@ -154,7 +154,7 @@ Partial Class frmSecControls2Users
         'UsersBindingSource
         '
         Me.UsersBindingSource.DataMember = "Users"
-        Me.UsersBindingSource.DataSource = Me.DsSecurityBindingSource
+        Me.UsersBindingSource.DataSource = Me.DsSecurity
         '
         'DsSecurityBindingSource
         '

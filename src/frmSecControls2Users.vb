@@ -5,6 +5,8 @@ Public Class frmSecControls2Users
         ' box.
         Me.ControlsToRolesTableAdapter.Fill(Me.DsSecurity.ControlsToRoles)
         Me.UsersTableAdapter1.Fill(Me.DsSecurity.Users)
+        ' Mono's grid takes its new-row line for the rows added below, so it has none there.
+        Me.DataGridView2.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Rows are fetched by the displayed user name in the combo box, not by its UserID value.
@@ -17,8 +19,10 @@ Public Class frmSecControls2Users
             Dim strMain As String = DataGridView1.CurrentRow.Cells("dgvMain").Value.ToString
             Dim strSub As String = DataGridView1.CurrentRow.Cells("dgvSub").Value.ToString
             Dim strSubSub As String = DataGridView1.CurrentRow.Cells("dgvSubSub").Value.ToString
-            ' AddNew moves Current to the new row, so the assignments below fill that row.
+            ' AddNew and Position make the new row Current (Mono's AddNew leaves Current where it was),
+            ' so the assignments below fill that row.
             Me.ControlsToUsersBindingSource.AddNew()
+            Me.ControlsToUsersBindingSource.Position = Me.ControlsToUsersBindingSource.Count - 1
             ' The item indexes are positional, so they depend on the column order of the
             ' ControlsToUsers table.
             Me.ControlsToUsersBindingSource.Current.Row.Item(0) = Me.ComboBox1.Text
@@ -31,6 +35,7 @@ Public Class frmSecControls2Users
             ' A sub row is added only when the entry has a sub level.
             If Not String.IsNullOrEmpty(strSub) Then
                 Me.ControlsToUsersBindingSource.AddNew()
+                Me.ControlsToUsersBindingSource.Position = Me.ControlsToUsersBindingSource.Count - 1
                 Me.ControlsToUsersBindingSource.Current.Row.Item(0) = Me.ComboBox1.Text
                 Me.ControlsToUsersBindingSource.Current.Row.Item(1) = strMain
                 Me.ControlsToUsersBindingSource.Current.Row.Item(2) = strSub
@@ -41,6 +46,7 @@ Public Class frmSecControls2Users
             End If
             If Not String.IsNullOrEmpty(strSubSub) Then
                 Me.ControlsToUsersBindingSource.AddNew()
+                Me.ControlsToUsersBindingSource.Position = Me.ControlsToUsersBindingSource.Count - 1
                 Me.ControlsToUsersBindingSource.Current.Row.Item(0) = Me.ComboBox1.Text
                 Me.ControlsToUsersBindingSource.Current.Row.Item(1) = strMain
                 Me.ControlsToUsersBindingSource.Current.Row.Item(2) = strSub
@@ -53,19 +59,17 @@ Public Class frmSecControls2Users
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
 
-        'first sort grid as query does not contains orderby, then find duplicates and remove if found
-        ControlsToUsersBindingSource.Sort = "MainMenuItem, SubMenuItem, SubSubMenuItem"
-        For i As Integer = 0 To DataGridView2.RowCount - 2
-            For j As Integer = i + 1 To DataGridView2.RowCount - 3
-                If (DataGridView2.Rows(i).Cells(1).Value = DataGridView2.Rows(j).Cells(1).Value) And (DataGridView2.Rows(i).Cells(2).Value = DataGridView2.Rows(j).Cells(2).Value) And (DataGridView2.Rows(i).Cells(3).Value = DataGridView2.Rows(j).Cells(3).Value) Then
-                    DataGridView2.Rows.Remove(DataGridView2.Rows(i))
-                    i += 1
-                    Debug.Print("duplicate value " & DataGridView2.Rows(i).Cells(0).Value)
-                End If
-            Next
-        Next
-        ' Commits the last row added by AddNew so that Update includes it.
+        ' Commits the last row added by AddNew so that the sort and Update include it.
         ControlsToUsersBindingSource.EndEdit()
+        'first sort grid as query does not contains orderby, then find duplicates (next to each other) and remove if found
+        ControlsToUsersBindingSource.Sort = "MainMenuItem, SubMenuItem, SubSubMenuItem"
+        For i As Integer = ControlsToUsersBindingSource.Count - 1 To 1 Step -1
+            Dim j As Integer = i - 1
+            If (DataGridView2.Rows(i).Cells(1).Value = DataGridView2.Rows(j).Cells(1).Value) And (DataGridView2.Rows(i).Cells(2).Value = DataGridView2.Rows(j).Cells(2).Value) And (DataGridView2.Rows(i).Cells(3).Value = DataGridView2.Rows(j).Cells(3).Value) Then
+                Debug.Print("duplicate value " & DataGridView2.Rows(i).Cells(0).Value)
+                ControlsToUsersBindingSource.RemoveAt(i)
+            End If
+        Next
         Try
             ControlsToUsersTableAdapter.Update(Me.DsSecurity.ControlsToUsers)
             MsgBox("Duplicates deleted and required records were saved")

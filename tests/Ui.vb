@@ -31,7 +31,7 @@ Public Class Dialogs
                 Messages.Add(CStr(textField.GetValue(f)))
                 Dim buttons = CType(f.GetType.GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
                 Dim live = buttons.Where(Function(b) b IsNot Nothing)
-                Call If(live.FirstOrDefault(Function(b) b.DialogResult = Answer), live.First).PerformClick()
+                Call If(live.FirstOrDefault(Function(b) b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString), live.First).PerformClick()
             ElseIf f.GetType Is GetType(Form) AndAlso f.AcceptButton IsNot Nothing AndAlso f.Controls.OfType(Of TextBox).Count = 1 Then
                 f.Controls.OfType(Of TextBox).First.Text = If(Inputs.Count > 0, Inputs.Dequeue, "")
                 CType(f.AcceptButton, Button).PerformClick()
