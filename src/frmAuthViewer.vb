@@ -20,8 +20,8 @@ Public Class frmAuthViewer
         Dim vD As DataView = Me.DsBatch11.tblBatchDetails.DefaultView
         Me.DataGridView2.DataSource = vD
         ' After the descending sort, v(0) is the highest nBatchNo, so the newest batch's lines
-        ' show first.
-        vD.RowFilter = "tBatchNo = '" & v(0).Item("tBatchNo") & "'"
+        ' show first; with no batch, no lines.
+        vD.RowFilter = "tBatchNo = '" & If(v.Count > 0, v(0).Item("tBatchNo"), "") & "'"
         Me.DataGridView2.Tag = "Created"
         For Each col As DataGridViewColumn In Me.DataGridView2.Columns
             ' Only columns from index 4 onward are shown.
@@ -54,7 +54,37 @@ Public Class frmAuthViewer
         End If
     End Sub
 
+    ''' <summary>
+    ''' Opens the line's ortho record in frmMemOrthoAdd in view mode, as frmMember's orthodontics grid
+    ''' does. A used line's UsageRef is the authorisation number the record was saved with (tAuth).
+    ''' </summary>
     Private Sub DataGridView2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView2.MouseDoubleClick
-
+        If Me.DataGridView2.CurrentRow Is Nothing OrElse IsDBNull(Me.DataGridView2.CurrentRow.Cells("UsageRef").Value) Then Exit Sub
+        Dim t As New DataTable
+        Dim da As New SqlDataAdapter("SELECT * FROM tblMemOrthodontics WHERE tAuth = @tAuth", My.Settings.conRENVATRO)
+        da.SelectCommand.Parameters.AddWithValue("@tAuth", CStr(Me.DataGridView2.CurrentRow.Cells("UsageRef").Value))
+        da.Fill(t)
+        If t.Rows.Count = 0 Then Exit Sub
+        Dim r As DataRow = t.Rows(0)
+        xMemberID = MNS(r("FK_MemberID"))
+        xOrthoID = CInt(r("id"))
+        Using f As New frmMemOrthoAdd
+            f.Text = "View orthodontist claim information"
+            f.TextBox2.Text = MNS(r("FK_DependantID")) : f.tb_DependantID.Text = f.TextBox2.Text
+            f.TextBox15.Text = MNS(r("id")) : f.tb_OrthoID.Text = f.TextBox15.Text
+            f.TextBox3.Text = MNS(Me.DataGridView2.CurrentRow.Cells("nPracNo").Value)
+            f.TextBox4.Text = MNS(r("tAuth")) : f.TextBox5.Text = MNS(r("tTariffCode"))
+            f.TextBox7.Text = MNS(r("nNoOfInstalements")) : f.TextBox8.Text = MNS(r("mAmount")) : f.TextBox9.Text = MNS(r("mDeposit"))
+            f.TextBox10.Text = MNS(r("mInstalment")) : f.TextBox11.Text = MNS(r("mQuoteNoOfInstallments"))
+            f.TextBox12.Text = MNS(r("mQuoteAmt")) : f.TextBox13.Text = MNS(r("mQuoteDep")) : f.TextBox14.Text = MNS(r("mQuoteInstalment"))
+            f.TextBox18.Text = MNS(r("tPrevDeduct")) : f.tbStatus.Text = MNS(r("tStatus")) : f.tbStatusDate.Text = MNS(r("tStatusDate"))
+            If Not IsDBNull(r("dDateFrom")) Then f.DateTimePicker1.Value = r("dDateFrom")
+            If Not IsDBNull(r("dDateTo")) Then f.DateTimePicker2.Value = r("dDateTo")
+            If Not IsDBNull(r("dQuoteDate")) Then f.DateTimePicker3.Value = r("dQuoteDate")
+            RenvaTro_Class.SetAllReadOnly(f)
+            f.DateTimePicker1.Enabled = False : f.DateTimePicker2.Enabled = False : f.DateTimePicker3.Enabled = False
+            f.ToolStripButton1.Enabled = False : f.ToolStripButton5.Enabled = True
+            f.ShowDialog()
+        End Using
     End Sub
 End Class

@@ -1,14 +1,11 @@
 Namespace da_itoothproject_Claims
     <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
     Partial Class frmClaimViewer
-        Inherits System.Windows.Forms.Form
+        Inherits frmClaim
 
         <System.Diagnostics.DebuggerStepThrough()> _
         Private Sub InitializeComponent()
             Me.SuspendLayout()
-            Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-            Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-            Me.ClientSize = New System.Drawing.Size(800, 500)
             Me.Name = "frmClaimViewer"
             Me.Text = "Claim Viewer"
             Me.ResumeLayout(False)
