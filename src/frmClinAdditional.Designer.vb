@@ -27,7 +27,7 @@ Partial Class frmClinAdditional
         Me.OK_Button = New System.Windows.Forms.Button
         Me.Cancel_Button = New System.Windows.Forms.Button
         Me.TblClinRuleAddInfoTableAdapter1 = New RenvaTro.dsClinRulesTableAdapters.tblClinRuleAddInfoTableAdapter
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView
+        Me.DataGridView1 = New RenvaTro.RowValidatingDataGridView
         Me.IdDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.FkClinRuleIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.FkTariffIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -83,8 +83,8 @@ Partial Public Class frmClinRule
         Me.DataGridView3.Location = New Point(316, 46)
         Me.DataGridView3.Visible = True
 
-        ' For tariff 8101 this gives the filter "tTariffcode = 8101".
-        Me.DsClinRulesBindingSource.Filter = "tTariffcode = " & xTariffCode
+        ' For tariff 8101 this gives the filter "tTariffcode = '8101'".
+        Me.DsClinRulesBindingSource.Filter = "tTariffcode = '" & xTariffCode & "'"
 
     End Sub
 
@@ -311,7 +311,7 @@ Partial Public Class frmClinRule
 
     End Function
 
-    Private Sub CheckBox10_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox10.Click
 
         Dim x As Integer
         Dim y As Integer

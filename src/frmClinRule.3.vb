@@ -377,7 +377,7 @@ Partial Public Class frmClinRule
 
         If Panel157.Visible = True Then
 
-            TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox13.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
+            TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox20.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
                 msgcode = DsClinRules.tblValueList(0).ID
             End If
@@ -404,7 +404,8 @@ Partial Public Class frmClinRule
 
         DataGridView1.Enabled = True
         ' Reloads the rule list so the grid shows the rows just inserted.
-        TblValueListTableAdapter.FillClinRules(DsClinRules.tblValueList)
+        TblClinRuleTableAdapter1.FillByTariff(DsClinRules.tblClinRule, Label40.Text)
+        FillClinRules(Label40.Text)
 
         Button2.Visible = False
         Button3.Visible = False

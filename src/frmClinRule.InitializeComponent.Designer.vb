@@ -142,7 +142,7 @@ Partial Class frmClinRule
         Me.LstTariffValidationTableAdapter1 = New RenvaTro.dsClinRulesTableAdapters.lstTariffValidationTableAdapter()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label40 = New System.Windows.Forms.Label()
-        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView3 = New RenvaTro.RowValidatingDataGridView()
         Me.Panel157 = New System.Windows.Forms.Panel()
         Me.CheckBox13 = New System.Windows.Forms.CheckBox()
         Me.TextBox20 = New System.Windows.Forms.TextBox()
