@@ -1,7 +1,10 @@
 Public Class frmClinAdditional
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' Saves every changed row in the table, including rows the filter hides.
+        ' Saves every changed row in the table, including rows the filter hides, with the row
+        ' being edited.
+        Me.Validate()
+        Me.TblClinRuleAddInfoBindingSource.EndEdit()
         TblClinRuleAddInfoTableAdapter1.Update(DsClinRules.tblClinRuleAddInfo)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
