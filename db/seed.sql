@@ -29,7 +29,7 @@ INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('Cli
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('ClinRules', 'TarPerType', 'TariffPerType');
 -- Scheme limit message codes (frmSchemeLimit FillBySLOnly, checked against tDes1).
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('SLNormalMsg', '417', 'Maximum');
--- Member screen combo lists: dependant type (tblMemDetails.tMemType) and marital status (tMarStatus).
+-- Member screen combo lists (frmMember dependants grid: tDes1 is stored, tValue shown): dependant type (tblMemDetails.tMemType; dependant 0 is Main Member) and marital status (tMarStatus).
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('MemType', 'Main Member', 'Main Member');
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('MemType', 'Spouse', 'Spouse');
 INSERT INTO [dbo].[tblValueList] ([tDescriptor], [tDes1], [tValue]) VALUES ('MemType', 'Child', 'Child');

@@ -49,14 +49,12 @@ Public Class frmMemOrthoAdd
 
     Private Sub Label14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label14.Click
         Dim xForm As New frmFindHCP
-        xForm.ShowDialog()
-        TextBox3.Text = xHCPNo
+        If xForm.ShowDialog() = Windows.Forms.DialogResult.OK Then TextBox3.Text = xHCPNo
     End Sub
 
     Private Sub Label15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label15.Click
         Dim xForm As New frmFindTariff
-        xForm.ShowDialog()
-        TextBox5.Text = xTariffCode
+        If xForm.ShowDialog() = Windows.Forms.DialogResult.OK Then TextBox5.Text = xTariffCode
     End Sub
 
 
@@ -120,12 +118,12 @@ Public Class frmMemOrthoAdd
                         cmd.ExecuteNonQuery()
 
                         cn.Close()
-                        Me.Close()
+                        CloseDone()
 
                     Case "Vie"
 
 
-                        TblMemOrthodonticsTableAdapter1.UpdatePerId(xMemDetailID, TextBox4.Text, DateTimePicker1.Value, DateTimePicker2.Value, TextBox5.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox7.Text, TextBox12.Text, TextBox13.Text, My.User.Name, Now, "iTooth", DateTimePicker3.Value, TextBox11.Text, tbStatus.Text, TextBox18.Text, TextBox15.Text)
+                        TblMemOrthodonticsTableAdapter1.UpdatePerId(xMemDetailID, TextBox4.Text, DateTimePicker1.Value, DateTimePicker2.Value, TextBox5.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox7.Text, TextBox12.Text, TextBox13.Text, My.User.Name, Now, "iTooth", DateTimePicker3.Value, TextBox11.Text, TextBox14.Text, TextBox18.Text, TextBox15.Text)
 
                         MsgBox("Othodontic Authorisation number " & TextBox4.Text.ToString & " updated")
 
@@ -148,7 +146,8 @@ Public Class frmMemOrthoAdd
                         ToolStripButton1.Enabled = False
 
                     Case "Del"
-                        TblMemOrthodonticsTableAdapter1.Delete(TextBox2.Text, xMemberID, xOrthoID, xMemDetailID, TextBox4.Text, TextBox5.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox7.Text, TextBox12.Text, TextBox13.Text, My.User.Name, Now, "iTooth", DateTimePicker3.Value.ToString("MM/dd/yyyy"), TextBox11.Text, TextBox14.Text, TextBox18.Text, DateTimePicker2.Value, DateTimePicker1.Value)
+                        Dim xRow As DataRow = TblMemOrthodonticsTableAdapter1.GetDataBy1(xMemberID).Rows.Find(CLng(TextBox15.Text))
+                        xRow.Delete() : TblMemOrthodonticsTableAdapter1.Update(xRow)
                         MsgBox("Othodontic Authorisation number " & TextBox4.Text.ToString & " deleted")
                 End Select
 
@@ -174,7 +173,8 @@ Public Class frmMemOrthoAdd
 
         Try
 
-            TblMemOrthodonticsTableAdapter1.Delete(TextBox2.Text, xMemberID, xDependantNo, xHCPDetailID, TextBox4.Text, TextBox5.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox7.Text, TextBox12.Text, TextBox13.Text, My.User.Name, Now, "iTooth", DateTimePicker3.Value.ToString("yyyy-MM-dd"), TextBox11.Text, TextBox14.Text, TextBox18.Text, DateTimePicker2.Value.ToString("yyyy-MM-dd"), DateTimePicker1.Value.ToString("yyyy-MM-dd"))
+            Dim xRow As DataRow = TblMemOrthodonticsTableAdapter1.GetDataBy1(xMemberID).Rows.Find(CLng(TextBox15.Text))
+            xRow.Delete() : TblMemOrthodonticsTableAdapter1.Update(xRow)
 
         Catch ex As Exception
         End Try
@@ -200,7 +200,7 @@ Public Class frmMemOrthoAdd
             If ds.Tables("AvailableBatches").Rows.Count = 0 Then
                 MsgBox("No Ortho batches are available.  Please create a batch before doing Ortho's")
                 ' Exit Sub stops the member data from loading into a form that is closing.
-                Me.Close()
+                CloseDone()
                 Exit Sub
             Else
                 ComboBox2.DataSource = ds.Tables("AvailableBatches")
@@ -362,7 +362,7 @@ Public Class frmMemOrthoAdd
         DoNumValidating(sender)
     End Sub
 
-    Private Sub TextBox14_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tbStatus.Validating
+    Private Sub TextBox14_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox14.Validating
         DoNumValidating(sender)
     End Sub
     Private Sub TextBox7_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox7.Validating
@@ -470,7 +470,15 @@ Public Class frmMemOrthoAdd
     End Sub
 
 
+    ''' <summary>Closes a form whose job is done: under Mono closing validates every box, and the batch checks no longer apply.</summary>
+    Private Sub CloseDone()
+        ComboBox2.CausesValidation = False
+        TextBox3.CausesValidation = False
+        Me.Close()
+    End Sub
+
     Private Sub ComboBox2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox2.Validating
+        If Strings.Left(Me.Text, 3) <> "Add" Then Exit Sub
         If Len(ComboBox2.SelectedValue.ToString) > 0 Then
             ' Tables are removed first because Fill appends to an existing table, which would mix
             ' in rows from a previously chosen batch.
@@ -503,12 +511,13 @@ Public Class frmMemOrthoAdd
 
 
     Private Sub TextBox3_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox3.Validating
-        If Len(TextBox3.Text) = 0 Then
+        If Len(TextBox3.Text) = 0 Or Strings.Left(Me.Text, 3) <> "Add" Then
             Exit Sub
         End If
+        If dsPublic.Tables("BatchDetails") Is Nothing Then ComboBox2_Validating(ComboBox2, e)
         Dim xResult As Boolean = False
         Dim xRow As DataRow
-        ' Needs BatchDetails to have been loaded by ComboBox2_Validating. If several rows match,
+        ' BatchDetails comes from ComboBox2_Validating. If several rows match,
         ' the last one's id is kept and later used to mark that detail row Used on save.
         For Each xRow In dsPublic.Tables("BatchDetails").Rows
             If xRow.Item("tMemberNo") = TextBox1.Text And xRow.Item("nPracNo") = TextBox3.Text _

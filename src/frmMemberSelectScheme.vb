@@ -95,11 +95,11 @@ Public Class frmMemberSelectScheme
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         xMemberNo = tb_FindMember.Text
-        Dim NewMDIChild As New frmMember()
         ' ClearBeforeFill is set on this adapter, so each search replaces the previous results and
         ' the row count reflects only this member number.
         Me.TblMemSchemeTableAdapter1.FillByMemberNo(Me.DsMember1.tblMemScheme, xMemberNo)
         If Me.DsMember1.tblMemScheme.Rows.Count > 0 Then
+            Dim NewMDIChild As New frmMember()
             Me.Label3.Visible = True
             'Set the Parent Form of the Child window.  
             NewMDIChild.MdiParent = RenvaTro_Main

@@ -2,12 +2,20 @@ Namespace ToothCharter
     ''' <summary>
     ''' Dental chart in FDI numbering: permanent teeth on the outer rows, milk teeth on the inner rows.
     ''' Each tooth is a child control named "Tooth" plus its number; clicking one sets ToothNo to that name
-    ''' and raises this control's Click.
+    ''' and raises this control's Click. PatName shows left of the milk teeth.
     ''' </summary>
     Public Class TeethDiagram
         Inherits System.Windows.Forms.UserControl
 
         Public Property PatName As String
+            Get
+                Return Text
+            End Get
+            Set(ByVal value As String)
+                Text = value
+                Invalidate()
+            End Set
+        End Property
         Public Property ToothNo As String
 
         Public Sub New()
@@ -25,6 +33,11 @@ Namespace ToothCharter
             Next
         End Sub
 
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            e.Graphics.DrawString(Text, Font, Brushes.Black, New RectangleF(4, 74, 170, 100))
+        End Sub
+
         Private Sub Tooth_Click(ByVal sender As Object, ByVal e As EventArgs)
             ToothNo = CType(sender, Control).Name
             OnClick(e)
@@ -38,6 +51,7 @@ Namespace ToothCharter
 
         Public Sub New()
             Size = New Size(48, 48)
+            BackColor = Color.White
             TextAlign = ContentAlignment.MiddleCenter
         End Sub
 
