@@ -9,17 +9,7 @@ Public Class AdminRulesTests
     Public Sub LogOn()
         Dim name As String = TestDb.Unique("u")
         TestDb.Exec("INSERT INTO Users (Name, Pwd, Status, NewPwd) VALUES (@p0, @p1, 50, 0)", name, iToothSharedCode.Security.HashSHA1("pw"))
-        main = New RENVATRO_Main
-        Using d As New Dialogs(DialogResult.OK)
-            d.OnForm = Sub(f As Form)
-                           Dim login = TryCast(f, LoginForm1)
-                           If login Is Nothing Then Return
-                           login.UsernameTextBox.Text = name
-                           login.PasswordTextBox.Text = "pw"
-                           login.OK.PerformClick()
-                       End Sub
-            main.Show()
-        End Using
+        main = Dialogs.StartProgram(name, "pw")
     End Sub
 
     <OneTimeTearDown>

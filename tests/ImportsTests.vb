@@ -7,17 +7,7 @@ Public Class ImportsTests
     <OneTimeSetUp>
     Public Sub StartProgram()
         ' The program's main window is the default instance: LinkPA shows progress on it.
-        main = RenvaTro.My.MyProject.Forms.RENVATRO_Main
-        Using d As New Dialogs(DialogResult.OK)
-            d.OnForm = Sub(f)
-                           Dim l = TryCast(f, LoginForm1)
-                           If l Is Nothing Then Return
-                           l.UsernameTextBox.Text = "admin" : l.PasswordTextBox.Text = "admin" : l.OK.PerformClick()
-                       End Sub
-            main.Show()
-        End Using
-        ' Under Mono the My.Settings.Reload in the main window's Load puts the folders back to their defaults.
-        Call New Setup().LoadProgramSettings()
+        main = Dialogs.StartProgram("admin", "admin")
     End Sub
 
     <OneTimeTearDown>

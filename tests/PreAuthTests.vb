@@ -5,15 +5,7 @@ Public Class PreAuthTests
 
     <OneTimeSetUp>
     Public Sub Start()
-        main = New RENVATRO_Main
-        Using d As New Dialogs(DialogResult.OK)
-            d.OnForm = Sub(f)
-                           Dim l = TryCast(f, LoginForm1)
-                           If l Is Nothing Then Return
-                           l.UsernameTextBox.Text = "admin" : l.PasswordTextBox.Text = "admin" : l.OK.PerformClick()
-                       End Sub
-            main.Show()
-        End Using
+        main = Dialogs.StartProgram("admin", "admin")
     End Sub
 
     <OneTimeTearDown>

@@ -7,11 +7,7 @@ Public Class SecurityTests
 
     <OneTimeSetUp>
     Public Sub StartProgram()
-        main = New RENVATRO_Main
-        Using d As New Dialogs(DialogResult.OK)
-            d.OnForm = Sub(f) LogIn(f, "admin", "admin")
-            main.Show()
-        End Using
+        main = Dialogs.StartProgram("admin", "admin")
     End Sub
 
     <OneTimeTearDown>

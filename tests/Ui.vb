@@ -42,6 +42,25 @@ Public Class Dialogs
         Next
     End Sub
 
+    ''' <summary>
+    ''' The main window as the program starts it (its default instance, which the screens report
+    ''' progress on), logged in through its login form.
+    ''' </summary>
+    Public Shared Function StartProgram(ByVal user As String, ByVal password As String) As RENVATRO_Main
+        Dim main As RENVATRO_Main = RenvaTro.My.MyProject.Forms.RENVATRO_Main
+        Using d As New Dialogs(DialogResult.OK)
+            d.OnForm = Sub(f As Form)
+                           Dim login = TryCast(f, LoginForm1)
+                           If login Is Nothing Then Return
+                           login.UsernameTextBox.Text = user
+                           login.PasswordTextBox.Text = password
+                           login.OK.PerformClick()
+                       End Sub
+            main.Show()
+        End Using
+        Return main
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Stop()
         Ticker.Dispose()
