@@ -46,7 +46,7 @@ Public Class Dialogs
     ''' The main window as the program starts it (its default instance, which the screens report
     ''' progress on), logged in through its login form.
     ''' </summary>
-    Public Shared Function StartProgram(ByVal user As String, ByVal password As String) As RENVATRO_Main
+    Friend Shared Function StartProgram(ByVal user As String, ByVal password As String) As RENVATRO_Main
         Dim main As RENVATRO_Main = RenvaTro.My.MyProject.Forms.RENVATRO_Main
         Using d As New Dialogs(DialogResult.OK)
             d.OnForm = Sub(f As Form)
