@@ -28,7 +28,6 @@ Partial Class LoginForm1
         Me.PasswordTextBox.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.PasswordTextBox.Size = New System.Drawing.Size(180, 20)
         Me.PasswordTextBox.TabIndex = 1
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Location = New System.Drawing.Point(95, 75)
         Me.OK.Name = "OK"
         Me.OK.TabIndex = 2

@@ -55,10 +55,9 @@ Public Class LoginForm1
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         If LogOn(UsernameTextBox.Text, PasswordTextBox.Text) Then
-            Me.Close()
+            Me.DialogResult = DialogResult.OK
         Else
             MsgBox("The user name or password is not correct.", MsgBoxStyle.Exclamation, "Log on")
-            Me.DialogResult = DialogResult.None
             PasswordTextBox.Clear()
         End If
     End Sub
