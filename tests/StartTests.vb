@@ -28,6 +28,22 @@ Public Class StartTests
     End Sub
 
     <Test>
+    Public Sub WrongPasswordKeepsTheLoginOpen()
+        Dim name As String = NewUser(50)
+        Using f As New LoginForm1, d As New Dialogs(DialogResult.OK)
+            f.Show()
+            f.UsernameTextBox.Text = name
+            f.PasswordTextBox.Text = "wrong"
+            f.OK.PerformClick()
+            Assert.AreEqual({"The user name or password is not correct."}, d.Messages.ToArray)
+            Assert.IsTrue(f.Visible)
+            f.PasswordTextBox.Text = "pw"
+            f.OK.PerformClick()
+            Assert.AreEqual(DialogResult.OK, f.DialogResult, "the modal login closes with OK")
+        End Using
+    End Sub
+
+    <Test>
     Public Sub MustChooseNewPasswordFirst()
         Dim name As String = NewUser(50)
         TestDb.Exec("UPDATE Users SET NewPwd = 1 WHERE Name = @p0", name)
