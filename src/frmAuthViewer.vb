@@ -67,24 +67,6 @@ Public Class frmAuthViewer
         If t.Rows.Count = 0 Then Exit Sub
         Dim r As DataRow = t.Rows(0)
         xMemberID = MNS(r("FK_MemberID"))
-        xOrthoID = CInt(r("id"))
-        Using f As New frmMemOrthoAdd
-            f.Text = "View orthodontist claim information"
-            f.TextBox2.Text = MNS(r("FK_DependantID")) : f.tb_DependantID.Text = f.TextBox2.Text
-            f.TextBox15.Text = MNS(r("id")) : f.tb_OrthoID.Text = f.TextBox15.Text
-            f.TextBox3.Text = MNS(Me.DataGridView2.CurrentRow.Cells("nPracNo").Value)
-            f.TextBox4.Text = MNS(r("tAuth")) : f.TextBox5.Text = MNS(r("tTariffCode"))
-            f.TextBox7.Text = MNS(r("nNoOfInstalements")) : f.TextBox8.Text = MNS(r("mAmount")) : f.TextBox9.Text = MNS(r("mDeposit"))
-            f.TextBox10.Text = MNS(r("mInstalment")) : f.TextBox11.Text = MNS(r("mQuoteNoOfInstallments"))
-            f.TextBox12.Text = MNS(r("mQuoteAmt")) : f.TextBox13.Text = MNS(r("mQuoteDep")) : f.TextBox14.Text = MNS(r("mQuoteInstalment"))
-            f.TextBox18.Text = MNS(r("tPrevDeduct")) : f.tbStatus.Text = MNS(r("tStatus")) : f.tbStatusDate.Text = MNS(r("tStatusDate"))
-            If Not IsDBNull(r("dDateFrom")) Then f.DateTimePicker1.Value = r("dDateFrom")
-            If Not IsDBNull(r("dDateTo")) Then f.DateTimePicker2.Value = r("dDateTo")
-            If Not IsDBNull(r("dQuoteDate")) Then f.DateTimePicker3.Value = r("dQuoteDate")
-            RenvaTro_Class.SetAllReadOnly(f)
-            f.DateTimePicker1.Enabled = False : f.DateTimePicker2.Enabled = False : f.DateTimePicker3.Enabled = False
-            f.ToolStripButton1.Enabled = False : f.ToolStripButton5.Enabled = True
-            f.ShowDialog()
-        End Using
+        frmMemOrthoAdd.ShowRecord(r, MNS(Me.DataGridView2.CurrentRow.Cells("nPracNo").Value))
     End Sub
 End Class
