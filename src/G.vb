@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Values the screens hand each other: the finders set them, the forms that opened the finders
-''' read them.
+''' read them; and the small helpers several screens share.
 ''' </summary>
 Public Module G
     Public xHCPNo As String
@@ -20,6 +20,17 @@ Public Module G
     ''' </summary>
     Public Function MNS(ByVal s As Object) As String
         Return RenvaTro_Class.MNS(s)
+    End Function
+
+    ''' <summary>
+    ''' A command on a new connection to the program's database, with its parameters given as name,
+    ''' value pairs ("@m", xMember, ...); the screens that write their own SQL use it.
+    ''' </summary>
+    Public Function Cmd(ByVal sql As String, ByVal ParamArray p() As Object) As SqlClient.SqlCommand
+        Cmd = New SqlClient.SqlCommand(sql, New SqlClient.SqlConnection(My.Settings.conRENVATRO))
+        For i As Integer = 0 To p.Length - 1 Step 2
+            Cmd.Parameters.AddWithValue(p(i), p(i + 1))
+        Next
     End Function
 End Module
 

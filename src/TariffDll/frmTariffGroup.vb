@@ -7,13 +7,6 @@ Namespace TariffDll
     Public Class frmTariffGroup
         Private Const xKey As String = "ISNULL(tTariffFeeStructure, '') = @f AND ISNULL(tTafiffPriceStructure, '') = @p"
 
-        Private Function Cmd(ByVal sql As String, ByVal ParamArray p() As Object) As SqlClient.SqlCommand
-            Cmd = New SqlClient.SqlCommand(sql, New SqlClient.SqlConnection(My.Settings.conRENVATRO))
-            For i As Integer = 0 To p.Length - 1 Step 2
-                Cmd.Parameters.AddWithValue(p(i), p(i + 1))
-            Next
-        End Function
-
         Private Sub Exec(ByVal c As SqlClient.SqlCommand)
             c.Connection.Open()
             c.ExecuteNonQuery()

@@ -10,13 +10,6 @@ Namespace iTooth_PreAuth
         Private xSchemeID As Object = DBNull.Value
         Private daLines As SqlClient.SqlDataAdapter
 
-        Private Function Cmd(ByVal sql As String, ByVal ParamArray p() As Object) As SqlClient.SqlCommand
-            Cmd = New SqlClient.SqlCommand(sql, New SqlClient.SqlConnection(My.Settings.conRENVATRO))
-            For i As Integer = 0 To p.Length - 1 Step 2
-                Cmd.Parameters.AddWithValue(p(i), p(i + 1))
-            Next
-        End Function
-
         Private Function Scalar(ByVal c As SqlClient.SqlCommand) As Object
             c.Connection.Open()
             Scalar = c.ExecuteScalar()
