@@ -29,7 +29,7 @@ Partial Class frmAddRule
         Me.ShowAllLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.FilterStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New RenvaTro.RowValidatingDataGridView()
         Me.id_Header = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ID_Details = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.tSchemeCode = New System.Windows.Forms.DataGridViewComboBoxColumn()
@@ -437,7 +437,7 @@ Partial Class frmAddRule
     Friend WithEvents ShowAllLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents FilterStatusLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents LstRuleViewBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DsRules As RenvaTro.dsRules
     Friend WithEvents cm_AddRule As System.Windows.Forms.ContextMenuStrip

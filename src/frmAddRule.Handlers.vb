@@ -1,8 +1,4 @@
 Partial Public Class frmAddRule
-    Private Sub frmAddRule_MonoLoad(sender As Object, e As EventArgs) Handles Me.Load
-        MonoRowValidation.Attach(DataGridView1, rdBindingSource, AddressOf DataGridView1_RowValidating1, AddressOf DataGridView1_RowValidated)
-    End Sub
-
     ''' <summary>Add New Records: a blank record at the end of the grid, to be typed or pasted into.</summary>
     Private Sub tsmiAddNew_Click(sender As Object, e As EventArgs) Handles tsmiAddNew.Click
         DsRules.lstRuleDetails.Rows.Add(DsRules.lstRuleDetails.NewRow())

@@ -1,7 +1,7 @@
 Partial Class frmRuleMainGrid
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DataGridView3 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView3 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents DsRules As RenvaTro.dsRules
     Friend WithEvents LstRuleViewTableAdapter As RenvaTro.dsRulesTableAdapters.lstRuleViewTableAdapter
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter

@@ -40,7 +40,7 @@ Partial Class frmRuleMainGrid
         Me.ts_Export = New System.Windows.Forms.ToolStripMenuItem()
         Me.ts_Refresh = New System.Windows.Forms.ToolStripMenuItem()
         Me.ts_quit = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView3 = New RenvaTro.RowValidatingDataGridView()
         Me.FKRuleHeaderIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ID_RuleDetail = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.FK_SchemeId = New System.Windows.Forms.DataGridViewTextBoxColumn()

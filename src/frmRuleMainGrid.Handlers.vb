@@ -29,10 +29,6 @@ Partial Public Class frmRuleMainGrid
         DataGridView3.BeginEdit(True)
     End Sub
 
-    Private Sub frmRuleMainGrid_MonoLoad(sender As Object, e As EventArgs) Handles MyBase.Load
-        MonoRowValidation.Attach(DataGridView3, LstRuleViewBindingSource1, AddressOf DataGridView3_RowValidating, AddressOf DataGridView3_RowValidated)
-    End Sub
-
     Private Sub ts_quit_Click(sender As Object, e As EventArgs) Handles ts_quit.Click
         Me.Close()
     End Sub
