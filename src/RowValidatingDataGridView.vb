@@ -4,36 +4,89 @@ Imports System.Reflection
 ''' A DataGridView that raises RowValidating and RowValidated on Mono, whose DataGridView raises neither and
 ''' reports no dirty row: leaving a changed row, for another row or out of the grid, raises RowValidating
 ''' (Cancel keeps the row on a move), with IsCurrentRowDirty telling whether a cell of it changed, commits the
-''' row to its list and raises RowValidated. Mono's new-row line adds blank rows to the list on its own, so it
-''' is not offered there. The grid of frmSchemeLimit, frmLabPrtocol, frmClinRule, frmClinAdditional,
-''' frmRuleMainGrid and frmAddRule.
+''' row to its list and raises RowValidated. A row typed on Mono's new-row line is dropped, or ends the program,
+''' when its first cell is left: here it stays a row of the list, with a new new-row line below it.
+''' The grid of frmSchemeLimit, frmLabPrtocol, frmClinRule, frmClinAdditional, frmRuleMainGrid, frmAddRule,
+''' frmSecRoles, frmSecControls2Roles and frmMember's dependants.
 ''' </summary>
 Public Class RowValidatingDataGridView
     Inherits DataGridView
 
     Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
     Private Shared ReadOnly Dirty As FieldInfo = GetType(DataGridView).GetField("isCurrentCellDirty", BindingFlags.NonPublic Or BindingFlags.Instance)
-    Private edited As Boolean
-
-    Public Sub New()
-        If OnMono Then AllowUserToAddRows = False
-    End Sub
+    Private Shared ReadOnly NewRowEditing As FieldInfo = GetType(DataGridView).GetField("new_row_editing", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private Shared ReadOnly AllowAdd As FieldInfo = GetType(DataGridView).GetField("allowUserToAddRows", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private Shared ReadOnly PrepareEditingRow As MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private Shared ReadOnly EditingRow As FieldInfo = GetType(DataGridView).GetField("editing_row", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private Shared ReadOnly DataManager As PropertyInfo = GetType(DataGridView).GetProperty("DataManager", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private Shared ReadOnly RemoveAtInternal As MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveAtInternal", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private edited, typedNewRow, addingRow As Boolean
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If Not KeepNewRow() Then Return False
         Dim left As DataGridViewCell = CurrentCell
         If OnMono AndAlso left IsNot Nothing AndAlso rowIndex >= 0 AndAlso left.RowIndex <> rowIndex AndAlso Not ValidateRow(left) Then Return False
-        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        If Not addingRow Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        ' Moved while Mono turns the new-row line into a row: with no new-row line, it neither drops that row nor adds another
+        AllowAdd.SetValue(Me, False)
+        Try
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Finally
+            AllowAdd.SetValue(Me, True)
+        End Try
+    End Function
+
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        Return KeepNewRow() AndAlso MyBase.ProcessDataGridViewKey(e)
     End Function
 
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        KeepNewRow()
         MyBase.OnLeave(e)
         If OnMono AndAlso CurrentCell IsNot Nothing Then ValidateRow(CurrentCell)
     End Sub
 
+    Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+        MyBase.OnDataBindingComplete(e)
+        Dim list = If(OnMono, TryCast(DataManager.GetValue(Me, Nothing), CurrencyManager), Nothing)
+        If list IsNot Nothing Then RemoveHandler list.ListChanged, AddressOf OneRowAnItem : AddHandler list.ListChanged, AddressOf OneRowAnItem
+    End Sub
+
+    ''' <summary>Mono's DataView announces a row added on the new-row line again when it is committed: one grid row an item of the list.</summary>
+    Private Sub OneRowAnItem(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        Dim list = TryCast(DataManager.GetValue(Me, Nothing), CurrencyManager)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso list Is sender AndAlso Rows.Count - If(EditingRow.GetValue(Me) Is Nothing, 0, 1) > list.Count Then RemoveAtInternal.Invoke(Rows, New Object() {list.Count})
+    End Sub
+
+    Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        typedNewRow = False
+        addingRow = OnMono
+        Try
+            MyBase.OnUserAddedRow(e)
+        Finally
+            addingRow = False
+        End Try
+    End Sub
+
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
         edited = edited OrElse e.RowIndex = CurrentCellAddress.Y
+        typedNewRow = typedNewRow OrElse (OnMono AndAlso CBool(NewRowEditing.GetValue(Me)) AndAlso e.RowIndex = NewRowIndex)
         MyBase.OnCellValueChanged(e)
     End Sub
+
+    ''' <summary>
+    ''' On Mono, a typed row on the new-row line becomes a row of the list (its cell committed while the grid
+    ''' has no new-row line, which Mono would move to and drop the row), and a new new-row line is put below it.
+    ''' False when the cell's value can't be taken.
+    ''' </summary>
+    Private Function KeepNewRow() As Boolean
+        If Not OnMono OrElse CurrentCell Is Nothing OrElse Not CBool(NewRowEditing.GetValue(Me)) OrElse CurrentCell.RowIndex <> NewRowIndex OrElse Not (typedNewRow OrElse (IsCurrentCellInEditMode AndAlso CType(EditingControl, IDataGridViewEditingControl).EditingControlValueChanged)) Then Return True
+        AllowAdd.SetValue(Me, False)
+        Dim ok As Boolean = EndEdit()
+        AllowAdd.SetValue(Me, True)
+        If ok Then NewRowEditing.SetValue(Me, False) : typedNewRow = False : PrepareEditingRow.Invoke(Me, New Object() {False, False})
+        Return ok
+    End Function
 
     ''' <summary>False when the row is to be kept.</summary>
     Private Function ValidateRow(ByVal left As DataGridViewCell) As Boolean
@@ -44,13 +97,15 @@ Public Class RowValidatingDataGridView
         OnRowValidating(e)
         Dirty.SetValue(Me, False)
         If e.Cancel Then Return False
-        BindingContext(DataSource, DataMember).EndCurrentEdit()
+        Dim list = BindingContext(DataSource, DataMember)
+        If list.Position = left.RowIndex Then list.EndCurrentEdit() Else CType(Rows(left.RowIndex).DataBoundItem, DataRowView).EndEdit()
         OnRowValidated(New DataGridViewCellEventArgs(left.ColumnIndex, left.RowIndex))
         edited = False
         Return True
     End Function
 
     Private Function Changed(ByVal index As Integer) As Boolean
+        If index < 0 OrElse (CBool(NewRowEditing.GetValue(Me)) AndAlso index = NewRowIndex) Then Return False ' the new-row line, nothing typed yet
         Dim drv = TryCast(Rows(index).DataBoundItem, DataRowView)
         Return IsCurrentCellInEditMode OrElse (drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.Row.RowState <> DataRowState.Unchanged OrElse drv.Row.HasVersion(DataRowVersion.Proposed)))
     End Function

@@ -114,6 +114,8 @@ Public Class dsSchemeLimit
             MyBase.Columns.Add("OptionCode", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID_SchemeLimit1}, true))
             Me.columnID_SchemeLimit1.AutoIncrement = true
+            Me.columnID_SchemeLimit1.AutoIncrementSeed = -1
+            Me.columnID_SchemeLimit1.AutoIncrementStep = -1
             Me.columnID_SchemeLimit1.AllowDBNull = false
             Me.columnID_SchemeLimit1.ReadOnly = true
             Me.columnID_SchemeLimit1.Unique = true
@@ -213,6 +215,8 @@ Public Class dsSchemeLimit
             MyBase.Columns.Add("tStatus", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
             Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
             Me.columnid.AllowDBNull = false
             Me.columnid.ReadOnly = true
             Me.columnid.Unique = true
@@ -397,6 +401,8 @@ Public Class dsSchemeLimit
             MyBase.Columns.Add("tValue", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
             Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
             Me.columnid.AllowDBNull = false
             Me.columnid.ReadOnly = true
             Me.columnid.Unique = true

@@ -23,7 +23,7 @@ Partial Class frmSecControls2Roles
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New RenvaTro.RowValidatingDataGridView()
         Me.DsSecurity = New RenvaTro.dsSecurity()
         Me.ControlsToRolesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ControlsToRolesTableAdapter = New RenvaTro.dsSecurityTableAdapters.ControlsToRolesTableAdapter()
@@ -128,7 +128,7 @@ Partial Class frmSecControls2Roles
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents DsSecurity As RenvaTro.dsSecurity
     Friend WithEvents ControlsToRolesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ControlsToRolesTableAdapter As RenvaTro.dsSecurityTableAdapters.ControlsToRolesTableAdapter

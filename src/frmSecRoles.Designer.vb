@@ -23,7 +23,7 @@ Partial Class frmSecRoles
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView
+        Me.DataGridView1 = New RenvaTro.RowValidatingDataGridView
         Me.RolesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsSecurity = New RenvaTro.dsSecurity
         Me.RolesTableAdapter1 = New RenvaTro.dsSecurityTableAdapters.RolesTableAdapter
@@ -107,7 +107,7 @@ Partial Class frmSecRoles
 
     End Sub
     Friend WithEvents RolesTableAdapter1 As RenvaTro.dsSecurityTableAdapters.RolesTableAdapter
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents RolesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DsSecurity As RenvaTro.dsSecurity
     Friend WithEvents RoleIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
