@@ -32,6 +32,18 @@ Public Module G
             Cmd.Parameters.AddWithValue(p(i), p(i + 1))
         Next
     End Function
+
+    ''' <summary>
+    ''' Gives the BindingSource a grid shows the data it holds, and binds the grid to it again: Mono's
+    ''' DataGridView links its columns to the source's fields only when its own DataSource is set; when
+    ''' the BindingSource later changes its list, the grid only renews its rows.
+    ''' </summary>
+    Public Sub Bind(ByVal grid As DataGridView, ByVal data As Object)
+        Dim bs As BindingSource = grid.DataSource
+        bs.DataSource = data
+        grid.DataSource = Nothing
+        grid.DataSource = bs
+    End Sub
 End Module
 
 ''' <summary>

@@ -54,22 +54,29 @@ Public Class ClaimsTests
 
     ''' <summary>Captures a claim with one line through the claim screen; returns its header id (0 when refused) and the message.</summary>
     Private Function Capture(ByVal batch As String, ByVal claimNo As String, ByVal total As String, ByVal amount As Decimal, ByRef message As String) As Long
-        Using f As New frmClaim With {.Tag = "Add"}, d As New Dialogs(DialogResult.OK)
+        Using f As New frmClaim With {.Tag = "Add"}
             f.Show()
             f.cbBatch.Text = batch
             f.tbClaimNo.Text = claimNo
             f.tbMemberNo.Text = member
             f.tbPracticeNo.Text = prac
             f.tbTotAmt.Text = total
-            Dim r As DataRow = f.Lines.NewRow
-            r("tTariffCode") = tariff
-            r("tLineAmt") = amount
-            f.Lines.Rows.Add(r)
-            f.btnSave.PerformClick()
-            message = d.Messages.Single
+            AddLine(f, CStr(amount))
+            Using d As New Dialogs(DialogResult.OK)
+                f.btnSave.PerformClick()
+                message = d.Messages.Single
+            End Using
             Return f.ClaimID
         End Using
     End Function
+
+    ''' <summary>Adds a line for the tariff picked in the tariff finder and types its amount into the lines grid.</summary>
+    Private Sub AddLine(ByVal f As frmClaim, ByVal amount As String)
+        Using d As New Dialogs(DialogResult.OK) With {.OnForm = Pick(0, tariff, "OK_Button")}
+            f.btnAddLine.PerformClick()
+        End Using
+        TypeIn(f.dgvLines, f.bsLines.Position, "tLineAmt", amount)
+    End Sub
 
     <Test>
     Public Sub BatchControlRegistersABatchWithItsClaimNumbers()
@@ -107,25 +114,28 @@ Public Class ClaimsTests
                 f.btnFindHCP.PerformClick()
             End Using
             Assert.AreEqual(prac, f.tbPracticeNo.Text)
-            Using d As New Dialogs(DialogResult.OK) With {.OnForm = Pick(0, tariff, "OK_Button")}
-                f.btnAddLine.PerformClick()
-            End Using
-            Assert.AreEqual(tariff, CType(f.bsLines.Current, DataRowView)("tTariffCode"), "the tariff picked in frmFindTariff")
+            f.tbTotAmt.Text = "150"
+            AddLine(f, "100")
+            Dim g = f.dgvLines
+            Assert.AreEqual({tariff, "1"}, {g.Rows(0).Cells("colTariff").FormattedValue, g.Rows(0).Cells("colUnits").FormattedValue}, "the tariff picked in frmFindTariff")
             Assert.AreEqual(1, f.cbModifier.Items.Count)
             f.cbModifier.SelectedIndex = 0
             Handler(f, "cbModifier_SelectionChangeCommitted", EventArgs.Empty)
-            Dim line = CType(f.bsLines.Current, DataRowView)
-            line("tToothNo") = "11" : line("tLineAmt") = 100D : line("nLineAmt_Member") = 20D
-            f.tbTotAmt.Text = "100"
+            TypeIn(g, 0, "tToothNo", "11")
+            TypeIn(g, 0, "nLineAmt_Member", "20")
+            Assert.AreEqual("Out of balance", f.lblBalance.Text)
+            AddLine(f, "50")
+            Assert.AreEqual({"150", "In balance"}, {f.tbLineTot.Text, f.lblBalance.Text})
             Using d As New Dialogs(DialogResult.OK)
                 f.btnSave.PerformClick()
                 Assert.AreEqual("Claim 7201 saved", d.Messages.Single)
             End Using
             Dim h As DataRow = TestDb.Table("SELECT tBatchNo, tClaimNo, tMemberNo, tPracticeNo, tRefNo, nTotAmt, nLineAmtTot, tInBalance, FK_SchemeID FROM tblClaimHeader WHERE id = @p0", f.ClaimID).Rows(0)
-            CollectionAssert.AreEqual({batch, "7201", member, prac, "REF1", 100D, 100D, "Y", schemeID}, h.ItemArray)
-            Dim l As DataRow = TestDb.Table("SELECT nLineNo, tTariffCode, tToothNo, nUnits, tLineAmt, nLineAmt_Member, nLineAmt_Benefit, tModifier, id FROM tblClaimDetail WHERE FK_HeaderID = @p0", f.ClaimID).Rows.Cast(Of DataRow).Single
-            CollectionAssert.AreEqual({1L, tariff, "11", 1D, 100D, 20D, 80D, "8009"}, l.ItemArray.Take(8))
-            Assert.AreEqual(80D, TestDb.Scalar("SELECT nBenefitAmt FROM tblClaimAdd WHERE FK_ClaimDetailID = @p0", l("id")))
+            CollectionAssert.AreEqual({batch, "7201", member, prac, "REF1", 150D, 150D, "Y", schemeID}, h.ItemArray)
+            Dim l = TestDb.Table("SELECT nLineNo, tTariffCode, tToothNo, nUnits, tLineAmt, nLineAmt_Member, nLineAmt_Benefit, tModifier, id FROM tblClaimDetail WHERE FK_HeaderID = @p0 ORDER BY nLineNo", f.ClaimID).Rows
+            CollectionAssert.AreEqual({1L, tariff, "11", 1D, 100D, 20D, 80D, "8009"}, l(0).ItemArray.Take(8))
+            CollectionAssert.AreEqual({2L, tariff, 1D, 50D, 50D}, {l(1)("nLineNo"), l(1)("tTariffCode"), l(1)("nUnits"), l(1)("tLineAmt"), l(1)("nLineAmt_Benefit")})
+            Assert.AreEqual(80D, TestDb.Scalar("SELECT nBenefitAmt FROM tblClaimAdd WHERE FK_ClaimDetailID = @p0", l(0)("id")))
             Dim b As DataRow = TestDb.Table("SELECT tStatus, UsageRef, tMemberNo, nPracNo FROM tblBatchDetails WHERE tBatchNo = @p0 AND tClaimNo = '7201'", batch).Rows(0)
             CollectionAssert.AreEqual({"Used", f.ClaimID, member, prac}, b.ItemArray)
         End Using
@@ -140,7 +150,7 @@ Public Class ClaimsTests
             f.Show()
             Assert.AreEqual("7301", f.tbClaimNo.Text)
             Assert.AreEqual(member, f.tbMemberNo.Text)
-            Assert.AreEqual(1, f.Lines.Rows.Count)
+            Assert.AreEqual({tariff, "50.00"}, {f.dgvLines.Rows(0).Cells("colTariff").FormattedValue, f.dgvLines.Rows(0).Cells("colAmt").FormattedValue})
             Assert.AreEqual(1, f.bsErrors.Count)
             Assert.IsFalse(f.btnSave.Visible)
         End Using
@@ -158,7 +168,8 @@ Public Class ClaimsTests
             f.Show()
             f.tbRefNo.Text = "REF2"
             f.tbTotAmt.Text = "75"
-            CType(f.bsLines(0), DataRowView)("tLineAmt") = 75D
+            Assert.AreEqual("50.00", f.dgvLines.Rows(0).Cells("colAmt").FormattedValue)
+            TypeIn(f.dgvLines, 0, "tLineAmt", "75")
             f.btnSave.PerformClick()
             Assert.AreEqual("Claim 7401 saved", d.Messages.Single)
         End Using

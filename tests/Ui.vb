@@ -66,3 +66,18 @@ Public Class Dialogs
         Ticker.Dispose()
     End Sub
 End Class
+
+''' <summary>Typing into a grid as a user does.</summary>
+Public Module Grids
+    ''' <summary>
+    ''' Types text into the cell of the row under the column bound to field, then presses Tab, which
+    ''' the grid's own key handling takes (it ends the edit and moves on).
+    ''' </summary>
+    Public Sub TypeIn(ByVal g As DataGridView, ByVal row As Integer, ByVal field As String, ByVal text As String)
+        g.CurrentCell = g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        Dim tab As Message = Message.Create(g.EditingControl.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
+        g.EditingControl.PreProcessMessage(tab)
+    End Sub
+End Module

@@ -81,7 +81,7 @@ Namespace da_itoothproject_Claims
             Lines = New DataTable("tblClaimDetail")
             daLines.Fill(Lines)
             Lines.Columns("nUnits").DefaultValue = 1D
-            bsLines.DataSource = Lines
+            Bind(dgvLines, Lines)
             Recalc()
         End Sub
 
