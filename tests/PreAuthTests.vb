@@ -51,11 +51,14 @@ Public Class PreAuthTests
         Using f = OpenWithNewPA(no)
             AddLine(f, deps(0), "8101", "11, 12", "2", #3/1/2025#)
             AddLine(f, deps(1), "8102", "", "1", #3/2/2025#)
-            Assert.AreEqual(1, f.bsPA.Count)
-            Assert.AreEqual(2, f.bsLines.Count)
+            f.btnNewPA.PerformClick()
+            Assert.AreEqual({2, 0}, {f.dgvPA.Rows.Count, f.dgvLines.Rows.Count}, "the second PA, without lines, picked")
+            f.dgvPA.CurrentCell = f.dgvPA.Rows(0).Cells("tClaimNo")
+            Assert.AreEqual("REF1", f.dgvPA.CurrentCell.Value)
+            Assert.AreEqual({"8101", "8102"}, f.dgvLines.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("tTariffCode").Value).ToArray)
         End Using
-        Dim h = TestDb.Table("SELECT PA_Number, tClaimNo, tTreatingPracNo, FK_SchemeID, tLastUser, dLastUpdate FROM tblPAHeader WHERE tMemberNo = @p0", no)
-        Assert.AreEqual(1, h.Rows.Count)
+        Dim h = TestDb.Table("SELECT PA_Number, tClaimNo, tTreatingPracNo, FK_SchemeID, tLastUser, dLastUpdate FROM tblPAHeader WHERE tMemberNo = @p0 ORDER BY PA_Number", no)
+        Assert.AreEqual(2, h.Rows.Count)
         Assert.AreEqual("REF1", h.Rows(0)("tClaimNo"))
         Assert.AreEqual("1234567", h.Rows(0)("tTreatingPracNo"))
         Assert.AreEqual(1L, CLng(h.Rows(0)("FK_SchemeID")))
@@ -83,20 +86,19 @@ Public Class PreAuthTests
         Using f = OpenWithNewPA(no)
             AddLine(f, deps(0), "8101", "11", "1", Today)
             AddLine(f, deps(0), "8109", "", "1", Today)
-            f.bsLines.Position = 0
-            f.bsLines.Current("nUnits") = 3D
+            TypeIn(f.dgvLines, 0, "nUnits", "3")
             Using d As New Dialogs(DialogResult.OK)
                 f.btnSaveLines.PerformClick()
             End Using
-            f.bsLines.Position = 1
+            f.dgvLines.CurrentCell = f.dgvLines.Rows(1).Cells("tTariffCode")
             f.btnCancelLine.PerformClick()
         End Using
         Using f As New iTooth_PreAuth.AppMainForm With {.MemberNo = no}
             f.Show()
-            Assert.AreEqual(1, f.bsPA.Count)
-            Assert.AreEqual(3D, f.bsLines.Current("nUnits"))
-            f.bsLines.Position = 1
-            Assert.AreEqual("Cancelled", f.bsLines.Current("tStatus"))
+            Assert.AreEqual(1, f.dgvPA.Rows.Count)
+            Dim rows = f.dgvLines.Rows.Cast(Of DataGridViewRow)
+            Assert.AreEqual({"3.00", "1.00"}, rows.Select(Function(r) r.Cells("nUnits").FormattedValue).ToArray)
+            Assert.AreEqual({"Open", "Cancelled"}, rows.Select(Function(r) r.Cells("tStatus").Value).ToArray)
         End Using
     End Sub
 
@@ -109,7 +111,7 @@ Public Class PreAuthTests
         Using f = OpenWithNewPA(no)
             AddLine(f, deps(1), tariff, "11, 12", "2", serv)
             AddLine(f, deps(1), tariff, "12", "1", serv)
-            f.bsLines.Position = 1
+            f.dgvLines.CurrentCell = f.dgvLines.Rows(1).Cells("tTariffCode")
             f.btnCancelLine.PerformClick()
         End Using
         Dim lines = TestDb.Table("SELECT d.id FROM tblPADetail d INNER JOIN tblPAHeader h ON h.PA_Number = d.PA_Number WHERE h.tMemberNo = @p0 ORDER BY d.nLineNo", no)

@@ -40,7 +40,7 @@ Namespace iTooth_PreAuth
             cboDependant.DataSource = deps
             lblMember.Text = If(deps.Rows.Count = 0, "Member not found", CStr(deps.Rows(0)("tDep")))
             xSchemeID = If(deps.Rows.Count = 0, DBNull.Value, deps.Rows(0)("FK_SchemeID"))
-            bsPA.DataSource = Fill(Cmd("SELECT PA_Number, tClaimNo, tTreatingPracNo, tLastUser, dLastUpdate FROM tblPAHeader WHERE tMemberNo = @m ORDER BY PA_Number", "@m", txtMemberNo.Text))
+            Bind(dgvPA, Fill(Cmd("SELECT PA_Number, tClaimNo, tTreatingPracNo, tLastUser, dLastUpdate FROM tblPAHeader WHERE tMemberNo = @m ORDER BY PA_Number", "@m", txtMemberNo.Text)))
         End Sub
 
         Private Sub bsPA_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsPA.CurrentChanged
@@ -60,7 +60,7 @@ Namespace iTooth_PreAuth
                 End With
                 daLines.Fill(t)
             End If
-            bsLines.DataSource = t
+            Bind(dgvLines, t)
         End Sub
 
         ''' <summary>Stamps the selected PA's header with the user and time of the change.</summary>
