@@ -121,6 +121,11 @@ Public Class ProvidersTariffsTests
         import.Last.Dispose()
     End Sub
 
+    ''' <summary>Picks the group's row in the groups grid.</summary>
+    Private Shared Sub PickGroup(ByVal f As TariffDll.frmTariffGroup, ByVal fee As String)
+        f.dgvGroups.CurrentCell = f.dgvGroups.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("tTariffFeeStructure").Value) = fee).Cells("tTariffFeeStructure")
+    End Sub
+
     <Test>
     Public Sub TariffGroupMovesSelectedTariffsAndWholeGroups()
         Dim g1 As String = TestDb.Unique(""), g2 As String = TestDb.Unique(""), g3 As String = TestDb.Unique("")
@@ -128,8 +133,8 @@ Public Class ProvidersTariffsTests
         NewTariff(c1, "D1", g1, 1D)
         NewTariff(c2, "D1", g1, 1D)
         Using f = Open(Of TariffDll.frmTariffGroup)(main.TariffGroupMaintenaceToolStripMenuItem)
-            f.bsGroups.Position = f.bsGroups.Find("tTariffFeeStructure", g1)
-            Assert.AreEqual(2L, CLng(f.bsGroups.Current("nTariffs")))
+            PickGroup(f, g1)
+            Assert.AreEqual("2", f.dgvGroups.CurrentRow.Cells("nTariffs").FormattedValue)
             Assert.AreEqual(2, f.dgvTariffs.Rows.Count)
             f.dgvTariffs.ClearSelection()
             f.dgvTariffs.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("tTariffCode").Value) = c1).Selected = True
@@ -137,10 +142,10 @@ Public Class ProvidersTariffsTests
             f.btnSelected.PerformClick()
             Assert.AreEqual(g2, TestDb.Scalar("SELECT tTariffFeeStructure FROM tblTariff WHERE tTariffCode = @p0", c1))
             Assert.AreEqual(g1, TestDb.Scalar("SELECT tTariffFeeStructure FROM tblTariff WHERE tTariffCode = @p0", c2))
-            f.bsGroups.Position = f.bsGroups.Find("tTariffFeeStructure", g1)
+            PickGroup(f, g1)
             f.txtFee.Text = g3
             f.btnGroup.PerformClick()
-            Assert.AreEqual(-1, f.bsGroups.Find("tTariffFeeStructure", g1))
+            Assert.IsFalse(f.dgvGroups.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("tTariffFeeStructure").Value) = g1))
         End Using
         Assert.AreEqual(g3, TestDb.Scalar("SELECT tTariffFeeStructure FROM tblTariff WHERE tTariffCode = @p0", c2))
     End Sub

@@ -17,7 +17,7 @@ Namespace TariffDll
             Dim t As New DataTable
             Call New SqlClient.SqlDataAdapter(Cmd("SELECT ISNULL(tTariffFeeStructure, '') AS tTariffFeeStructure, ISNULL(tTafiffPriceStructure, '') AS tTafiffPriceStructure, COUNT(*) AS nTariffs " & _
                 "FROM tblTariff GROUP BY ISNULL(tTariffFeeStructure, ''), ISNULL(tTafiffPriceStructure, '') ORDER BY 1, 2")).Fill(t)
-            bsGroups.DataSource = t
+            Bind(dgvGroups, t)
         End Sub
 
         Private Sub frmTariffGroup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
