@@ -196,8 +196,9 @@ Public Class ClaimsTests
             Dim file As String = CStr(f.lbFiles.Items(0))
             Assert.AreEqual(RenvaTro.My.MySettings.Default.strProvLetters & "B_" & batch & "_1_" & prac & ".docx", file)
             Using doc = DocumentFormat.OpenXml.Packaging.WordprocessingDocument.Open(file, False)
-                StringAssert.Contains(member, doc.MainDocumentPart.Document.InnerText)
-                StringAssert.Contains("Jones", doc.MainDocumentPart.Document.InnerText)
+                Dim text As String = String.Join(vbLf, doc.MainDocumentPart.Document.Body.Elements(Of DocumentFormat.OpenXml.Wordprocessing.Paragraph).Select(Function(p) p.InnerText))
+                StringAssert.Contains(vbLf & "Dr A Jones" & vbLf, text)
+                StringAssert.Contains(vbLf & "Member number: " & member & "   Dependant: 1" & vbLf, text)
             End Using
         End Using
     End Sub

@@ -1,4 +1,3 @@
-Imports DocumentFormat.OpenXml
 Imports DocumentFormat.OpenXml.Packaging
 Imports DocumentFormat.OpenXml.Wordprocessing
 
@@ -6,27 +5,20 @@ Namespace iToothSharedCode
     Partial Public Class WordDocCreator
         ''' <summary>
         ''' One batch letter, outputFolder &amp; fileName: templateFolder's BatchLetter.docx with each
-        ''' «name» replaced by its value; without that template, a document listing the values.
+        ''' «name» replaced by its value.
         ''' </summary>
         Public Shared Sub CreateBatchLetter(ByVal fields As Dictionary(Of String, String), ByVal fileName As String, ByVal templateFolder As String, ByVal outputFolder As String)
-            Dim template As String = templateFolder & "BatchLetter.docx"
             Dim target As String = outputFolder & fileName
             IO.Directory.CreateDirectory(outputFolder)
-            If IO.File.Exists(template) Then
-                IO.File.Copy(template, target, True)
-                Using doc As WordprocessingDocument = WordprocessingDocument.Open(target, True)
-                    For Each t As Text In doc.MainDocumentPart.Document.Descendants(Of Text)()
-                        For Each f As KeyValuePair(Of String, String) In fields
-                            t.Text = t.Text.Replace("«" & f.Key & "»", f.Value)
-                        Next
+            IO.File.Copy(templateFolder & "BatchLetter.docx", target, True)
+            Using doc As WordprocessingDocument = WordprocessingDocument.Open(target, True)
+                For Each t As Text In doc.MainDocumentPart.Document.Descendants(Of Text)()
+                    For Each f As KeyValuePair(Of String, String) In fields
+                        t.Text = t.Text.Replace("«" & f.Key & "»", f.Value)
                     Next
-                    doc.MainDocumentPart.Document.Save()
-                End Using
-            Else
-                Using doc As WordprocessingDocument = WordprocessingDocument.Create(target, WordprocessingDocumentType.Document)
-                    doc.AddMainDocumentPart().Document = New Document(New Body(fields.Select(Function(f) CType(New Paragraph(New Run(New Text(f.Key & ": " & f.Value))), OpenXmlElement)).ToArray))
-                End Using
-            End If
+                Next
+                doc.MainDocumentPart.Document.Save()
+            End Using
         End Sub
     End Class
 End Namespace
