@@ -6,7 +6,7 @@ cd "$(dirname "$0")/.."
 bash scripts/install.sh
 dotnet build src/RenvaTro.vbproj -nologo -v q
 bash scripts/services.sh start
-mkdir -p /tmp/RenvaTro/IncomingFiles /tmp/RenvaTro/ReturnFiles /tmp/RenvaTro/ProvLetters /tmp/RenvaTro/Templates /tmp/RenvaTro/Reports
+mkdir -p /tmp/RenvaTro/IncomingFiles/Backup /tmp/RenvaTro/ReturnFiles /tmp/RenvaTro/ProvLetters /tmp/RenvaTro/Templates /tmp/RenvaTro/Reports
 export MONO_IOMAP=all
 if [ -n "$DISPLAY" ]; then exec mono src/bin/Debug/net48/RenvaTro.exe; fi
 exec xvfb-run -a mono src/bin/Debug/net48/RenvaTro.exe

@@ -35,7 +35,6 @@ Public Class ImportsTests
 
     <Test>
     Public Sub ReturnFilePlainAndZippedIsCheckedLoadedAndBackedUp()
-        IO.Directory.CreateDirectory(IO.Path.Combine(Folder("IncomingFiles"), "Backup"))
         For Each zipped As Boolean In {False, True}
             Dim name As String = TestDb.Unique("ret")
             Dim text As String = ReturnLine("1", "100.50") & vbCrLf & ReturnLine("2", "20.25") & vbCrLf & "TOT|x|2|120.75|a|b|c" & vbCrLf & "END|" & vbCrLf

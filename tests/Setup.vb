@@ -8,5 +8,6 @@ Public Class Setup
         For Each folder As String In {"IncomingFiles", "ReturnFiles", "strProvLetters", "strTemplateFolder", "repFolder"}
             IO.Directory.CreateDirectory(CStr(RenvaTro.My.MySettings.Default(folder)))
         Next
+        IO.Directory.CreateDirectory(IO.Path.Combine(CStr(RenvaTro.My.MySettings.Default("IncomingFiles")), "Backup"))
     End Sub
 End Class
