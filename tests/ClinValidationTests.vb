@@ -11,9 +11,9 @@ Public Class ClinValidationTests
     End Sub
 
     ''' <summary>A rule stored as frmClinRule's Save stores it; returns its (new) tariff code.</summary>
-    Private Shared Function Rule(ByVal crType As String, ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal p8 As String, ByVal msg As String, Optional ByVal tariff As String = Nothing) As String
+    Private Shared Function Rule(ByVal crType As String, ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p7 As String, ByVal p8 As String, ByVal msg As String, Optional ByVal tariff As String = Nothing) As String
         tariff = If(tariff, TestDb.Unique(""))
-        Call New dsClinRulesTableAdapters.tblClinRuleTableAdapter().Insert(99, tariff, crType, "", p1, p2, p3, p4, p5, "", "", p8, "Add", 0, msg, "", 0)
+        Call New dsClinRulesTableAdapters.tblClinRuleTableAdapter().Insert(99, tariff, crType, "", p1, p2, p3, p4, "", "", p7, p8, "Add", 0, msg, "", 0)
         Return tariff
     End Function
 

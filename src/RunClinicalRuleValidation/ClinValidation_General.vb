@@ -74,10 +74,10 @@ Namespace Global.RunClinicalRuleValidation
                                                            End Sub)
         End Sub
 
-        ''' <summary>Other (tParm5 MW/MF/MWF, tParm8 tariffs, tParm1/2 period): one of the tariffs in the same claim (MW), before it within the period (MF), or either (MWF) (413).</summary>
+        ''' <summary>Other (tparm7 MW/MF/MWF, tParm8 tariffs, tParm1/2 period): one of the tariffs in the same claim (MW), before it within the period (MF), or either (MWF) (413).</summary>
         Public Shared Sub ClinRuleTest_MustBeWith(ByVal conString As String, ByVal xDescriptor As String, ByVal xID As Integer)
             ForEachLine(conString, xDescriptor, xID, "Other", Sub(con, r)
-                                                                 Dim codes = Tariffs(r("tParm8")), kind As String = S(r("tParm5")), start As Date = Back(D(r), r("tParm1"), r("tParm2"))
+                                                                 Dim codes = Tariffs(r("tParm8")), kind As String = S(r("tparm7")), start As Date = Back(D(r), r("tParm1"), r("tParm2"))
                                                                  If codes.Count = 0 Then Return
                                                                  If Not Others(con, r).Any(Function(o) codes.Contains(S(o("tTariffCode"))) AndAlso ((kind <> "MF" AndAlso SameClaim(o, r)) OrElse (kind <> "MW" AndAlso D(o) <= D(r) AndAlso D(o) > start))) Then
                                                                      Err(con, r, r, Code(r, "413"), "Must be together with " & S(r("tParm8")))
@@ -95,7 +95,7 @@ Namespace Global.RunClinicalRuleValidation
             NotTogether(conString, xDescriptor, xID, "NT-TP", Function(o, r, start) D(o) > start AndAlso D(o) <= D(r))
         End Sub
 
-        ''' <summary>Combo without a trailing period (tParm5 empty): none of tParm8's tariffs on the same day (443).</summary>
+        ''' <summary>Combo without a trailing period (tparm7 empty): none of tParm8's tariffs on the same day (443).</summary>
         Public Shared Sub ClinRuleTest_NotTogether_WithOUTTrailingPeriod(ByVal conString As String, ByVal xDescriptor As String, ByVal xID As Integer)
             NotTogether(conString, xDescriptor, xID, "", Function(o, r, start) D(o) = D(r))
         End Sub
@@ -118,10 +118,10 @@ Namespace Global.RunClinicalRuleValidation
             NotTogether(conString, xDescriptor, xID, Nothing, Function(o, r, start) SameClaim(o, r))
         End Sub
 
-        ''' <summary>Combo rules whose tParm5 is kind (Nothing: "Lab NT" rules) against the patient's other lines that near accepts.</summary>
+        ''' <summary>Combo rules whose tparm7 is kind (Nothing: "Lab NT" rules) against the patient's other lines that near accepts.</summary>
         Private Shared Sub NotTogether(ByVal conString As String, ByVal xDescriptor As String, ByVal xID As Integer, ByVal kind As String, ByVal near As Func(Of DataRow, DataRow, Date, Boolean))
             ForEachLine(conString, xDescriptor, xID, If(kind Is Nothing, "Lab NT", "Combo"), Sub(con, r)
-                                                                                                If kind IsNot Nothing AndAlso S(r("tParm5")) <> kind Then Return
+                                                                                                If kind IsNot Nothing AndAlso S(r("tparm7")) <> kind Then Return
                                                                                                 Dim codes = Tariffs(r("tParm8")), start As Date = Back(D(r), r("tParm1"), r("tParm2"))
                                                                                                 Dim o = Others(con, r).FirstOrDefault(Function(x) codes.Contains(S(x("tTariffCode"))) AndAlso near(x, r, start) AndAlso (S(x("tTariffCode")) <> S(r("tTariffCode")) OrElse Before(x, r)))
                                                                                                 If o IsNot Nothing Then Err(con, r, r, Code(r, "443"), "Not together with " & S(o("tTariffCode")) & " of " & Format(D(o), "dd-MMM-yyyy"))
@@ -142,7 +142,7 @@ Namespace Global.RunClinicalRuleValidation
             Return Query(con, "SELECT d.id, d.FK_HeaderID, h.tMemberNo, d.tDepNo, d.dServIn, d.tTariffCode, d.nUnits, d.tToothNo, d.tAuthCode, d.nDepAge, " &
                 "COALESCE(d.dDepBirthdate, (SELECT MAX(g.dDOB) FROM GetDepDOB g WHERE g.tMemNumber = h.tMemberNo AND g.nDepId = d.tDepNo)) AS dDOB" &
                 If(crType Is Nothing, " FROM tblClaimDetail d INNER JOIN tblClaimHeader h ON d.FK_HeaderID = h.id WHERE @p2 IS NULL",
-                   ", r.ID AS RuleID, r.tParm1, r.tParm2, r.tParm3, r.tParm4, r.tParm5, r.tParm8, r.tNormalMessage FROM tblClaimDetail d " &
+                   ", r.ID AS RuleID, r.tParm1, r.tParm2, r.tParm3, r.tParm4, r.tparm7, r.tParm8, r.tNormalMessage FROM tblClaimDetail d " &
                    "INNER JOIN tblClaimHeader h ON d.FK_HeaderID = h.id INNER JOIN tblClinRule r ON r.tTariffCode = d.tTariffCode WHERE r.tCRType = @p2") &
                 " AND (@p0 = '' OR h.tBatchNo = @p0 OR h.ImportBatchDescriptor = @p0) AND (@p1 = 0 OR h.id = @p1) ORDER BY d.dServIn, d.id", If(xDescriptor, ""), xID, crType)
         End Function
