@@ -414,7 +414,7 @@ FROM dbo.tblLabProtocol l LEFT OUTER JOIN dbo.tblTariff t ON t.tTariffCode = l.t
 GO
 CREATE VIEW [dbo].[lstDistinctGenClaimScheme] AS
 SELECT DISTINCT h.FK_SchemeID, s.tSchemeName
-FROM dbo.tblGenClaimHeader h INNER JOIN dbo.tblSchemeTable s ON s.id = h.FK_SchemeID
+FROM dbo.tblClaimHeader h INNER JOIN dbo.tblSchemeTable s ON s.id = h.FK_SchemeID
 GO
 CREATE VIEW [dbo].[ViewLastBackup] AS
 SELECT database_name AS [DataBase], MAX(backup_finish_date) AS Backup_Date,

@@ -378,7 +378,7 @@ Partial Class frmClinRuleValidation
         'LstDistinctGenClaimSchemeBindingSource
         '
         Me.LstDistinctGenClaimSchemeBindingSource.DataMember = "lstDistinctGenClaimScheme"
-        Me.LstDistinctGenClaimSchemeBindingSource.DataSource = Me.DsClinRules1BindingSource
+        Me.LstDistinctGenClaimSchemeBindingSource.DataSource = Me.DsClinRules1
         '
         'DsClinRules1BindingSource
         '

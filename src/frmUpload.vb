@@ -2,11 +2,11 @@ Imports System.Data.SqlClient
 Imports System.IO
 
 ''' <summary>
-''' Imports a general claim file of an import type into tblGenClaimHeader/tblGenClaimDetail as the
+''' Imports a general claim file of an import type into tblClaimHeader/tblClaimDetail as the
 ''' type's next batch, and hands the batch to "Run Clinical Validation" through varBatchNo.
 ''' The file is pipe-delimited and its first line names its columns. The type's tImpConv_ columns
 ''' name the file columns that hold the claim's account, practice, referring practice, member and
-''' reference; a file column named like a tblGenClaimDetail column fills that column of the line.
+''' reference; a file column named like a tblClaimDetail column fills that column of the line.
 ''' Lines with the same account make one claim. The batch is tExcelloIndicator and nLastBatchNo + 1.
 ''' </summary>
 Public Class frmUpload
@@ -63,7 +63,7 @@ Public Class frmUpload
         Using con As New SqlConnection(My.Settings.conRENVATRO)
             con.Open()
             For k As Integer = 0 To heads.Count - 1
-                Dim cmd As New SqlCommand("INSERT INTO tblGenClaimHeader (tBatchNo, ImportBatchDescriptor, FK_SchemeID, tClaimNo, tPracticeNo, tRefPracNo, tMemberNo, tRefNo, dServIn, nTotAmt, nLineAmtTot, tLastUser, dLastUpdate) " & _
+                Dim cmd As New SqlCommand("INSERT INTO tblClaimHeader (tBatchNo, ImportBatchDescriptor, FK_SchemeID, tClaimNo, tPracticeNo, tRefPracNo, tMemberNo, tRefNo, dServIn, nTotAmt, nLineAmtTot, tLastUser, dLastUpdate) " & _
                     "VALUES (@Batch, @Batch, @Scheme, @p0, @p1, @p2, @p3, @p4, @ServIn, @Tot, @Tot, @User, @Now); SELECT SCOPE_IDENTITY()", con)
                 cmd.Parameters.AddWithValue("@Batch", xBatch)
                 cmd.Parameters.AddWithValue("@Scheme", d("nSchemeNo"))
@@ -80,7 +80,7 @@ Public Class frmUpload
                 Next
             Next
             Using bc As New SqlBulkCopy(con)
-                bc.DestinationTableName = "tblGenClaimDetail"
+                bc.DestinationTableName = "tblClaimDetail"
                 For Each c As DataColumn In dt.Columns
                     If c.ColumnName <> "id" Then bc.ColumnMappings.Add(c.ColumnName, c.ColumnName)
                 Next

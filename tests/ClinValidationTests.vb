@@ -172,19 +172,27 @@ Public Class ClinValidationTests
         Assert.AreEqual("", Errs(procOk))
     End Sub
 
-    ''' <summary>Menu General Claim Validation > Run Clinical Validation: the imported batch, all rules, old errors cleared.</summary>
+    ''' <summary>
+    ''' Menu General Claim Validation: a general claim file imported as a batch, Run Clinical Validation on that batch
+    ''' (all rules, old errors cleared), and the batch's broken lines counted in the general savings report.
+    ''' </summary>
     <Test>
-    Public Sub RunFromTheMenuMarksTheBatch()
+    Public Sub ImportedBatchIsValidatedAndReported()
         Dim age As String = Rule("Age", "12", "<", "Years", "", "", "", "400")
         Dim other As String = TestDb.Unique("")
         Dim combo As String = Rule("Combo", "", "", "", "", "NT-PCL", other, "443")
-        Dim h As Long = Claim()
-        Dim old As Long = Line(h, age, #3/1/2024#, dob:=#1/1/2000#), pair As Long = Line(h, combo, #3/1/2024#)
-        Dim good As Long = Line(h, other, #3/1/2024#)
-        TestDb.Exec("UPDATE tblClaimDetail SET tError_Clinical = '999' WHERE id = @p0", good)
+        Dim scheme As String = TestDb.Unique("S"), type As String = TestDb.Unique("imp"), mark As String = TestDb.Unique("EX")
+        Dim schemeId = TestDb.Scalar("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName) VALUES (@p0, @p0); SELECT SCOPE_IDENTITY()", scheme)
+        TestDb.Exec("INSERT INTO tblGenDefaults (tImpType, nSchemeNo, nLastBatchNo, tImpConv_Account, tImpConv_MemberNo, tExcelloIndicator) VALUES (@p0, @p1, 1, 'Acc', 'MemNo', @p2)", type, schemeId, mark)
+        Batch = mark & "2"
+        Dim file As String = IO.Path.Combine(CStr(RenvaTro.My.MySettings.Default.IncomingFiles), type & ".txt")
+        Dim m1 As String = TestDb.Unique("M"), m2 As String = TestDb.Unique("M")
+        IO.File.WriteAllLines(file, {"Acc|MemNo|tDepNo|dServIn|tTariffCode|dDepBirthdate|tLineAmt",
+                                     "A1|" & m1 & "|0|2024-03-01|" & age & "|2000-01-01|100", "A1|" & m1 & "|0|2024-03-01|" & combo & "||50",
+                                     "A1|" & m1 & "|0|2024-03-01|" & other & "||30", "A2|" & m2 & "|0|2024-03-01|" & age & "|2020-01-01|20"})
         Dim user As String = TestDb.Unique("u")
         TestDb.Exec("INSERT INTO Users (Name, Pwd, Status, NewPwd) VALUES (@p0, @p1, 99, 0)", user, iToothSharedCode.Security.HashSHA1("pw"))
-        varBatchNo = Batch
+        Dim report As DataRow
         Using main As New RENVATRO_Main, d As New Dialogs(DialogResult.OK)
             d.OnForm = Sub(x As Form)
                            Dim login = TryCast(x, LoginForm1)
@@ -194,11 +202,19 @@ Public Class ClinValidationTests
                            login.OK.PerformClick()
                        End Sub
             main.Show()
+            main.ts_GenImport.PerformClick()
+            Using f As frmUpload = main.MdiChildren.OfType(Of frmUpload).Single
+                f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact(type)
+                f.TextBox1.Text = file
+                f.Button1.PerformClick()
+            End Using
+            TestDb.Exec("UPDATE tblClaimDetail SET tError_Clinical = '999' WHERE ImportBatchDescriptor = @p0 AND tTariffCode = @p1", Batch, other)
             d.Messages.Clear()
             main.ts_GenClinValidation.PerformClick()
             Using f As frmClinRuleValidation = main.MdiChildren.OfType(Of frmClinRuleValidation).Single
                 Application.DoEvents()
                 Assert.AreEqual(Batch, f.TextBox1.Text, "the imported batch")
+                Assert.Contains(scheme, f.cb_Scheme.Items.Cast(Of Object).Select(Function(i) f.cb_Scheme.GetItemText(i)).ToList, "the schemes by name")
                 f.ComboBox1.Text = "Yes"
                 f.CheckedListBox1.SetItemChecked(0, True)
                 f.Button1.PerformClick()
@@ -206,10 +222,14 @@ Public Class ClinValidationTests
                 f.Button2.PerformClick()
                 Assert.IsTrue(f.IsDisposed, "Cancel closes the screen")
             End Using
+            main.SavingsReportPerSchemeToolStripMenuItem.PerformClick()
+            Using f = main.MdiChildren.OfType(Of ITooth_Reports.rptViewerWin).Single
+                report = CType(f.ReportViewer1.LocalReport.DataSources(0).Value, DataTable).Select("tSchemeName = '" & scheme & "'").Single
+            End Using
         End Using
-        Assert.AreEqual("400", Errs(old))
-        Assert.AreEqual("443", Errs(pair))
-        Assert.AreEqual("", Errs(good))
-        Assert.IsTrue(IsDBNull(TestDb.Scalar("SELECT tError_Clinical FROM tblClaimDetail WHERE id = @p0", good)), "old errors cleared")
+        Dim lines = TestDb.Table("SELECT d.id, d.tError_Clinical FROM tblClaimDetail d INNER JOIN tblClaimHeader h ON h.id = d.FK_HeaderID WHERE h.tBatchNo = @p0 ORDER BY h.id, d.nLineNo", Batch)
+        Assert.AreEqual({"400", "443", "", ""}, lines.AsEnumerable.Select(Function(r) Errs(CLng(r("id")))).ToArray)
+        Assert.IsTrue(IsDBNull(lines.Rows(2)("tError_Clinical")), "old errors cleared")
+        Assert.AreEqual({4, 200, 2, 150}, {CInt(report("nLines")), CInt(report("mClaimed")), CInt(report("nErrorLines")), CInt(report("mSaving"))})
     End Sub
 End Class

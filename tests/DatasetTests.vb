@@ -246,7 +246,7 @@ Public Class DatasetTests
         TestDb.Exec("INSERT INTO tblValueList (tDescriptor, tDes1, tValue) VALUES ('ClinRules', @p0, 'Test panel'), ('CRNormalMsg', @p1, 'Test message')", type, msg)
         Dim tariff = NewId("INSERT INTO tblTariff (tTariffCode, tTariffDesc, dActiveDate, dInActiveDate) VALUES (@p0, 'Filling', '2000-01-01', '2099-12-31')", t)
         Dim scheme = NewId("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName) VALUES (@p0, @p0)", name)
-        TestDb.Exec("INSERT INTO tblGenClaimHeader (tBatchNo, FK_SchemeID) VALUES (@p0, @p1)", name, scheme)
+        TestDb.Exec("INSERT INTO tblClaimHeader (tBatchNo, FK_SchemeID) VALUES (@p0, @p1)", name, scheme)
         Dim ds As New dsClinRules With {.EnforceConstraints = False}
         Call New dsClinRulesTableAdapters.lstDistinctTariffNoSchemeTableAdapter().Fill(ds.lstDistinctTariffNoScheme)
         Assert.AreEqual("Filling", One(ds.lstDistinctTariffNoScheme, "tTariffCode", t)("Des"))

@@ -113,12 +113,12 @@ Public Class ImportsTests
         End Using
         Assert.AreEqual(mark & "42", RenvaTro.G.varBatchNo)
         Assert.AreEqual(42, CInt(TestDb.Scalar("SELECT nLastBatchNo FROM tblGenDefaults WHERE tImpType = @p0", type)))
-        Dim h = TestDb.Table("SELECT id, tClaimNo, tPracticeNo, tMemberNo, FK_SchemeID, nTotAmt, dServIn FROM tblGenClaimHeader WHERE tBatchNo = @p0 AND ImportBatchDescriptor = @p0 ORDER BY tClaimNo", mark & "42")
+        Dim h = TestDb.Table("SELECT id, tClaimNo, tPracticeNo, tMemberNo, FK_SchemeID, nTotAmt, dServIn FROM tblClaimHeader WHERE tBatchNo = @p0 AND ImportBatchDescriptor = @p0 ORDER BY tClaimNo", mark & "42")
         Assert.AreEqual(2, h.Rows.Count)
         Assert.AreEqual({"A1", "0012345", "M77", "7", "150.50", "2026-03-01"}, {h.Rows(0)(1), h.Rows(0)(2), h.Rows(0)(3), CStr(h.Rows(0)(4)), CDec(h.Rows(0)(5)).ToString("0.00"), CDate(h.Rows(0)(6)).ToString("yyyy-MM-dd")})
-        Dim l = TestDb.Table("SELECT nLineNo, tTariffCode, nUnits, tToothNo FROM tblGenClaimDetail WHERE FK_HeaderID = @p0 AND ImportBatchDescriptor = @p1 ORDER BY nLineNo", h.Rows(0)(0), mark & "42")
+        Dim l = TestDb.Table("SELECT nLineNo, tTariffCode, nUnits, tToothNo FROM tblClaimDetail WHERE FK_HeaderID = @p0 AND ImportBatchDescriptor = @p1 ORDER BY nLineNo", h.Rows(0)(0), mark & "42")
         Assert.AreEqual({"1 8101 1 11", "2 8109 2 "}, l.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & CInt(r(2)) & " " & RenvaTro_Class.MNS(r(3))).ToArray)
-        Assert.AreEqual(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM tblGenClaimDetail WHERE FK_HeaderID = @p0", h.Rows(1)(0))))
+        Assert.AreEqual(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM tblClaimDetail WHERE FK_HeaderID = @p0", h.Rows(1)(0))))
     End Sub
 
     <Test>

@@ -33,25 +33,25 @@ Public Class ReportsTests
         Return CLng(TestDb.Scalar("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tOtionName) VALUES (@p0, @p0, @p1, @p1); SELECT SCOPE_IDENTITY()", name, opt))
     End Function
 
-    ''' <summary>A claim header, general (tblGenClaim*) or not; Line adds its lines.</summary>
-    Private Shared Function Claim(ByVal gen As Boolean, ByVal scheme As Object, ByVal prac As String, ByVal member As String) As Long
-        Return CLng(TestDb.Scalar("INSERT INTO " & If(gen, "tblGenClaimHeader", "tblClaimHeader") & " (FK_SchemeID, tPracticeNo, tMemberNo) VALUES (@p0, @p1, @p2); SELECT SCOPE_IDENTITY()", scheme, prac, member))
+    ''' <summary>A claim header; Line adds its lines.</summary>
+    Private Shared Function Claim(ByVal scheme As Object, ByVal prac As String, ByVal member As String) As Long
+        Return CLng(TestDb.Scalar("INSERT INTO tblClaimHeader (FK_SchemeID, tPracticeNo, tMemberNo) VALUES (@p0, @p1, @p2); SELECT SCOPE_IDENTITY()", scheme, prac, member))
     End Function
 
-    Private Shared Function Line(ByVal gen As Boolean, ByVal h As Long, ByVal amount As Decimal, Optional ByVal err As String = Nothing, Optional ByVal bErr As Integer = 0, Optional ByVal dep As Integer = 0) As Long
-        Return CLng(TestDb.Scalar("INSERT INTO " & If(gen, "tblGenClaimDetail", "tblClaimDetail") & " (FK_HeaderID, tLineAmt, tError_Clinical, bErr, tDepNo) VALUES (@p0, @p1, @p2, @p3, @p4); SELECT SCOPE_IDENTITY()", h, amount, err, bErr, dep))
+    Private Shared Function Line(ByVal h As Long, ByVal amount As Decimal, Optional ByVal err As String = Nothing, Optional ByVal bErr As Integer = 0, Optional ByVal dep As Integer = 0) As Long
+        Return CLng(TestDb.Scalar("INSERT INTO tblClaimDetail (FK_HeaderID, tLineAmt, tError_Clinical, bErr, tDepNo) VALUES (@p0, @p1, @p2, @p3, @p4); SELECT SCOPE_IDENTITY()", h, amount, err, bErr, dep))
     End Function
 
     <Test>
     Public Sub ClinicalErrorsPerSchemeAndOptionSumTheErroredLines()
         Dim name As String = TestDb.Unique("S")
-        Dim h As Long = Claim(False, Scheme(name, "A"), "1", "m")
-        Dim l1 As Long = Line(False, h, 100, "400", 1), l2 As Long = Line(False, h, 50, "443,417", 1)
-        Line(False, h, 70) : Line(False, h, 20, bErr:=1)
+        Dim h As Long = Claim(Scheme(name, "A"), "1", "m")
+        Dim l1 As Long = Line(h, 100, "400", 1), l2 As Long = Line(h, 50, "443,417", 1)
+        Line(h, 70) : Line(h, 20, bErr:=1)
         For Each e In {New Object() {l1, "400"}, New Object() {l2, "443"}, New Object() {l2, "417"}}
             TestDb.Exec("INSERT INTO tblClaimErr (FK_ClaimHeaderID, FK_ClaimDetailID, tErrCode) VALUES (@p0, @p1, @p2)", h, e(0), e(1))
         Next
-        Line(False, Claim(False, Scheme(name, "B"), "1", "m"), 30, "413", 1)
+        Line(Claim(Scheme(name, "B"), "1", "m"), 30, "413", 1)
         Dim t = Report(main.tsRep_rptSavings_002)
         Dim ra = Row(t, "tSchemeName = '" & name & "' AND tOtionName = 'A'")
         Assert.AreEqual(2, CInt(ra("nErrorLines")), "only lines with clinical errors")
@@ -63,9 +63,9 @@ Public Class ReportsTests
     <Test>
     Public Sub GeneralSavingsPerScheme()
         Dim name As String = TestDb.Unique("G")
-        Dim h As Long = Claim(True, Scheme(name, "A"), "1", "m")
-        Line(True, h, 200, bErr:=1) : Line(True, h, 80, "413") : Line(True, h, 40)
-        Line(True, Claim(True, Scheme(name, "B"), "1", "m"), 5, bErr:=1)
+        Dim h As Long = Claim(Scheme(name, "A"), "1", "m")
+        Line(h, 200, bErr:=1) : Line(h, 80, "413") : Line(h, 40)
+        Line(Claim(Scheme(name, "B"), "1", "m"), 5, bErr:=1)
         Dim r = Row(Report(main.SavingsReportPerSchemeToolStripMenuItem), "tSchemeName = '" & name & "'")
         Assert.AreEqual(4, CInt(r("nLines")))
         Assert.AreEqual(325D, CDec(r("mClaimed")))
@@ -82,29 +82,29 @@ Public Class ReportsTests
                        Dim v = TestDb.Scalar("SELECT MAX(n) FROM (SELECT " & what & " AS n FROM " & rows & " GROUP BY tPracticeNo) x")
                        Return If(IsDBNull(v), 0D, CDec(v))
                    End Function
-        Dim lines As String = "(SELECT {0} h.tPracticeNo, h.tMemberNo, d.tDepNo{1} FROM tblGenClaimHeader h INNER JOIN tblGenClaimDetail d ON d.FK_HeaderID = h.id) p"
+        Dim lines As String = "(SELECT {0} h.tPracticeNo, h.tMemberNo, d.tDepNo{1} FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id) p"
         Try
             Dim amount As Decimal = most("SUM(tLineAmt)", String.Format(lines, "", ", d.tLineAmt")) + 1000
-            Line(True, Claim(True, Nothing, p1, "m1"), amount - 1)
-            Line(True, Claim(True, Nothing, p1, "m2"), 1)
+            Line(Claim(Nothing, p1, "m1"), amount - 1)
+            Line(Claim(Nothing, p1, "m2"), 1)
             Dim r = Report(main.PractionerByAmountToolStripMenuItem).Rows(0)
             Assert.AreEqual(p1, r("tPracticeNo"))
             Assert.AreEqual("Top Amount", r("tPracticeName"))
             Assert.AreEqual(2, CInt(r("nClaims")))
             Assert.AreEqual(amount, CDec(r("mAmount")))
             Dim seen As Integer = CInt(most("COUNT(*)", String.Format(lines, "DISTINCT", ""))) + 1
-            Dim h As Long = Claim(True, Nothing, p2, "m1")
+            Dim h As Long = Claim(Nothing, p2, "m1")
             For i As Integer = 1 To seen - 1
-                Line(True, h, 1, dep:=i)
+                Line(h, 1, dep:=i)
             Next
-            Line(True, h, 1, dep:=1) : Line(True, Claim(True, Nothing, p2, "m2"), 1, dep:=1)
+            Line(h, 1, dep:=1) : Line(Claim(Nothing, p2, "m2"), 1, dep:=1)
             r = Report(main.PractionerByDependantsSeenToolStripMenuItem).Rows(0)
             Assert.AreEqual(p2, r("tPracticeNo"))
             Assert.AreEqual("Top Patients", r("tPracticeName"))
             Assert.AreEqual(seen, CInt(r("nDependants")), "a patient seen twice counts once")
         Finally
-            TestDb.Exec("DELETE FROM tblGenClaimDetail WHERE FK_HeaderID IN (SELECT id FROM tblGenClaimHeader WHERE tPracticeNo IN (@p0, @p1))", p1, p2)
-            TestDb.Exec("DELETE FROM tblGenClaimHeader WHERE tPracticeNo IN (@p0, @p1)", p1, p2)
+            TestDb.Exec("DELETE FROM tblClaimDetail WHERE FK_HeaderID IN (SELECT id FROM tblClaimHeader WHERE tPracticeNo IN (@p0, @p1))", p1, p2)
+            TestDb.Exec("DELETE FROM tblClaimHeader WHERE tPracticeNo IN (@p0, @p1)", p1, p2)
             TestDb.Exec("DELETE FROM tblMHCP WHERE nPracNo IN (@p0, @p1)", p1, p2)
         End Try
     End Sub

@@ -24,13 +24,13 @@ Namespace ITooth_Reports
                 "LEFT OUTER JOIN (SELECT FK_ClaimDetailID, COUNT(*) AS nErrors FROM tblClaimErr GROUP BY FK_ClaimDetailID) e ON e.FK_ClaimDetailID = d.id " &
                 "WHERE d.tError_Clinical <> '' GROUP BY s.tSchemeName, s.tOtionName ORDER BY s.tSchemeName, s.tOtionName"},
             {"PractionerByAmount", "SELECT TOP 10 p.tPracticeNo, " & HCPName & ", COUNT(DISTINCT p.id) AS nClaims, SUM(d.tLineAmt) AS mAmount " &
-                "FROM tblGenClaimHeader p INNER JOIN tblGenClaimDetail d ON d.FK_HeaderID = p.id GROUP BY p.tPracticeNo ORDER BY SUM(d.tLineAmt) DESC"},
+                "FROM tblClaimHeader p INNER JOIN tblClaimDetail d ON d.FK_HeaderID = p.id GROUP BY p.tPracticeNo ORDER BY SUM(d.tLineAmt) DESC"},
             {"PractionerByDependantsSeen", "SELECT TOP 10 p.tPracticeNo, " & HCPName & ", COUNT(*) AS nDependants " &
-                "FROM (SELECT DISTINCT h.tPracticeNo, h.tMemberNo, d.tDepNo FROM tblGenClaimHeader h INNER JOIN tblGenClaimDetail d ON d.FK_HeaderID = h.id) p " &
+                "FROM (SELECT DISTINCT h.tPracticeNo, h.tMemberNo, d.tDepNo FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id) p " &
                 "GROUP BY p.tPracticeNo ORDER BY COUNT(*) DESC"},
             {"GenSavingRep", "SELECT s.tSchemeName, COUNT(*) AS nLines, SUM(d.tLineAmt) AS mClaimed, SUM(CASE WHEN " & GenErr & " THEN 1 ELSE 0 END) AS nErrorLines, " &
                 "SUM(CASE WHEN " & GenErr & " THEN d.tLineAmt ELSE 0 END) AS mSaving " &
-                "FROM tblGenClaimHeader h INNER JOIN tblGenClaimDetail d ON d.FK_HeaderID = h.id INNER JOIN tblSchemeTable s ON s.id = h.FK_SchemeID " &
+                "FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id INNER JOIN tblSchemeTable s ON s.id = h.FK_SchemeID " &
                 "GROUP BY s.tSchemeName ORDER BY s.tSchemeName"}}
 
         Private Sub rptViewerWin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
