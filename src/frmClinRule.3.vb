@@ -204,8 +204,7 @@ Partial Public Class frmClinRule
                     MsgBox("Oooops - The database could not be updated due to " & ex.Message)
                 End Try
 
-                ClearAllControls(Panel152)
-                Panel152.Visible = False
+                ClosePanel(Panel152)
             Else
                 GoTo exitsub
             End If
@@ -252,8 +251,7 @@ Partial Public Class frmClinRule
 
                 TblClinRuleTableAdapter1.Insert(99, Label40.Text, "Combo", "", TextBox5.Text, ComboBox3.Text, "", "", "", "", xPCL, TextBox6.Text, "Add", msgcode, TextBox7.Text, "", 0)
 
-                ClearAllControls(Panel153)
-                Panel153.Visible = False
+                ClosePanel(Panel153)
             End If
 
             xError = ""
@@ -280,8 +278,7 @@ Partial Public Class frmClinRule
             If xError = Nothing And msgresult = DialogResult.Yes Then
                 TblClinRuleTableAdapter1.Insert(99, Label40.Text, "Req", "", ComboBox5.Text, ComboBox6.Text, "", "", "", "", "", TextBox18.Text, "Add", msgcode, TextBox8.Text, "", 0)
 
-                ClearAllControls(Panel156)
-                Panel156.Visible = False
+                ClosePanel(Panel156)
             End If
 
             xError = ""
@@ -308,8 +305,7 @@ Partial Public Class frmClinRule
             If xError = Nothing And msgresult = DialogResult.Yes Then
                 TblClinRuleTableAdapter1.Insert(99, Label40.Text, "QtyRes", "", TextBox12.Text, TextBox19.Text, ComboBox7.Text, ComboBox8.Text, "", "", "", "", "Add", msgcode, TextBox11.Text, "", 0)
 
-                ClearAllControls(Panel154)
-                Panel154.Visible = False
+                ClosePanel(Panel154)
             End If
 
             xError = ""
@@ -350,8 +346,7 @@ Partial Public Class frmClinRule
 
                 TblClinRuleTableAdapter1.Insert(99, Label40.Text, "Other", "", TextBox15.Text, ComboBox9.Text, "", "", "", "", xCodeTypeVal, TextBox16.Text, "Add", msgcode, TextBox13.Text, "", 0)
 
-                ClearAllControls(Panel155)
-                Panel155.Visible = False
+                ClosePanel(Panel155)
             End If
 
             xError = ""
@@ -370,8 +365,7 @@ Partial Public Class frmClinRule
 
             ' The panel is cleared and hidden even when the save was refused, so the entries are
             ' lost either way.
-            ClearAllControls(Panel158)
-            Panel158.Visible = False
+            ClosePanel(Panel158)
 
         End If
 
@@ -397,8 +391,7 @@ Partial Public Class frmClinRule
             End If
 
 
-            ClearAllControls(Panel157)
-            Panel157.Visible = False
+            ClosePanel(Panel157)
         End If
 
 

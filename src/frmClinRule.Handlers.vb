@@ -38,7 +38,11 @@ Partial Public Class frmClinRule
 
     Private Sub Label49_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label49.Click, Label50.Click, Label51.Click, Label52.Click, Label53.Click, Label54.Click
         'Close the rule panel the X sits on, so Save skips it
-        Dim xPanel As Panel = CType(sender, Label).Parent
+        ClosePanel(CType(sender, Label).Parent)
+    End Sub
+
+    ''' <summary>Clears and hides a rule panel (closed by its X or saved), first moving the focus out of it without validating it.</summary>
+    Private Sub ClosePanel(ByVal xPanel As Panel)
         If ActiveControl Is xPanel OrElse xPanel.Contains(ActiveControl) Then
             xPanel.CausesValidation = False   'leave the panel without validating it
             Button2.Focus()

@@ -21,10 +21,12 @@ Public Class ClinRulesTests
         Return code
     End Function
 
-    ''' <summary>Opens the screen from the menu and picks the tariff in the tariff grid.</summary>
-    Private Function Pick(ByVal code As String) As frmClinRule
-        main.ts_RulesClinical.PerformClick()
-        Dim f = main.MdiChildren.OfType(Of frmClinRule).Last
+    ''' <summary>Picks the tariff in the tariff grid of the open screen f, or of the screen opened from the menu.</summary>
+    Private Function Pick(ByVal code As String, Optional ByVal f As frmClinRule = Nothing) As frmClinRule
+        If f Is Nothing Then
+            main.ts_RulesClinical.PerformClick()
+            f = main.MdiChildren.OfType(Of frmClinRule).Last
+        End If
         Dim g = f.DataGridView1
         f.DataGridView3.Focus()
         g.CurrentCell = Nothing
@@ -33,9 +35,8 @@ Public Class ClinRulesTests
         Return f
     End Function
 
-    ''' <summary>Add mode for a tariff: the rule types chosen in the list, their panels shown.</summary>
-    Private Function AddRules(ByVal code As String, ByVal ParamArray types() As String) As frmClinRule
-        Dim f = Pick(code)
+    ''' <summary>Add mode for the picked tariff: the rule types chosen in the list, their panels shown.</summary>
+    Private Function AddRules(ByVal f As frmClinRule, ByVal ParamArray types() As String) As frmClinRule
         For Each r As DataGridViewRow In f.DataGridView2.Rows
             r.Selected = types.Contains(CStr(r.Cells("tValue").Value))
         Next
@@ -60,7 +61,7 @@ Public Class ClinRulesTests
     <Test>
     Public Sub AgeRuleSaved()
         Dim code = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Age Restriction")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Age Restriction")
             Assert.IsTrue(f.Panel152.Visible)
             f.ComboBox1.SelectedItem = "Less Than" : f.TextBox1.Text = "12" : f.ComboBox2.SelectedItem = "Years"
             f.TextBox2.Focus()
@@ -73,20 +74,25 @@ Public Class ClinRulesTests
     End Sub
 
     <Test>
-    Public Sub CombinationRuleSaved()
-        Dim code = NewTariff(), other = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Combination validations")
+    Public Sub CombinationRulesSavedOneAfterTheOther()
+        Dim code = NewTariff(), other = NewTariff(), second = NewTariff()
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Combination validations")
             f.TextBox6.Text = other : f.ComboBox4.SelectedItem = "Yes" : f.TextBox5.Text = "6" : f.ComboBox3.SelectedItem = "Months"
+            f.TextBox7.Focus()
+            f.Button2.PerformClick()
+            AddRules(Pick(second, f), "Combination validations")
+            f.TextBox6.Focus() : f.TextBox6.Text = other : f.CheckBoxPCL.Checked = True
             f.TextBox7.Focus()
             f.Button2.PerformClick()
         End Using
         Assert.AreEqual("Combo|6|Months|||||NT-TP|" & other & "|443", Saved(code))
+        Assert.AreEqual("Combo|||||||NT-PCL|" & other & "|443", Saved(second))
     End Sub
 
     <Test>
     Public Sub QuantityRuleSaved()
         Dim code = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Quantity Restrictions")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Quantity Restrictions")
             f.TextBox12.Text = "2" : f.TextBox19.Text = "6" : f.ComboBox7.SelectedItem = "Months"
             f.TextBox11.Focus()
             f.Button2.PerformClick()
@@ -97,7 +103,7 @@ Public Class ClinRulesTests
     <Test>
     Public Sub OtherRuleSaved()
         Dim code = NewTariff(), other = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Other Restrictions")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Other Restrictions")
             f.ComboBox11.SelectedItem = "Must follow" : f.TextBox16.Text = other : f.TextBox15.Text = "30" : f.ComboBox9.SelectedItem = "Days"
             f.TextBox13.Focus()
             f.Button2.PerformClick()
@@ -108,7 +114,7 @@ Public Class ClinRulesTests
     <Test>
     Public Sub RequirementRuleSaved()
         Dim code = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Requirement validation")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Requirement validation")
             f.ComboBox5.SelectedItem = "Yes" : f.ComboBox6.SelectedItem = "No" : f.TextBox18.Text = "11,12"
             f.TextBox8.Focus()
             f.Button2.PerformClick()
@@ -119,7 +125,7 @@ Public Class ClinRulesTests
     <Test>
     Public Sub LaboratoryRulesSavedWithQuantities()
         Dim code = NewTariff(), lab = NewTariff(), addOn = NewTariff(), notWith = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Laboratory Restrictions")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Laboratory Restrictions")
             d.OnForm = Sub(frm)
                            Dim a = CType(frm, frmClinAdditional), g = a.DataGridView1
                            g.Focus() : g.CurrentCell = g.Rows(0).Cells("NQtyDataGridViewTextBoxColumn")
@@ -141,7 +147,7 @@ Public Class ClinRulesTests
     <Test>
     Public Sub TariffPerTypeRuleSaved()
         Dim code = NewTariff(), other = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "TariffPerType")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "TariffPerType")
             Assert.AreEqual(code, f.TextBox28.Text)
             f.ComboBox14.Text = "Crown" : f.TextBox25.Text = other
             f.Button2.PerformClick()
@@ -153,7 +159,7 @@ Public Class ClinRulesTests
     Public Sub DuplicateRuleIsSavedOnlyWhenConfirmed()
         Dim code = NewTariff()
         TestDb.Exec("INSERT INTO tblClinRule (tTariffCode, tCRType, tParm1, tStatus) VALUES (@p0, 'Age', '5', 'Add')", code)
-        Using d As New Dialogs(DialogResult.No), f = AddRules(code, "Age Restriction")
+        Using d As New Dialogs(DialogResult.No), f = AddRules(Pick(code), "Age Restriction")
             f.ComboBox1.SelectedItem = "More Than" : f.TextBox1.Text = "6" : f.ComboBox2.SelectedItem = "Years"
             f.Button2.PerformClick()
             Assert.AreEqual("You are trying to save a duplicate -Age- Test.  Are you sure?", d.Messages.Last)
@@ -167,7 +173,7 @@ Public Class ClinRulesTests
     <Test>
     Public Sub InvalidEntriesStopTheSave()
         Dim code = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(code, "Age Restriction", "Combination validations", "Other Restrictions", "TariffPerType")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Age Restriction", "Combination validations", "Other Restrictions", "TariffPerType")
             For Each c In {Tuple.Create(Of Control, String, String)(f.TextBox1, "abc", "The age must a numerical value"),
                            Tuple.Create(Of Control, String, String)(f.TextBox6, "NOSUCH", "Invalid tariff code entered near tariff NOSUCH"),
                            Tuple.Create(Of Control, String, String)(f.TextBox16, "NOSUCH", "Invalid tariff code entered near tariff NOSUCH"),
