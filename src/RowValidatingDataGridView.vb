@@ -24,6 +24,9 @@ Public Class RowValidatingDataGridView
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
         If Not KeepNewRow() Then Return False
+        Dim list = If(OnMono AndAlso Not addingRow AndAlso rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso DataSource IsNot Nothing, BindingContext(DataSource, DataMember), Nothing)
+        ' The new-row line has no item of the list: Mono would take the list's last item for it and move there
+        If list IsNot Nothing AndAlso list.Count > 0 AndAlso list.Count = rowIndex Then list.Position = list.Count - 1
         Dim left As DataGridViewCell = CurrentCell
         If OnMono AndAlso left IsNot Nothing AndAlso rowIndex >= 0 AndAlso left.RowIndex <> rowIndex AndAlso Not ValidateRow(left) Then Return False
         If Not addingRow Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -58,14 +61,23 @@ Public Class RowValidatingDataGridView
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso list Is sender AndAlso Rows.Count - If(EditingRow.GetValue(Me) Is Nothing, 0, 1) > list.Count Then RemoveAtInternal.Invoke(Rows, New Object() {list.Count})
     End Sub
 
+    ''' <summary>On Mono the new-row line becomes a row of the list when the user begins typing in it, not when it is entered.</summary>
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        If OnMono AndAlso Not addingRow Then Return
         typedNewRow = False
-        addingRow = OnMono
+        MyBase.OnUserAddedRow(e)
+    End Sub
+
+    Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+        If Not OnMono OrElse addingRow OrElse e.RowIndex <> NewRowIndex OrElse CBool(NewRowEditing.GetValue(Me)) Then MyBase.OnCellBeginEdit(e) : Return
+        e.Cancel = True
+        addingRow = True
         Try
-            MyBase.OnUserAddedRow(e)
+            OnUserAddedRow(New DataGridViewRowEventArgs(Rows(NewRowIndex)))
         Finally
             addingRow = False
         End Try
+        BeginEdit(True)
     End Sub
 
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)

@@ -26,9 +26,7 @@ Public Class AdminScreensTests
 
     ''' <summary>Types into a cell of the grid, as a user does.</summary>
     Private Sub Type(ByVal g As DataGridView, ByVal rowIndex As Integer, ByVal column As String, ByVal text As String)
-        g.CurrentCell = g.Rows(rowIndex).Cells(column)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
+        TypeInto(g.Rows(rowIndex).Cells(column), text)
     End Sub
 
     ''' <summary>Moves to another row of the grid, which checks and saves the row left.</summary>
@@ -39,7 +37,8 @@ Public Class AdminScreensTests
     <Test>
     Public Sub ValueListEntriesAreFoundEditedAddedAndDeleted()
         Dim list As String = TestDb.Unique("VL")
-        TestDb.Exec("INSERT INTO tblValueList (tDescriptor, tDes1, tValue) VALUES (@p0, 'A', 'first'), (@p0, 'B', 'second')", list)
+        TestDb.Exec("INSERT INTO tblValueList (tDescriptor, tDes1, tValue) VALUES (@p0, 'A', 'first'), (@p0, 'B', 'second'), (@p0, 'Z', 'gone')", list)
+        TestDb.Exec("DELETE FROM tblValueList WHERE tDescriptor = @p0 AND tDes1 = 'Z'", list) ' the database's next id is ahead of the ids loaded
         Using f = Open(Of frmValueList)(main.tsi_ManageValueLists), d As New Dialogs(DialogResult.OK)
             Dim g = f.DataGridView1
             f.ComboBox1.SelectedItem = list
@@ -56,11 +55,14 @@ Public Class AdminScreensTests
             f.btnAdd.PerformClick()
             Type(g, f.TblValueListBindingSource.Position, "colDes1", "C")
             Type(g, f.TblValueListBindingSource.Position, "colValue", "third")
+            f.btnAdd.PerformClick()
+            Type(g, f.TblValueListBindingSource.Position, "colDes1", "D")
+            Type(g, f.TblValueListBindingSource.Position, "colValue", "fourth")
             f.btnSave.PerformClick()
             Assert.AreEqual({"Saved", "Saved"}, d.Messages.ToArray)
         End Using
         Dim t = TestDb.Table("SELECT tDes1, tValue FROM tblValueList WHERE tDescriptor = @p0 ORDER BY tDes1", list)
-        Assert.AreEqual("B changed|C third", String.Join("|", t.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
+        Assert.AreEqual("B changed|C third|D fourth", String.Join("|", t.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
     End Sub
 
     <Test>
@@ -96,13 +98,16 @@ Public Class AdminScreensTests
         Using f = Open(Of frmLabPrtocol)(main.ts_LabProtocol), d As New Dialogs(DialogResult.OK)
             f.bs_LabDistinct.Position = f.bs_LabDistinct.Find("tTariffCode", tariff)
             Dim g = f.DataGridView2
-            Assert.AreEqual(2, g.Rows.Count, "the tariff's rows only")
+            Assert.AreEqual(2, g.NewRowIndex, "the tariff's rows only, then the new-row line")
             Type(g, 0, "tUnits", "3")
             MoveTo(g, 1)
+            TypeNewRow(g, "tTariffCode", tariff, "tComboCode", "8103", "tPrimaryIndicator", "N", "tUnits", "2", "tCompulsary", "N")
+            TypeNewRow(g, "tTariffCode", tariff, "tComboCode", "8104", "tPrimaryIndicator", "N", "tUnits", "4", "tCompulsary", "Y")
+            MoveTo(g, 0)
             Assert.IsEmpty(d.Messages)
         End Using
         Dim t = TestDb.Table("SELECT tComboCode, tUnits FROM tblLabProtocol WHERE tTariffCode = @p0 ORDER BY tComboCode", tariff)
-        Assert.AreEqual("8101 3|8102 1", String.Join("|", t.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CInt(r(1)))))
+        Assert.AreEqual("8101 3|8102 1|8103 2|8104 4", String.Join("|", t.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CInt(r(1)))))
     End Sub
 
     ''' <summary>A scheme with one option, a tariff and two limit rows; returns the scheme code.</summary>
@@ -128,7 +133,7 @@ Public Class AdminScreensTests
         Dim scheme As String = NewSchemeLimit()
         Using f = OpenSchemeLimit(scheme)
             Dim g = f.DataGridView1
-            Assert.AreEqual(2, g.Rows.Count, "only the chosen scheme's limits")
+            Assert.AreEqual(2, g.NewRowIndex, "only the chosen scheme's limits, then the new-row line")
             Type(g, 0, "dgv_tParm1", "4")
             MoveTo(g, 1)
             Assert.AreEqual("", g.Rows(0).ErrorText)

@@ -149,7 +149,7 @@ Public Class DatasetTests
 
     <Test>
     Public Sub SchemeLimit()
-        Dim scheme As String = TestDb.Unique("SL"), t As String = Code(), msg As String = TestDb.Unique("m")
+        Dim scheme As String = CStr(Guid.NewGuid.GetHashCode And &H7FFFFFFF), t As String = Code(), msg As String = TestDb.Unique("m") ' a number, as frmSchemeLimit filters it
         Remove("DELETE FROM tblValueList WHERE tDes1 = @p0", msg)
         TestDb.Exec("INSERT INTO tblValueList (tDescriptor, tDes1, tValue) VALUES ('SLNormalMsg', @p0, 'Limit')", msg)
         TestDb.Exec("INSERT INTO tblTariff (tTariffCode, tTariffDesc) VALUES (@p0, 'Scaling')", t)

@@ -114,35 +114,32 @@ Public Class SecurityTests
     End Sub
 
     <Test>
-    Public Sub RoleIsEditedAndSavedOnClose()
-        Dim role As String = TestDb.Unique("r")
+    Public Sub RolesAreTypedInEditedAndSavedOnClose()
+        Dim role As String = TestDb.Unique("r"), added1 As String = TestDb.Unique("r"), added2 As String = TestDb.Unique("r")
         TestDb.Exec("INSERT INTO Roles (RoleID, RoleName, RoleSeed) VALUES (90, @p0, 10)", role)
         Try
             Using f = Open(Of frmSecRoles)(main.ts_Roles)
                 Dim g = f.DataGridView1
-                g.CurrentCell = g.Rows(f.RolesBindingSource.Find("RoleName", role)).Cells("RoleSeedDataGridViewTextBoxColumn")
-                g.BeginEdit(True)
-                g.EditingControl.Text = "12"
-                g.CurrentCell = g.Rows(0).Cells("RoleNameDataGridViewTextBoxColumn")
+                TypeIn(g, f.RolesBindingSource.Find("RoleName", role), "RoleSeed", "12")
+                TypeNewRow(g, "RoleID", "91", "RoleName", added1, "RoleSeed", "13")
+                TypeNewRow(g, "RoleID", "92", "RoleName", added2, "RoleSeed", "14")
                 f.Close()
             End Using
-            Assert.AreEqual(12, CInt(TestDb.Scalar("SELECT RoleSeed FROM Roles WHERE RoleName = @p0", role)))
+            Assert.AreEqual("90 12|91 13|92 14", String.Join("|", TestDb.Table("SELECT RoleID, RoleSeed FROM Roles WHERE RoleName IN (@p0, @p1, @p2) ORDER BY RoleID", role, added1, added2).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
         Finally
-            TestDb.Exec("DELETE FROM Roles WHERE RoleName = @p0", role)
+            TestDb.Exec("DELETE FROM Roles WHERE RoleName IN (@p0, @p1, @p2)", role, added1, added2)
         End Try
     End Sub
 
-    ''' <summary>A row entered on the new-row line of the role grants (the item hidden and disabled below the role), saved on close.</summary>
+    ''' <summary>A row typed on the new-row line of the role grants (both boxes ticked and cleared again), saved on close.</summary>
     Private Sub AddRoleGrant(ByVal role As Integer, ByVal item As String, ByVal marker As String)
         Using f = Open(Of frmSecControls2Roles)(main.ts_ManGenRoles)
             Dim g = f.DataGridView1
-            g.CurrentCell = g.Rows(g.NewRowIndex).Cells("FKRoleDataGridViewTextBoxColumn")
-            Dim r = g.CurrentRow
-            r.Cells("FKRoleDataGridViewTextBoxColumn").Value = role
-            r.Cells("MainMenuItemDataGridViewTextBoxColumn").Value = item
-            r.Cells("DescriptionDataGridViewTextBoxColumn").Value = marker
-            r.Cells("InvisibleDataGridViewCheckBoxColumn").Value = False
-            r.Cells("DisabledDataGridViewCheckBoxColumn").Value = False
+            TypeNewRow(g, "FKRole", CStr(role), "MainMenuItem", item, "Description", marker)
+            For Each box As String In {"Invisible", "Disabled"}
+                g.CurrentCell = g.CurrentRow.Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = box).Index)
+                Press(g, Keys.Space) : Press(g, Keys.Space) : Press(g, Keys.Tab)
+            Next
             f.Close()
         End Using
     End Sub

@@ -74,10 +74,29 @@ Public Module Grids
     ''' the grid's own key handling takes (it ends the edit and moves on).
     ''' </summary>
     Public Sub TypeIn(ByVal g As DataGridView, ByVal row As Integer, ByVal field As String, ByVal text As String)
-        g.CurrentCell = g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index)
+        TypeInto(g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index), text)
+    End Sub
+
+    ''' <summary>Types text into the cell, then presses Tab.</summary>
+    Public Sub TypeInto(ByVal cell As DataGridViewCell, ByVal text As String)
+        Dim g As DataGridView = cell.DataGridView
+        g.CurrentCell = cell
         g.BeginEdit(True)
         g.EditingControl.Text = text
-        Dim tab As Message = Message.Create(g.EditingControl.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
-        g.EditingControl.PreProcessMessage(tab)
+        Press(g.EditingControl, Keys.Tab)
+    End Sub
+
+    ''' <summary>Types a row on the grid's new-row line: a value for each field, in turn.</summary>
+    Public Sub TypeNewRow(ByVal g As DataGridView, ByVal ParamArray fieldsAndValues() As String)
+        Dim row As Integer = g.NewRowIndex
+        For i As Integer = 0 To fieldsAndValues.Length - 1 Step 2
+            TypeIn(g, row, fieldsAndValues(i), fieldsAndValues(i + 1))
+        Next
+    End Sub
+
+    ''' <summary>Presses a key on the control, as the message loop hands it on: its key preprocessing first.</summary>
+    Public Sub Press(ByVal c As Control, ByVal key As Keys)
+        Dim m As Message = Message.Create(c.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        If Not c.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {m})
     End Sub
 End Module
