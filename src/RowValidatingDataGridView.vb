@@ -20,7 +20,7 @@ Public Class RowValidatingDataGridView
     Private Shared ReadOnly EditingRow As FieldInfo = GetType(DataGridView).GetField("editing_row", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private Shared ReadOnly DataManager As PropertyInfo = GetType(DataGridView).GetProperty("DataManager", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private Shared ReadOnly RemoveAtInternal As MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveAtInternal", BindingFlags.NonPublic Or BindingFlags.Instance)
-    Private edited, typedNewRow, addingRow As Boolean
+    Private edited, typedNewRow, addingRow, entered As Boolean
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
         If Not KeepNewRow() Then Return False
@@ -43,7 +43,15 @@ Public Class RowValidatingDataGridView
         Return KeepNewRow() AndAlso MyBase.ProcessDataGridViewKey(e)
     End Function
 
+    ''' <summary>Mono raises Enter again each time its own editing control takes or gives back the focus: once until Leave.</summary>
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If OnMono AndAlso entered Then Return
+        entered = True
+        MyBase.OnEnter(e)
+    End Sub
+
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        entered = False
         KeepNewRow()
         MyBase.OnLeave(e)
         If OnMono AndAlso CurrentCell IsNot Nothing Then ValidateRow(CurrentCell)

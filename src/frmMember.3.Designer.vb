@@ -19,7 +19,7 @@ Partial Class frmMember
     Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents dgv1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv1 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents bsDGV1 As System.Windows.Forms.BindingSource
     Friend WithEvents TFlag4DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox

@@ -206,20 +206,11 @@ Partial Class frmMember
         ErrorProvider1.SetError(TDes1ComboBox, "")
     End Sub
 
-    ''' <summary>
-    ''' New dependants attach to a committed member row. Under Mono the grid's new row can't take the
-    ''' first row of an empty list, so the main member starts it as dependant 0.
-    ''' </summary>
+    ''' <summary>New dependants attach to a committed member row, whose dependants the grid is bound to again (Mono links its columns only then).</summary>
     Private Sub dgv1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv1.Enter
         If Not xEdit OrElse TblMemSchemeBindingSource.Current Is Nothing Then Return
         CommitMember()
-        If bsDGV1.Count > 0 Then Return
-        dgv1.AllowUserToAddRows = False
-        Dim m As DataRowView = CType(TblMemSchemeBindingSource.Current, DataRowView)
-        Dim d As DataRowView = CType(bsDGV1.AddNew(), DataRowView)
-        d("nDepId") = 0 : d("tMemType") = "Main Member" : d("tSurname") = m("tMM_Surname") : d("tNames") = m("tMM_Name") : d("tInitials") = m("tMM_Initials")
-        d.EndEdit()
-        dgv1.AllowUserToAddRows = True
+        G.Bind(dgv1, bsDGV1.DataSource)
     End Sub
 
     Private Sub dgv1_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgv1.RowValidating

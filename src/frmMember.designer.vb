@@ -44,7 +44,7 @@ Partial Class frmMember
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.TextBox4 = New System.Windows.Forms.TextBox
         Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.dgv1 = New System.Windows.Forms.DataGridView
+        Me.dgv1 = New RenvaTro.RowValidatingDataGridView
         Me.IdDataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.FK_MemberID = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.NDepIdDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -5,7 +5,7 @@ Imports NUnit.Framework.Internal
 ''' <summary>
 ''' Runs this assembly's tests in its own process, so that the program's settings come from this
 ''' exe's config (src/App.config): Mono's settings provider reads the entry assembly's config.
-''' Arguments: fixture names (RenvaTro.Tests.X) to run only those. Prints "N passed, N failed".
+''' Arguments: fixture or test names (RenvaTro.Tests.X[.Test]) to run only those. Prints "N passed, N failed".
 ''' </summary>
 Module Program
     ''' <summary>Names each test as it starts, on the real standard output (NUnit captures Console).</summary>
@@ -39,7 +39,7 @@ Module Program
         runner.Load(GetType(Program).Assembly, New Dictionary(Of String, Object) From {{"NumberOfTestWorkers", 0}})
         Dim filter As ITestFilter = TestFilter.Empty
         If args.Length > 0 Then
-            filter = TestFilter.FromXml("<filter><or>" & String.Join("", args.Select(Function(a) "<class>" & Security.SecurityElement.Escape(a) & "</class>")) & "</or></filter>")
+            filter = TestFilter.FromXml("<filter><or>" & String.Join("", args.Select(Function(a) "<test>" & Security.SecurityElement.Escape(a) & "</test>")) & "</or></filter>")
         End If
         Dim result As ITestResult = runner.Run(New Progress, filter)
         Report(result)
