@@ -4,8 +4,10 @@ Imports System.Reflection
 ''' A DataGridView that raises RowValidating and RowValidated on Mono, whose DataGridView raises neither and
 ''' reports no dirty row: leaving a changed row, for another row or out of the grid, raises RowValidating
 ''' (Cancel keeps the row on a move), with IsCurrentRowDirty telling whether a cell of it changed, commits the
-''' row to its list and raises RowValidated. A row typed on Mono's new-row line is dropped, or ends the program,
-''' when its first cell is left: here it stays a row of the list, with a new new-row line below it.
+''' row to its list and raises RowValidated. Mono's new-row line adds a blank row to the list when it is entered
+''' (also when the list changes under it), and drops a row typed on it, or ends the program, when its first cell
+''' is left: here the line becomes a row of the list when the user begins typing in it, and stays one, with a
+''' new new-row line below it.
 ''' The grid of frmSchemeLimit, frmLabPrtocol, frmClinRule, frmClinAdditional, frmRuleMainGrid, frmAddRule,
 ''' frmSecRoles, frmSecControls2Roles and frmMember's dependants.
 ''' </summary>
@@ -125,7 +127,7 @@ Public Class RowValidatingDataGridView
     End Function
 
     Private Function Changed(ByVal index As Integer) As Boolean
-        If index < 0 OrElse (CBool(NewRowEditing.GetValue(Me)) AndAlso index = NewRowIndex) Then Return False ' the new-row line, nothing typed yet
+        If index < 0 OrElse (CBool(NewRowEditing.GetValue(Me)) AndAlso index = NewRowIndex) Then Return False ' the new-row line, nothing kept on it yet
         Dim drv = TryCast(Rows(index).DataBoundItem, DataRowView)
         Return IsCurrentCellInEditMode OrElse (drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.Row.RowState <> DataRowState.Unchanged OrElse drv.Row.HasVersion(DataRowVersion.Proposed)))
     End Function
