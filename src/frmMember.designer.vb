@@ -1660,7 +1660,6 @@ Partial Class frmMember
         'frmMember
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.Azure
         Me.ClientSize = New System.Drawing.Size(1007, 638)
         Me.Controls.Add(Me.TabControl1)
