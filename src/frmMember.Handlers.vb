@@ -149,7 +149,7 @@ Partial Class frmMember
             Next
             TblMemDetailsTableAdapter1.Update(DsMember.tblMemDetails)
             SetEdit(False)
-            TblMemSchemeBindingSource.ResetCurrentItem()
+            TblMemSchemeBindingSource.ResetBindings(False)
             MsgBox("Member " & TMemNumberTextBox.Text & " saved", , "iTooth Messages")
         Catch ex As Exception
             RenvaTro_Class.GetDataSetErros(DsMember)
