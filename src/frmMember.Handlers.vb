@@ -256,7 +256,7 @@ Partial Class frmMember
     Private Sub TabPage3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Leave
         Try
             TblMemOrthodonticsBindingSource.EndEdit()
-            If DsMember.tblMemOrthodontics.GetChanges IsNot Nothing Then TblMemOrthodonticsTableAdapter1.Update(DsMember.tblMemOrthodontics)
+            TblMemOrthodonticsTableAdapter1.Update(DsMember.tblMemOrthodontics)
         Catch ex As Exception
             MsgBox("Error encountered when saving - See reasons below : " & vbCrLf & ex.Message, , "iTooth Messages")
         End Try
