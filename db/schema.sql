@@ -320,8 +320,12 @@ SELECT ClaimID, FK_ClaimHeaderID FROM WH.ClaimSummary GROUP BY ClaimID, FK_Claim
 GO
 CREATE VIEW [dbo].[Warehouse_MemberDetails] AS
 SELECT h.tBatchNo, h.tClaimNo, h.tMemberNo, d.tDepNo, d.id, d.FK_HeaderID, d.tDepName, d.dServIn, d.tTariffCode, d.nUnits,
-       d.tModifier, d.tLineAmt, d.nLineAmt_Member, d.nDepAge, d.bErr, d.tToothNo, d.blnReverseRequest
+       d.tModifier, d.tLineAmt, d.nLineAmt_Member, d.nDepAge, d.bErr, d.tToothNo, d.blnReverseRequest,
+       h.tPracticeNo, h.nTotAmt, h.nLineAmtTot, h.tInBalance, h.tLastUser, d.nLineNo, d.nLineAmt_Benefit, d.dUpdateDate,
+       h.dLastUpdate, h.id AS HeaderID, d.id AS DetailsID, h.FK_SchemeID, s.tSchemeName,
+       (SELECT MAX(t.tTariffDesc) FROM dbo.tblTariff t WHERE t.tTariffCode = d.tTariffCode) AS Type_Procedure
 FROM dbo.tblClaimHeader h INNER JOIN dbo.tblClaimDetail d ON d.FK_HeaderID = h.id
+LEFT OUTER JOIN dbo.tblSchemeTable s ON s.id = h.FK_SchemeID
 GO
 CREATE VIEW [dbo].[My_ClaimHeaderDtls] AS
 SELECT h.tBatchNo, h.tClaimNo, h.tMemberNo, d.tDepNo, d.id, d.FK_HeaderID, d.tDepName, d.dServIn, d.tTariffCode, d.nUnits,

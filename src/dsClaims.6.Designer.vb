@@ -41,6 +41,34 @@ Partial Public Class dsClaims
         
         Private columnblnReverseRequest As Global.System.Data.DataColumn
         
+        Private columntPracticeNo As Global.System.Data.DataColumn
+        
+        Private columnnTotAmt As Global.System.Data.DataColumn
+        
+        Private columnnLineAmtTot As Global.System.Data.DataColumn
+        
+        Private columntInBalance As Global.System.Data.DataColumn
+        
+        Private columntLastUser As Global.System.Data.DataColumn
+        
+        Private columnnLineNo As Global.System.Data.DataColumn
+        
+        Private columnnLineAmt_Benefit As Global.System.Data.DataColumn
+        
+        Private columndUpdateDate As Global.System.Data.DataColumn
+        
+        Private columndLastUpdate As Global.System.Data.DataColumn
+        
+        Private columnHeaderID As Global.System.Data.DataColumn
+        
+        Private columnDetailsID As Global.System.Data.DataColumn
+        
+        Private columnFK_SchemeID As Global.System.Data.DataColumn
+        
+        Private columntSchemeName As Global.System.Data.DataColumn
+        
+        Private columnType_Procedure As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property dServInColumn() As Global.System.Data.DataColumn
@@ -223,6 +251,20 @@ Partial Public Class dsClaims
             Me.columnbErr = MyBase.Columns("bErr")
             Me.columntToothNo = MyBase.Columns("tToothNo")
             Me.columnblnReverseRequest = MyBase.Columns("blnReverseRequest")
+            Me.columntPracticeNo = MyBase.Columns("tPracticeNo")
+            Me.columnnTotAmt = MyBase.Columns("nTotAmt")
+            Me.columnnLineAmtTot = MyBase.Columns("nLineAmtTot")
+            Me.columntInBalance = MyBase.Columns("tInBalance")
+            Me.columntLastUser = MyBase.Columns("tLastUser")
+            Me.columnnLineNo = MyBase.Columns("nLineNo")
+            Me.columnnLineAmt_Benefit = MyBase.Columns("nLineAmt_Benefit")
+            Me.columndUpdateDate = MyBase.Columns("dUpdateDate")
+            Me.columndLastUpdate = MyBase.Columns("dLastUpdate")
+            Me.columnHeaderID = MyBase.Columns("HeaderID")
+            Me.columnDetailsID = MyBase.Columns("DetailsID")
+            Me.columnFK_SchemeID = MyBase.Columns("FK_SchemeID")
+            Me.columntSchemeName = MyBase.Columns("tSchemeName")
+            Me.columnType_Procedure = MyBase.Columns("Type_Procedure")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -262,6 +304,34 @@ Partial Public Class dsClaims
             MyBase.Columns.Add(Me.columntToothNo)
             Me.columnblnReverseRequest = New Global.System.Data.DataColumn("blnReverseRequest", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnblnReverseRequest)
+            Me.columntPracticeNo = New Global.System.Data.DataColumn("tPracticeNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntPracticeNo)
+            Me.columnnTotAmt = New Global.System.Data.DataColumn("nTotAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnTotAmt)
+            Me.columnnLineAmtTot = New Global.System.Data.DataColumn("nLineAmtTot", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnLineAmtTot)
+            Me.columntInBalance = New Global.System.Data.DataColumn("tInBalance", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntInBalance)
+            Me.columntLastUser = New Global.System.Data.DataColumn("tLastUser", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntLastUser)
+            Me.columnnLineNo = New Global.System.Data.DataColumn("nLineNo", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnLineNo)
+            Me.columnnLineAmt_Benefit = New Global.System.Data.DataColumn("nLineAmt_Benefit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnLineAmt_Benefit)
+            Me.columndUpdateDate = New Global.System.Data.DataColumn("dUpdateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndUpdateDate)
+            Me.columndLastUpdate = New Global.System.Data.DataColumn("dLastUpdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndLastUpdate)
+            Me.columnHeaderID = New Global.System.Data.DataColumn("HeaderID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHeaderID)
+            Me.columnDetailsID = New Global.System.Data.DataColumn("DetailsID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDetailsID)
+            Me.columnFK_SchemeID = New Global.System.Data.DataColumn("FK_SchemeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFK_SchemeID)
+            Me.columntSchemeName = New Global.System.Data.DataColumn("tSchemeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntSchemeName)
+            Me.columnType_Procedure = New Global.System.Data.DataColumn("Type_Procedure", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType_Procedure)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
             Me.columntBatchNo.MaxLength = 50
             Me.columntClaimNo.MaxLength = 50

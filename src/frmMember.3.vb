@@ -189,6 +189,9 @@ Partial Public Class frmMember
             LstClaimPatientHistoryBindingSource.DataSource = DsMember.lstClaimPatientHistory
             Button6.Text = "Show warehouse claims"
         End If
+        ' Under Mono the grid looks up its columns' fields only when its own data source is set.
+        DataGridView4.DataSource = Nothing
+        DataGridView4.DataSource = LstClaimPatientHistoryBindingSource
 
     End Sub
 

@@ -84,6 +84,20 @@ Namespace dsClaimsTableAdapters
             tableMapping.ColumnMappings.Add("bErr", "bErr")
             tableMapping.ColumnMappings.Add("tToothNo", "tToothNo")
             tableMapping.ColumnMappings.Add("blnReverseRequest", "blnReverseRequest")
+            tableMapping.ColumnMappings.Add("tPracticeNo", "tPracticeNo")
+            tableMapping.ColumnMappings.Add("nTotAmt", "nTotAmt")
+            tableMapping.ColumnMappings.Add("nLineAmtTot", "nLineAmtTot")
+            tableMapping.ColumnMappings.Add("tInBalance", "tInBalance")
+            tableMapping.ColumnMappings.Add("tLastUser", "tLastUser")
+            tableMapping.ColumnMappings.Add("nLineNo", "nLineNo")
+            tableMapping.ColumnMappings.Add("nLineAmt_Benefit", "nLineAmt_Benefit")
+            tableMapping.ColumnMappings.Add("dUpdateDate", "dUpdateDate")
+            tableMapping.ColumnMappings.Add("dLastUpdate", "dLastUpdate")
+            tableMapping.ColumnMappings.Add("HeaderID", "HeaderID")
+            tableMapping.ColumnMappings.Add("DetailsID", "DetailsID")
+            tableMapping.ColumnMappings.Add("FK_SchemeID", "FK_SchemeID")
+            tableMapping.ColumnMappings.Add("tSchemeName", "tSchemeName")
+            tableMapping.ColumnMappings.Add("Type_Procedure", "Type_Procedure")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
 
@@ -96,7 +110,7 @@ Namespace dsClaimsTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT tBatchNo, tClaimNo, tMemberNo, tDepNo, id, FK_HeaderID, tDepName, dServIn, tTariffCode, nUnits, tModifier, tLineAmt, nLineAmt_Member, nDepAge, bErr, tToothNo, blnReverseRequest FROM Warehouse_MemberDetails WHERE (tMemberNo = @tMemberNo) ORDER BY dServIn, FK_HeaderID"
+            Me._commandCollection(0).CommandText = "SELECT tBatchNo, tClaimNo, tMemberNo, tDepNo, id, FK_HeaderID, tDepName, dServIn, tTariffCode, nUnits, tModifier, tLineAmt, nLineAmt_Member, nDepAge, bErr, tToothNo, blnReverseRequest, tPracticeNo, nTotAmt, nLineAmtTot, tInBalance, tLastUser, nLineNo, nLineAmt_Benefit, dUpdateDate, dLastUpdate, HeaderID, DetailsID, FK_SchemeID, tSchemeName, Type_Procedure FROM Warehouse_MemberDetails WHERE (tMemberNo = @tMemberNo) ORDER BY dServIn, FK_HeaderID"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@tMemberNo", Global.System.Data.SqlDbType.NVarChar, 13, Global.System.Data.ParameterDirection.Input, 0, 0, "tMemberNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
