@@ -1,4 +1,5 @@
-' Stands in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm: draws the form's client area and prints it (PrintToFile writes a PNG).
+' Stands in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm: draws the form's client area and prints it (PrintToFile writes a PNG;
+' with no printer installed the page is written as <DocumentName>.png in the temp folder).
 Imports System.ComponentModel
 Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
@@ -39,6 +40,8 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Draw(pic, printForm, printForm)
             If PrintAction = PrintAction.PrintToFile Then
                 pic.Save(If(PrintFileName, PrinterSettings.PrintFileName).Replace("\"c, IO.Path.DirectorySeparatorChar), ImageFormat.Png)
+            ElseIf PrinterSettings.InstalledPrinters.Count = 0 Then
+                pic.Save(IO.Path.Combine(IO.Path.GetTempPath, DocumentName & ".png"), ImageFormat.Png)
             Else
                 Dim doc As New PrintDocument With {.DocumentName = DocumentName, .PrinterSettings = PrinterSettings}
                 AddHandler doc.PrintPage, Sub(s, e) e.Graphics.DrawImage(pic, e.MarginBounds.Location)
