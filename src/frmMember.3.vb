@@ -183,15 +183,12 @@ Partial Public Class frmMember
         ' The caption again holds the state: the captions set below must keep "warehouse" only in
         ' the text that leads to the archived table.
         If sender.text.contains("warehouse") Then
-            LstClaimPatientHistoryBindingSource.DataSource = DsClaims.Warehouse_MemberDetails
+            G.Bind(DataGridView4, DsClaims.Warehouse_MemberDetails)
             Button6.Text = "Show current claims"
         Else
-            LstClaimPatientHistoryBindingSource.DataSource = DsMember.lstClaimPatientHistory
+            G.Bind(DataGridView4, DsMember.lstClaimPatientHistory)
             Button6.Text = "Show warehouse claims"
         End If
-        ' Under Mono the grid looks up its columns' fields only when its own data source is set.
-        DataGridView4.DataSource = Nothing
-        DataGridView4.DataSource = LstClaimPatientHistoryBindingSource
 
     End Sub
 
