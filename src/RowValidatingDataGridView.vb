@@ -9,7 +9,7 @@ Imports System.Reflection
 ''' is left: here the line becomes a row of the list when the user begins typing in it, and stays one, with a
 ''' new new-row line below it.
 ''' The grid of frmSchemeLimit, frmLabPrtocol, frmClinRule, frmClinAdditional, frmRuleMainGrid, frmAddRule,
-''' frmSecRoles, frmSecControls2Roles and frmMember's dependants.
+''' frmSecRoles, frmSecControls2Roles, frmSecControls2Users and frmMember's dependants.
 ''' </summary>
 Public Class RowValidatingDataGridView
     Inherits DataGridView

@@ -11,11 +11,7 @@ Public Class frmAddRule
         ' Constraints are turned off before the fill so rows that break the typed DataSet's keys
         ' or null rules still load instead of throwing.
         Me.DsRules.EnforceConstraints = False
-        ' Mono's grid mistakes its new-row line for the fill's first row, and drops rows typed there: no
-        ' new-row line while filling, nor on Mono (Add New Records adds the rows).
-        DataGridView1.AllowUserToAddRows = False
         Me.LstRuleDetailsTableAdapter1.Fill(Me.DsRules.lstRuleDetails)
-        DataGridView1.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
         Me.Location = New Point(0, 0)
         ' Copied text then holds cell values only, with no header line for the paste handler to
         ' skip.

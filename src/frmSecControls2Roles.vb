@@ -10,10 +10,7 @@ Public Class frmSecControls2Roles
     End Sub
 
     Private Sub frmSecControls2Roles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Mono's grid takes its new-row line for the first row filled: no new-row line while filling.
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.ControlsToRolesTableAdapter.Fill(Me.DsSecurity.ControlsToRoles)
-        Me.DataGridView1.AllowUserToAddRows = True
 
     End Sub
 End Class

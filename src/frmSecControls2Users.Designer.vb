@@ -33,7 +33,7 @@ Partial Class frmSecControls2Users
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.UsersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsSecurityBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2 = New RenvaTro.RowValidatingDataGridView()
         Me.ControlsToUsersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.UsersTableAdapter1 = New RenvaTro.dsSecurityTableAdapters.UsersTableAdapter()
         Me.ControlsToRolesTableAdapter = New RenvaTro.dsSecurityTableAdapters.ControlsToRolesTableAdapter()
@@ -400,7 +400,7 @@ Partial Class frmSecControls2Users
     Friend WithEvents UsersTableAdapter1 As RenvaTro.dsSecurityTableAdapters.UsersTableAdapter
     Friend WithEvents ControlsToRolesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ControlsToRolesTableAdapter As RenvaTro.dsSecurityTableAdapters.ControlsToRolesTableAdapter
-    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView2 As RenvaTro.RowValidatingDataGridView
     Friend WithEvents ControlsToUsersBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ControlsToUsersTableAdapter As RenvaTro.dsSecurityTableAdapters.ControlsToUsersTableAdapter
     Friend WithEvents FKRoleDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

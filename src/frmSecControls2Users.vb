@@ -5,8 +5,6 @@ Public Class frmSecControls2Users
         ' box.
         Me.ControlsToRolesTableAdapter.Fill(Me.DsSecurity.ControlsToRoles)
         Me.UsersTableAdapter1.Fill(Me.DsSecurity.Users)
-        ' Mono's grid takes its new-row line for the rows added below, so it has none there.
-        Me.DataGridView2.AllowUserToAddRows = Type.GetType("Mono.Runtime") Is Nothing
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Rows are fetched by the displayed user name in the combo box, not by its UserID value.

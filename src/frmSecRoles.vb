@@ -7,10 +7,7 @@ Public Class frmSecRoles
     End Sub
 
     Private Sub frmSecRoles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid takes its new-row line for the first row filled: no new-row line while filling.
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.RolesTableAdapter1.Fill(Me.DsSecurity.Roles)
-        Me.DataGridView1.AllowUserToAddRows = True
 
     End Sub
 End Class
