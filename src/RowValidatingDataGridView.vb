@@ -31,11 +31,16 @@ Public Class RowValidatingDataGridView
         If list IsNot Nothing AndAlso list.Count > 0 AndAlso list.Count = rowIndex Then list.Position = list.Count - 1
         Dim left As DataGridViewCell = CurrentCell
         If OnMono AndAlso left IsNot Nothing AndAlso rowIndex >= 0 AndAlso left.RowIndex <> rowIndex AndAlso Not ValidateRow(left) Then Return False
-        If Not addingRow Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Dim move As Func(Of Boolean) = Function() MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         ' Moved while Mono turns the new-row line into a row: with no new-row line, it neither drops that row nor adds another
+        Return If(addingRow, WithoutNewRowLine(move), move())
+    End Function
+
+    ''' <summary>Runs f while Mono's grid reports no new-row line (NewRowIndex -1), so none of its new-row handling runs.</summary>
+    Private Function WithoutNewRowLine(ByVal f As Func(Of Boolean)) As Boolean
         AllowAdd.SetValue(Me, False)
         Try
-            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Return f()
         Finally
             AllowAdd.SetValue(Me, True)
         End Try
@@ -103,9 +108,7 @@ Public Class RowValidatingDataGridView
     ''' </summary>
     Private Function KeepNewRow() As Boolean
         If Not OnMono OrElse CurrentCell Is Nothing OrElse Not CBool(NewRowEditing.GetValue(Me)) OrElse CurrentCell.RowIndex <> NewRowIndex OrElse Not (typedNewRow OrElse (IsCurrentCellInEditMode AndAlso CType(EditingControl, IDataGridViewEditingControl).EditingControlValueChanged)) Then Return True
-        AllowAdd.SetValue(Me, False)
-        Dim ok As Boolean = EndEdit()
-        AllowAdd.SetValue(Me, True)
+        Dim ok As Boolean = WithoutNewRowLine(AddressOf EndEdit)
         If ok Then NewRowEditing.SetValue(Me, False) : typedNewRow = False : PrepareEditingRow.Invoke(Me, New Object() {False, False})
         Return ok
     End Function

@@ -53,8 +53,7 @@ Partial Class frmMember
                 TblMemSchemeTableAdapter1.FillByMemberNo(DsMember.tblMemScheme, xMemberNo)
                 SetEdit(False)
         End Select
-        dgv1.DataSource = Nothing
-        dgv1.DataSource = bsDGV1
+        G.Bind(dgv1, bsDGV1.DataSource)
     End Sub
 
     Private Sub SetEdit(ByVal xOn As Boolean)

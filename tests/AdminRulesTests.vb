@@ -46,7 +46,7 @@ Public Class AdminRulesTests
 
     ''' <summary>Types text into the cell bound to the column named, as a user does.</summary>
     Private Shared Sub TypeIn(ByVal g As DataGridView, ByVal row As Integer, ByVal field As String, ByVal text As String)
-        g.CurrentCell = g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index)
+        g.CurrentCell = CellOf(g, row, field)
         g.BeginEdit(True)
         g.EditingControl.Text = text
         g.EndEdit()

@@ -137,7 +137,7 @@ Public Class SecurityTests
             Dim g = f.DataGridView1
             TypeNewRow(g, "FKRole", CStr(role), "MainMenuItem", item, "Description", marker)
             For Each box As String In {"Invisible", "Disabled"}
-                g.CurrentCell = g.CurrentRow.Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = box).Index)
+                g.CurrentCell = CellOf(g, g.CurrentRow.Index, box)
                 Press(g, Keys.Space) : Press(g, Keys.Space) : Press(g, Keys.Tab)
             Next
             f.Close()

@@ -74,8 +74,13 @@ Public Module Grids
     ''' the grid's own key handling takes (it ends the edit and moves on).
     ''' </summary>
     Public Sub TypeIn(ByVal g As DataGridView, ByVal row As Integer, ByVal field As String, ByVal text As String)
-        TypeInto(g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index), text)
+        TypeInto(CellOf(g, row, field), text)
     End Sub
+
+    ''' <summary>The cell of the row under the column bound to field.</summary>
+    Public Function CellOf(ByVal g As DataGridView, ByVal row As Integer, ByVal field As String) As DataGridViewCell
+        Return g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index)
+    End Function
 
     ''' <summary>Types text into the cell, then presses Tab.</summary>
     Public Sub TypeInto(ByVal cell As DataGridViewCell, ByVal text As String)
