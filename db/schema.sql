@@ -12,8 +12,8 @@ CREATE TABLE [dbo].[Roles] (
 GO
 CREATE TABLE [dbo].[ControlsToRoles] (
     [FKRole] [int] NOT NULL, [MainMenuItem] [nvarchar](100) NOT NULL, [SubMenuItem] [nvarchar](100) NULL,
-    [SubSubMenuItem] [nvarchar](100) NULL, [Description] [nvarchar](100) NULL, [Invisible] [bit] NOT NULL,
-    [Disabled] [bit] NOT NULL, [id] [int] IDENTITY(1,1) NOT NULL,
+    [SubSubMenuItem] [nvarchar](100) NULL, [Description] [nvarchar](100) NULL, [Invisible] [bit] NOT NULL DEFAULT 0,
+    [Disabled] [bit] NOT NULL DEFAULT 0, [id] [int] IDENTITY(1,1) NOT NULL,
     CONSTRAINT [PK_ControlsToRoles] PRIMARY KEY ([id]) )
 GO
 CREATE TABLE [dbo].[ControlsToUsers] (

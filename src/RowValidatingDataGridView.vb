@@ -64,6 +64,15 @@ Public Class RowValidatingDataGridView
         If OnMono AndAlso CurrentCell IsNot Nothing Then ValidateRow(CurrentCell)
     End Sub
 
+    ''' <summary>
+    ''' Closing the form validates its controls before FormClosing; Mono's grid then keeps the cell still being edited
+    ''' (a ticked box too) out of its row: here, as on Windows, the cell is committed and its row validated.
+    ''' </summary>
+    Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+        If OnMono AndAlso CurrentCell IsNot Nothing AndAlso (IsCurrentCellInEditMode OrElse edited) Then e.Cancel = Not (KeepNewRow() AndAlso ValidateRow(CurrentCell))
+        MyBase.OnValidating(e)
+    End Sub
+
     Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
         MyBase.OnDataBindingComplete(e)
         Dim list = If(OnMono, TryCast(DataManager.GetValue(Me, Nothing), CurrencyManager), Nothing)

@@ -110,6 +110,8 @@ Public Class dsSecurity
             MyBase.Columns.Add("Description", GetType(String))
             MyBase.Columns.Add("Invisible", GetType(Boolean)).AllowDBNull = false
             MyBase.Columns.Add("Disabled", GetType(Boolean)).AllowDBNull = false
+            MyBase.Columns("Invisible").DefaultValue = false
+            MyBase.Columns("Disabled").DefaultValue = false
             Me.columnid = MyBase.Columns.Add("id", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
             Me.columnid.AutoIncrement = true

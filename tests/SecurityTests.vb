@@ -122,7 +122,8 @@ Public Class SecurityTests
                 Dim g = f.DataGridView1
                 TypeIn(g, f.RolesBindingSource.Find("RoleName", role), "RoleSeed", "12")
                 TypeNewRow(g, "RoleID", "91", "RoleName", added1, "RoleSeed", "13")
-                TypeNewRow(g, "RoleID", "92", "RoleName", added2, "RoleSeed", "14")
+                TypeNewRow(g, "RoleID", "92", "RoleName", added2)
+                TypeInto(CellOf(g, g.CurrentRow.Index, "RoleSeed"), "14", False) ' still being typed when the window closes
                 f.Close()
             End Using
             Assert.AreEqual("90 12|91 13|92 14", String.Join("|", TestDb.Table("SELECT RoleID, RoleSeed FROM Roles WHERE RoleName IN (@p0, @p1, @p2) ORDER BY RoleID", role, added1, added2).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
@@ -131,15 +132,12 @@ Public Class SecurityTests
         End Try
     End Sub
 
-    ''' <summary>A row typed on the new-row line of the role grants (both boxes ticked and cleared again), saved on close.</summary>
-    Private Sub AddRoleGrant(ByVal role As Integer, ByVal item As String, ByVal marker As String)
+    ''' <summary>A row typed on the new-row line of the role grants, saved on close: Invisible ticked with Space just before (if asked), Disabled left clear.</summary>
+    Private Sub AddRoleGrant(ByVal role As Integer, ByVal item As String, ByVal marker As String, Optional ByVal invisible As Boolean = False)
         Using f = Open(Of frmSecControls2Roles)(main.ts_ManGenRoles)
             Dim g = f.DataGridView1
             TypeNewRow(g, "FKRole", CStr(role), "MainMenuItem", item, "Description", marker)
-            For Each box As String In {"Invisible", "Disabled"}
-                g.CurrentCell = CellOf(g, g.CurrentRow.Index, box)
-                Press(g, Keys.Space) : Press(g, Keys.Space) : Press(g, Keys.Tab)
-            Next
+            If invisible Then g.CurrentCell = CellOf(g, g.CurrentRow.Index, "Invisible") : Press(g, Keys.Space)
             f.Close()
         End Using
     End Sub
@@ -148,9 +146,9 @@ Public Class SecurityTests
     Public Sub RoleGrantIsAddedAndSavedOnClose()
         Dim marker As String = TestDb.Unique("g")
         Try
-            AddRoleGrant(26, "ts_Tariffs", marker)
+            AddRoleGrant(26, "ts_Tariffs", marker, True)
             Dim t = TestDb.Table("SELECT FKRole, MainMenuItem, Invisible, Disabled FROM ControlsToRoles WHERE Description = @p0", marker)
-            Assert.AreEqual("26 ts_Tariffs False False", String.Join(" ", t.Rows(0).ItemArray))
+            Assert.AreEqual("26 ts_Tariffs True False", String.Join(" ", t.Rows(0).ItemArray))
         Finally
             TestDb.Exec("DELETE FROM ControlsToRoles WHERE Description = @p0", marker)
         End Try

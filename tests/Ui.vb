@@ -82,13 +82,13 @@ Public Module Grids
         Return g.Rows(row).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index)
     End Function
 
-    ''' <summary>Types text into the cell, then presses Tab.</summary>
-    Public Sub TypeInto(ByVal cell As DataGridViewCell, ByVal text As String)
+    ''' <summary>Types text into the cell, then presses Tab (unless tab is False: the cell is left being typed).</summary>
+    Public Sub TypeInto(ByVal cell As DataGridViewCell, ByVal text As String, Optional ByVal tab As Boolean = True)
         Dim g As DataGridView = cell.DataGridView
         g.CurrentCell = cell
         g.BeginEdit(True)
         g.EditingControl.Text = text
-        Press(g.EditingControl, Keys.Tab)
+        If tab Then Press(g.EditingControl, Keys.Tab)
     End Sub
 
     ''' <summary>Types a row on the grid's new-row line: a value for each field, in turn.</summary>
