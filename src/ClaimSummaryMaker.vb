@@ -65,7 +65,8 @@ Public Class ClaimSummaryMaker
         Dim UpperBound As Integer = ds34.Tables("ClaimSummary").Rows.Count
         Dim xNoList As New ArrayList
         Dim xMainList As New ArrayList
-        ' Seeds the previous-row values from row 0, which throws when no unmarked rows exist.
+        If UpperBound = 0 Then Exit Sub
+        ' Seeds the previous-row values from row 0.
         Dim Claim As String = ds34.Tables("ClaimSummary").Rows(0).Item("ClaimID")
         Dim Line As Integer = ds34.Tables("ClaimSummary").Rows(0).Item("FK_ClaimHeaderID")
         Dim InstanceNo As Integer = ds34.Tables("ClaimSummary").Rows(0).Item("InstanceNo")
@@ -90,6 +91,7 @@ Public Class ClaimSummaryMaker
             Claim = ds34.Tables("ClaimSummary").Rows(x).Item("ClaimID")
             Line = ds34.Tables("ClaimSummary").Rows(x).Item("FK_ClaimHeaderID")
         Next
+        xx.Add(Claim & "|" & Line & "|" & xlValue)
         For x = 0 To xx.Count - 2
             Value1 = xx.Item(x).ToString.Split("|")
             Value2 = xx.Item(x + 1).ToString.Split("|")
@@ -101,9 +103,8 @@ Public Class ClaimSummaryMaker
                 xds = New DataView(ds34.Tables("ClaimSummary"), "ClaimID  = '" & Value1(0) & "'", "TariffCode, FK_ClaimHeaderID", DataViewRowState.CurrentRows)
                 Dim xtarcode As String = ""
                 Dim xCount As Integer = xds.Count
-                ' xjVal has no initializer, so it keeps its value from the previous matching pair.
-                ' After a view with an odd row count it starts at 1, not 0.
-                Dim xjVal As Integer
+                ' xjVal starts at 0 for each matching pair.
+                Dim xjVal As Integer = 0
                 Dim xAction As Integer
                 For j = 0 To xCount - 1
                     xjVal += 1
@@ -111,9 +112,9 @@ Public Class ClaimSummaryMaker
                         Flag = False
                     End If
                     If j + 1 < xCount Then
-                        ' xtarcode is read one step ahead, from row j + 1, so at the next step it
-                        ' holds that step's own row code.
-                        xtarcode = xds.Item(j + 1).Item("TariffCode")
+                        ' xtarcode is read from row j, so at the next step it holds the previous
+                        ' row's code.
+                        xtarcode = xds.Item(j).Item("TariffCode")
                     End If
                     If xjVal = 2 Then
                         xjVal = 0
@@ -164,6 +165,7 @@ Public Class ClaimSummaryMaker
         Dim xClaim As String
         Dim xLine As Integer
         Dim xTar As String
+        If UpperBound = 0 Then Exit Sub
         xClaim = ds34.Tables("ClaimSummary").Rows(0).Item("ClaimID")
         xLine = ds34.Tables("ClaimSummary").Rows(0).Item("FK_ClaimHeaderID")
         ' MNS is applied to both the current and the next code, so they are compared in the same

@@ -145,6 +145,21 @@ Public Class ImportsTests
         Assert.AreEqual({claimID & " 0 8101 True", claimID & " 0 8109 False"}, s.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(2) & " " & r(4) & " " & (RenvaTro_Class.MNS(r(3)).Length = 6)).ToArray)
     End Sub
 
+    <Test>
+    Public Sub SameClaimDuplicationsMarkARepeatOfTheSameCodesSingleAndOfOtherCodesMulti()
+        Dim same As String = TestDb.Unique("C"), other As String = TestDb.Unique("C")
+        For Each r As String In {same & " 1 A", same & " 1 B", same & " 2 A", same & " 2 B", other & " 1 A", other & " 1 B", other & " 2 C", other & " 2 D"}
+            TestDb.Exec("INSERT INTO WH.ClaimSummary (ClaimID, FK_ClaimHeaderID, TariffCode, InstanceNo) VALUES (@p0, @p1, @p2, 0)", r.Split(" "c)(0), CLng(r.Split(" "c)(1)), r.Split(" "c)(2))
+        Next
+        main.ClaimSummaryToolStripMenuItem.PerformClick()
+        Using f = Application.OpenForms.OfType(Of ClaimSummaryMaker).Last, d As New Dialogs(DialogResult.OK)
+            f.Button4.PerformClick()
+            Assert.AreEqual("Done", d.Messages.Single)
+        End Using
+        Dim marks = TestDb.Table("SELECT DISTINCT ClaimID, FK_ClaimHeaderID, ExcludeType FROM WH.ClaimSummary WHERE ClaimID IN (@p0, @p1) AND ExcludeType IS NOT NULL", same, other)
+        CollectionAssert.AreEquivalent({same & " 2 SingleRep", other & " 2 MultiRep"}, marks.AsEnumerable.Select(Function(r) r(0) & " " & r(1) & " " & r(2)))
+    End Sub
+
     Private Shared Function NewMember() As Long
         Return Rnd.Next(100000000, Integer.MaxValue)
     End Function
