@@ -731,9 +731,10 @@ Friend Class RENVATRO_Main
                 Next
             End If
         Next
+        Dim conx As SqlConnection = Nothing
         Try
             Dim sSql As String = "Select * from ControlsToRoles Where SubMenuItem is Null"
-            Dim conx As New SqlConnection(My.MySettings.Default.conRENVATRO)
+            conx = New SqlConnection(My.MySettings.Default.conRENVATRO)
             Dim ds As New DataSet
             Dim da As New SqlDataAdapter(sSql, conx)
             da.Fill(ds, "MainItems")
@@ -786,8 +787,8 @@ Friend Class RENVATRO_Main
                 MsgBox("New menu items were found that are not included in the security system" & vbNewLine & sMessage)
                 sSql = "Insert into ControlstoRoles Values(99, "
                 'Loop through all main items
-                Dim sSubSql As String = "Insert into ControlstoRoles Values (0,"
-                Dim sSubSubSql As String = "Insert into ControlstoRoles Values (0,"
+                Dim sSubSql As String = "Insert into ControlstoRoles Values (99,"
+                Dim sSubSubSql As String = "Insert into ControlstoRoles Values (99,"
 
                 ' The adapters above open and close the connection themselves. ExecuteNonQuery
                 ' needs it open.
@@ -848,6 +849,8 @@ Friend Class RENVATRO_Main
         Catch ex As Exception
             ' Any exception raised in the block ends here, whatever its cause.
             MsgBox("Update of menu items did not happen due to connection errors")
+        Finally
+            If conx IsNot Nothing Then conx.Dispose()
         End Try
 
     End Sub
