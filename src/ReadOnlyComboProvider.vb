@@ -27,12 +27,16 @@ Public Class ReadOnlyComboProvider
     <Category("Read Only Combobox Provider")> Public Sub SetReadOnly(ByVal ctrl As Control, ByVal value As Boolean)
         ' Throws if ctrl is not a ComboBox; CanExtend limits the extender to combo boxes.
         Dim cbo As ComboBox = CType(ctrl, ComboBox)
+        Dim props As ComboBoxProperties = GetControlFromHashtable(ctrl)
         If value Then
+            If Not props.IsReadOnly AndAlso cbo.DropDownStyle <> ComboBoxStyle.Simple Then
+                props.OrigComboBoxStyle = cbo.DropDownStyle
+            End If
             cbo.DropDownStyle = ComboBoxStyle.Simple
-        Else
-            ' Restores the stored style, which stays DropDown unless SetOrigDropDownStyle ran
-            ' first.
-            cbo.DropDownStyle = GetControlFromHashtable(ctrl).OrigComboBoxStyle
+        ElseIf props.IsReadOnly Then
+            ' Restores the style stored when read-only was switched on, or the one set by
+            ' SetOrigDropDownStyle.
+            cbo.DropDownStyle = props.OrigComboBoxStyle
         End If
         GetControlFromHashtable(ctrl).IsReadOnly = value
 
