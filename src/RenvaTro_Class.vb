@@ -42,7 +42,7 @@ Public Class RenvaTro_Class
             Dim sin_SFX, sin_SFY As Single
 
             'If the screen resolution is not optimal, then just leave everything as it is
-            If CType(allScreens(0), Screen).Bounds.Height <> 1024 And _
+            If CType(allScreens(0), Screen).Bounds.Height <> 1024 Or _
                 CType(allScreens(0), Screen).Bounds.Width <> 1280 Then
 
                 'Assign the normal resolution variables
@@ -54,8 +54,8 @@ Public Class RenvaTro_Class
                 i_ActualResWidth = CType(allScreens(0), Screen).Bounds.Width
 
                 'Determine the resizing factor
-                sin_SFX = i_NormalResWidth / i_ActualResWidth
-                sin_SFY = i_NormalResHeight / i_ActualResHeight
+                sin_SFX = i_ActualResWidth / i_NormalResWidth
+                sin_SFY = i_ActualResHeight / i_NormalResHeight
 
                 If b_ResizeForm = True Then
                     'Reposition the form
@@ -232,7 +232,7 @@ Public Class RenvaTro_Class
     ''' back in the current culture's date format.
     ''' </summary>
     Public Shared Function MNDate(ByVal o As Object, Optional ByVal xDefault As String = "01/01/2010") As String
-        Return If(String.IsNullOrEmpty(CStr(o)), xDefault, CStr(CDate(o)))
+        Return If(IsDBNull(o) OrElse String.IsNullOrEmpty(CStr(o)), xDefault, CStr(CDate(o)))
     End Function
 
     ''' <summary>
@@ -399,6 +399,7 @@ Public Class RenvaTro_Class
                             "AND Len(bErr) = 0 order by PA_Number,FK_MemberDetailID,tTariffCode,dServIN"
         Dim da As SqlClient.SqlDataAdapter, con As System.Data.SqlClient.SqlConnection = New SqlClient.SqlConnection(My.Settings.conRENVATRO)
         con.Open()
+        Try
         da = New SqlClient.SqlDataAdapter(sql, con)
         Dim cbPA As New SqlClient.SqlCommandBuilder(da)
         da.Fill(ds, "tblPADetail")
@@ -428,14 +429,14 @@ Public Class RenvaTro_Class
             End If
             Dim DateString As String
             ' The CONVERT style used for every date string in this loop follows the current
-            ' culture's short date pattern: 102 when the pattern starts with M, 103 otherwise. The
+            ' culture's short date pattern: 101 when the pattern starts with M, 103 otherwise. The
             ' strings sent are built with CStr and ToShortDateString in that same culture, so both
             ' sides must change together.
             Dim DateVal As Integer = 103
 
             DateString = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
             If DateString.ToLower.StartsWith("m") Then
-                DateVal = 102
+                DateVal = 101
             End If
 
             sql = "SELECT [id],[FK_HeaderID],[dServIn],[tTariffCode],[nUnits],[tAuthCode],[FK_MemberDetailID], tToothNo" & _
@@ -488,6 +489,7 @@ Public Class RenvaTro_Class
                                     End If
                                 Next
                             End If
+                            If Len(qMT) = 0 Then xql_Insert = False
                         Next
                         If Len(qMT) = 0 Then xql_Insert = False
                     End If
@@ -536,7 +538,9 @@ Public Class RenvaTro_Class
         Catch ex As Exception
         End Try
 
+        Finally
         con.Close()
+        End Try
 
     End Sub
 
@@ -551,6 +555,7 @@ Public Class RenvaTro_Class
                             "order by tAuth,FK_MemberID"
         Dim da As SqlClient.SqlDataAdapter, con As System.Data.SqlClient.SqlConnection = New SqlClient.SqlConnection(My.Settings.conRENVATRO)
         con.Open()
+        Try
         da = New SqlClient.SqlDataAdapter(sql, con)
         Dim cmd As System.Data.SqlClient.SqlCommandBuilder
         da.FillSchema(ds, SchemaType.Source, "tblMemOrthodontics")
@@ -570,6 +575,9 @@ Public Class RenvaTro_Class
         cmd = New System.Data.SqlClient.SqlCommandBuilder(da)
         da.Update(ds, "tblOrthoDetail")
         MsgBox("SQL Server updated successfully" & vbCr & "Check Server explorer to see changes")
+        Finally
+        con.Close()
+        End Try
     End Sub
 
 End Class
