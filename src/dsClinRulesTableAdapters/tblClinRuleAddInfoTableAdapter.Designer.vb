@@ -329,7 +329,7 @@ Namespace dsClinRulesTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
-        Public Overloads Overridable Function Update(ByVal fk_ClinRuleID As Long, ByVal fk_TariffID As Long, ByVal nQty As Global.System.Nullable(Of Long), ByVal tStatus As String, ByVal tType As String, ByVal Original_id As Long, ByVal Original_fk_ClinRuleID As Long, ByVal Original_fk_TariffID As Long, ByVal Original_nQty As Global.System.Nullable(Of Long), ByVal Original_tStatus As String, ByVal Original_tType As String, ByVal id As Integer) As Integer
+        Public Overloads Overridable Function Update(ByVal fk_ClinRuleID As Long, ByVal fk_TariffID As Long, ByVal nQty As Global.System.Nullable(Of Long), ByVal tStatus As String, ByVal tType As String, ByVal Original_id As Long, ByVal Original_fk_ClinRuleID As Long, ByVal Original_fk_TariffID As Long, ByVal Original_nQty As Global.System.Nullable(Of Long), ByVal Original_tStatus As String, ByVal Original_tType As String, ByVal id As Long) As Integer
             Me.Adapter.UpdateCommand.Parameters(0).Value = CType(fk_ClinRuleID,Long)
             Me.Adapter.UpdateCommand.Parameters(1).Value = CType(fk_TariffID,Long)
             If (nQty.HasValue = true) Then
@@ -371,7 +371,7 @@ Namespace dsClinRulesTableAdapters
                 Me.Adapter.UpdateCommand.Parameters(12).Value = CType(0,Object)
                 Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Original_tType,String)
             End If
-            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(id,Integer)
+            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(id,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -392,7 +392,7 @@ Namespace dsClinRulesTableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
         Public Overloads Overridable Function Update(ByVal fk_ClinRuleID As Long, ByVal fk_TariffID As Long, ByVal nQty As Global.System.Nullable(Of Long), ByVal tStatus As String, ByVal tType As String, ByVal Original_id As Long, ByVal Original_fk_ClinRuleID As Long, ByVal Original_fk_TariffID As Long, ByVal Original_nQty As Global.System.Nullable(Of Long), ByVal Original_tStatus As String, ByVal Original_tType As String) As Integer
-            Return Me.Update(fk_ClinRuleID, fk_TariffID, nQty, tStatus, tType, Original_id, Original_fk_ClinRuleID, Original_fk_TariffID, Original_nQty, Original_tStatus, Original_tType, CType(Original_id,Integer))
+            Return Me.Update(fk_ClinRuleID, fk_TariffID, nQty, tStatus, tType, Original_id, Original_fk_ClinRuleID, Original_fk_TariffID, Original_nQty, Original_tStatus, Original_tType, Original_id)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
