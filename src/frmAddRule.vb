@@ -93,7 +93,7 @@ Public Class frmAddRule
                 Clipboard.SetDataObject(String.Join(vbCrLf, DataGridView1.SelectedRows.Cast(Of DataGridViewRow).OrderBy(Function(r) r.Index).Select(Function(r) String.Join(vbTab, r.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Select(Function(c) c.FormattedValue)))), True)
             Next
         Catch ex As Exception
-
+            MsgBox("A copy error ocurred with the following message: " & ex.Message)
         End Try
     End Sub
 
@@ -110,9 +110,10 @@ Public Class frmAddRule
         Dim errorMessage As String = String.Empty
         Dim iVisible As String
 
+        Try
         For i As Integer = 0 To lines.Length - 1
             ' Blank lines are skipped without moving to the next row.
-            If lines(i) <> "" Then
+            If lines(i).TrimStart(ControlChars.Lf) <> "" Then
                 cells = lines(i).Split(Chr(Keys.Tab))
                 Dim cIndex As Integer = colIndex
 
@@ -148,7 +149,6 @@ Public Class frmAddRule
             End If
         Next
 
-        Try
         Catch ex As Exception
             ' Catch errors from cell edit validations. 
             MsgBox("An paste error ocurred with the following message: " & ex.Message.ToUpper & ex.StackTrace)
@@ -230,7 +230,7 @@ Public Class frmAddRule
     End Sub
 
     ''' <summary>
-    ''' New rows are inserted only when the grid row is dirty and has no row error text.
+    ''' New rows are inserted only when the grid row is dirty and has no row or active date error text.
     ''' </summary>
     Private Sub DataGridView1_RowValidating1(sender As System.Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.RowValidating
         Dim currentrow As DataRow = DirectCast(Me.rdBindingSource.Current, DataRowView).Row
@@ -240,7 +240,7 @@ Public Class frmAddRule
         If rd_rwState.ToString = "Added" Or rd_rwState = DataRowState.Detached Then
             Dim aa As String = currentrow.ToString
             If dgcol Then
-                If DataGridView1.CurrentRow.ErrorText = "" Then
+                If DataGridView1.CurrentRow.ErrorText = "" AndAlso DataGridView1.CurrentRow.Cells(11).ErrorText = "" Then
                     rdBindingSource.EndEdit()
                     Try
                         Dim xtbRuleCode As String = currentrow.Item("tbRuleCode")
@@ -273,10 +273,10 @@ Public Class frmAddRule
                         ' being sent through the Modified update in RowValidated.
                         currentrow.AcceptChanges()
                         currentrow.AcceptChanges()
+                        MsgBox("Copied record saved")
                     Catch ex As DataException
                         MsgBox("Ooops - " & ex.Message.ToUpper)
                     End Try
-                    MsgBox("Copied record saved")
                 Else
                     MsgBox("Copied record will only be saved once errors has been corrected")
                 End If
