@@ -160,7 +160,7 @@ Public Class frmClinRuleValidation
 
     ''' <summary>
     ''' Writes one error row for a claim detail. Existing rows for the same detail and code are
-    ''' deleted only when there are two or more. With one existing row, the insert leaves two. nQty
+    ''' deleted first, so only the new row remains. nQty
     ''' is always 0, and the row is stamped with the current time, user and machine.
     ''' </summary>
     Private Sub UpdateByDetailID(ByVal xID As Integer, ByVal xErr As String, _
@@ -189,7 +189,7 @@ Public Class frmClinRuleValidation
 
         xCount = dst2.Tables(0).Rows.Count
 
-        If xCount > 1 Then
+        If xCount > 0 Then
             TblClaimErrTableAdapter1.DeleteByID_Err(xID, xErr)
         End If
 
@@ -267,7 +267,8 @@ Public Class frmClinRuleValidation
 
                 Return "SELECT TOP (100) PERCENT dbo.tblClaimDetail.id, FK_HeaderID, nLineNo, tDepNo, dServIn, dbo.tblClaimDetail.tTariffCode, nDepAge, " & _
                         "dDepBirthdate, tError_Clinical, ImportBatchDescriptor, tCRType, tParm1, tParm2 " & _
-                        "FROM  dbo.tblClaimDetail LEFT OUTER JOIN " & _
+                        "FROM  dbo.tblClaimDetail INNER JOIN " & _
+                        "dbo.tblClaimHeader ON dbo.tblClaimDetail.FK_HeaderID = dbo.tblClaimHeader.id LEFT OUTER JOIN " & _
                         "dbo.tblClinRule ON dbo.tblClaimDetail.tTariffCode = dbo.tblClinRule.tTariffCode  " & _
                         "Where dbo.tblClaimHeader.tBatchNo = '" & Replace(varBatchNo, "'", "''") & "' AND (dbo.tblClinRule.tCRType = N'" & Replace(xParm0, "'", "''") & "')" & CleanStr & _
                         " ORDER BY dbo.tblClaimDetail.tTariffCode"
@@ -278,7 +279,8 @@ Public Class frmClinRuleValidation
 
                 Return "SELECT TOP (100) PERCENT dbo.tblClaimDetail.id, FK_HeaderID, nLineNo, tDepNo, dServIn, dbo.tblClaimDetail.tTariffCode, nDepAge, dDepBirthdate, " & _
                         "tError_Clinical, ImportBatchDescriptor, tCRType, tParm1, tParm2 " & _
-                        "FROM  dbo.tblClaimDetail LEFT OUTER JOIN " & _
+                        "FROM  dbo.tblClaimDetail INNER JOIN " & _
+                        "dbo.tblClaimHeader ON dbo.tblClaimDetail.FK_HeaderID = dbo.tblClaimHeader.id LEFT OUTER JOIN " & _
                         "dbo.tblClinRule ON dbo.tblClaimDetail.tTariffCode = dbo.tblClinRule.tTariffCode  " & _
                         "Where dbo.tblClaimHeader.tBatchNo = '" & Replace(varBatchNo, "'", "''") & "' AND (dbo.tblClinRule.tCRType = N'" & Replace(xParm0, "'", "''") & "')" & CleanStr & _
                         " ORDER BY dbo.tblClaimDetail.tTariffCode"
@@ -311,13 +313,13 @@ Public Class frmClinRuleValidation
         Me.LstDistinctGenClaimSchemeTableAdapter1.Fill(Me.DsClinRules1.lstDistinctGenClaimScheme)
 
         Dim nowYear As String
-        ' Defaults the range to the whole current year. The strings are parsed by CDate under the
-        ' current culture.
+        ' Defaults the range to the whole current year. The strings are parsed with the
+        ' invariant culture.
         nowYear = Year(Now()).ToString
         Dim strDateFrom = "1-Jan-" & nowYear
         Dim strDateTo = "31-Dec-" & nowYear
-        DateTimePicker1.Value = CDate(strDateFrom)
-        DateTimePicker2.Value = CDate(strDateTo)
+        DateTimePicker1.Value = Date.ParseExact(strDateFrom, "d-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        DateTimePicker2.Value = Date.ParseExact(strDateTo, "d-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
     End Sub
 
