@@ -76,7 +76,7 @@ Public Class frmDashboard
                     row.HeaderCell.Value = "OK"
                     row.HeaderCell.Style.BackColor = Color.Yellow
                 Case Is >= 2
-                    row.HeaderCell.Value = "OK"
+                    row.HeaderCell.Value = "Overdue"
                     row.HeaderCell.Style.BackColor = Color.Red
             End Select
 
@@ -113,6 +113,7 @@ Public Class frmDashboard
         ' Month has no zero padding, so months 1 to 9 add one digit and 10 to 12 add two.
         Dim strDate As String = Year(Date.Today).ToString & Month(Date.Today).ToString
         Dim i, j, col As Integer
+        Try
         With xlApp
             'add a workbook with one sheet only
             .SheetsInNewWorkbook = 1
@@ -148,8 +149,14 @@ Public Class frmDashboard
             .Application.DisplayAlerts = False
             .ActiveCell.Worksheet.SaveAs(strPath & "\" & "MemberShipNumbers_" & strDate & ".xlsx")
             .Workbooks.Close()
-            .Quit()
         End With
+        Finally
+            xlApp.DisplayAlerts = False
+            xlApp.Quit()
+            xlApp = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+        End Try
         Me.Cursor = Cursors.Arrow
         MessageBox.Show("Membership numbers was exported and saved as " & strPath & "\" & "MemberShipNumbers_" & strDate & ".xlsx")
     End Sub
