@@ -6,6 +6,7 @@ Public Class frmFind
 
     Private Sub Select_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Select_Button.Click
         Dim CurrentRow As DataGridViewRow = DataGridView1.CurrentRow
+        If CurrentRow Is Nothing Then Exit Sub
         ' Column 0 is Claim No, bound to id; moving grid columns changes what gets stored.
         ClaimVariables.xClaimID = CInt(CurrentRow.Cells(0).Value)
 
