@@ -2,6 +2,7 @@ Public Class frmFindHCP
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         Dim row As DataGridViewRow = DataGridView1.CurrentRow
+        If row Is Nothing Then Exit Sub
 
         ' Cell indexes follow the designer's column order (5 practice, 3 hidden id); user column
         ' dragging changes only display order, but reordering designer columns breaks this.
