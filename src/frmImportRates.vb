@@ -13,6 +13,7 @@ Public Class frmImportRates
         Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
         Dim rng As Microsoft.Office.Interop.Excel.Range
 
+        Try
         'Open the spreadsheet file -  here we get only one midentified file.
         oBooks = oExcel.Workbooks
         oBook = oBooks.Open(TextBox1.Text)
@@ -30,16 +31,16 @@ Public Class frmImportRates
         xCounter2 = 0
 
         ' Rows 1 and 2 are skipped as headers. The row count comes from the used range of the
-        ' sheet named "sheet1", but cells are read from the first worksheet by position.
+        ' sheet named "sheet1", and cells are read from the same sheet.
         For myCount = 3 To rng.Rows.Count Step 1
             'while there is new data evaluates
-            myTariff = oBook.Worksheets(1).cells(myCount, 1).value
+            myTariff = oSheet.Cells(myCount, 1).Value
             ' TextBox3 must hold a column number; CInt throws on blank or non-numeric text.
-            myRate = oBook.Worksheets(1).cells(myCount, CInt(TextBox3.Text)).value
+            myRate = oSheet.Cells(myCount, CInt(TextBox3.Text)).Value
             If TextBox5.Text = "" Then
                 myUnit = 0
             Else
-                myUnit = oBook.Worksheets(1).cells(myCount, CInt(TextBox5.Text)).value
+                myUnit = oSheet.Cells(myCount, CInt(TextBox5.Text)).Value
             End If
             ' A blank cell converts to 0, so rows with an empty, zero or negative rate are
             ' skipped.
@@ -52,7 +53,10 @@ Public Class frmImportRates
         'CLEANING UP
         DsTariffAdd1.AcceptChanges()
         DsTariffAdd1.Dispose()
-        oBook.Close()
+        Finally
+            If oBook IsNot Nothing Then oBook.Close()
+            oExcel.Quit()
+        End Try
         MsgBox(xCounter & " records added  -  and " & xCounter2 & " records modified")
     End Sub
     Private Sub CheckRates(ByVal xTariff As String, ByVal xRate As Decimal, ByVal xUnits As Decimal)
@@ -66,14 +70,14 @@ Public Class frmImportRates
 
         myRowCount = DsTariffAdd1.tblTariff.Count
         If myRowCount > 0 Then
-            ' The old rate and units come from the last matching row. The update below writes to
+            ' The old rate and units come from row 0. The update below writes to
             ' row 0.
-            oldRate = DsTariffAdd1.tblTariff.Rows(myRowCount - 1).Item("nTariffNHRPLAmt")
-            oldUnits = DsTariffAdd1.tblTariff.Rows(myRowCount - 1).Item("nTariffUnit")
+            oldRate = DsTariffAdd1.tblTariff.Rows(0).Item("nTariffNHRPLAmt")
+            oldUnits = DsTariffAdd1.tblTariff.Rows(0).Item("nTariffUnit")
         End If
 
         ' With no match, a new row copies its description, flags and rule keys from an existing
-        ' row of the same tariff code. If the code is in no row at all, index -1 throws.
+        ' row of the same tariff code. If the code is in no row at all, it is skipped.
         If myRowCount = 0 Then
             'record does not exist. Add New
             Dim tTariffDesc As String
@@ -83,6 +87,7 @@ Public Class frmImportRates
             TblTariffTableAdapter1.FillByDistinctTariff(DsTariffAdd1.tblTariff, xTariff)
 
             myRowCount = DsTariffAdd1.tblTariff.Rows.Count
+            If myRowCount = 0 Then Exit Sub
             tTariffDesc = DsTariffAdd1.tblTariff.Rows(myRowCount - 1).Item("tTariffDesc")
 
             Dim nTariffUnit As Decimal
@@ -118,11 +123,11 @@ Public Class frmImportRates
             xCounter = xCounter + 1
         Else
             'record exists - check rate and units
-            If Not xRate = oldRate Or Not xUnits = oldUnits Then
-                ' The units are written as read, so a blank units column sets nTariffUnit to 0. It
-                ' also counts as a change whenever the old units were not 0.
+            If Not xRate = oldRate Or (Not xUnits = 0 And Not xUnits = oldUnits) Then
+                ' A units value of 0 keeps the existing nTariffUnit and does not count as a
+                ' change.
                 DsTariffAdd1.tblTariff.Rows(0).Item("nTariffNHRPLAmt") = xRate
-                DsTariffAdd1.tblTariff.Rows(0).Item("nTariffUnit") = xUnits
+                If Not xUnits = 0 Then DsTariffAdd1.tblTariff.Rows(0).Item("nTariffUnit") = xUnits
                 TblTariffTableAdapter1.Update(DsTariffAdd1.tblTariff)
                 xCounter2 = xCounter2 + 1
             Else
@@ -157,13 +162,12 @@ Public Class frmImportRates
         For i = 0 To myRowCount - 1 Step 1
             'while there is new data evaluates
             DsTariffAdd1.tblTariff.Rows(i).Item("tTariffFeeStructure") = xType
-            ' xCounter grows once per row and once more per call. Two tariffs with 3 rows each
-            ' show 8.
+            ' xCounter grows once per row; xCounter2 grows once per call.
             xCounter = xCounter + 1
             'NO date check needed
         Next
         TblTariffTableAdapter1.Update(DsTariffAdd1.tblTariff)
-        xCounter = xCounter + 1
+        xCounter2 = xCounter2 + 1
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim oExcel As Object = New Microsoft.Office.Interop.Excel.Application
@@ -172,6 +176,7 @@ Public Class frmImportRates
         Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
         Dim rng As Microsoft.Office.Interop.Excel.Range
 
+        Try
         'Open the spreadsheet file -  here we get only one midentified file.
         oBooks = oExcel.Workbooks
         oBook = oBooks.Open(TextBox1.Text)
@@ -187,10 +192,10 @@ Public Class frmImportRates
         xCounter2 = 0
         For myCount = 3 To rng.Rows.Count Step 1
             'while there is new data evaluates
-            myTariff = oBook.Worksheets(1).cells(myCount, 1).value
+            myTariff = oSheet.Cells(myCount, 1).Value
             ' The fee structure is always read from column 13. Blank cells give Len 0 and are
             ' skipped.
-            myFees = oBook.Worksheets(1).cells(myCount, 13).value
+            myFees = oSheet.Cells(myCount, 13).Value
             If Len(myFees) > 0 Then
                 CheckDentistryType(myTariff, myFees)
             End If
@@ -202,7 +207,10 @@ Public Class frmImportRates
         'CLEANING UP
         DsTariffAdd1.AcceptChanges()
         DsTariffAdd1.Dispose()
-        oBook.Close()
+        Finally
+            If oBook IsNot Nothing Then oBook.Close()
+            oExcel.Quit()
+        End Try
         MsgBox(xCounter & " records added  -  and " & xCounter2 & " records modified")
     End Sub
 

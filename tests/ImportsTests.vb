@@ -69,15 +69,21 @@ Public Class ImportsTests
     <Test>
     Public Sub RatesSpreadsheetUpdatesAndAddsTariffsOfThePracticeType()
         Dim code1 As String = CStr(Rnd.Next(10000000, 99999999)), code2 As String = CStr(Rnd.Next(10000000, 99999999)), type As String = TestDb.Unique("p")
+        Dim code3 As String = CStr(Rnd.Next(10000000, 99999999))
         Tariff(code1, type, 10)
         Tariff(code2, "other", 20)
+        Tariff(code3, type, 35)
         Dim file As String = IO.Path.Combine(Folder("IncomingFiles"), TestDb.Unique("rates") & ".xlsx")
         Using wb As New ClosedXML.Excel.XLWorkbook
+            wb.Worksheets.Add("Notes")
             Dim s = wb.Worksheets.Add("Sheet1")
             s.Cell(1, 1).Value = "Rates" : s.Cell(2, 1).Value = "Code" : s.Cell(2, 2).Value = "Rate" : s.Cell(2, 3).Value = "Units"
             s.Cell(3, 1).Value = code1 : s.Cell(3, 2).Value = 123.45 : s.Cell(3, 3).Value = 2
             s.Cell(4, 1).Value = code2 : s.Cell(4, 2).Value = 50
             s.Cell(5, 1).Value = code2 : s.Cell(5, 2).Value = 0
+            ' Blank units keep a tariff's units; a code in no tariff at all is passed over.
+            s.Cell(6, 1).Value = code3 : s.Cell(6, 2).Value = 30
+            s.Cell(7, 1).Value = TestDb.Unique("") : s.Cell(7, 2).Value = 40
             wb.SaveAs(file)
         End Using
         ' Tariffs > Add / Copy > Import rates...
@@ -88,12 +94,13 @@ Public Class ImportsTests
         Using f = Application.OpenForms.OfType(Of frmImportRates).Last, d As New Dialogs(DialogResult.OK)
             f.TextBox1.Text = file : f.TextBox2.Text = type : f.TextBox3.Text = "2" : f.TextBox5.Text = "3"
             f.Button1.PerformClick()
-            Assert.AreEqual("1 records added  -  and 1 records modified", d.Messages.Single)
+            Assert.AreEqual("1 records added  -  and 2 records modified", d.Messages.Single)
         End Using
         Dim t = TestDb.Table("SELECT tTariffCode, nTariffNHRPLAmt, nTariffUnit, dInActiveDate FROM tblTariff WHERE FK_id_Dicipline = @p0 ORDER BY nTariffNHRPLAmt", type)
-        Assert.AreEqual(2, t.Rows.Count)
-        Assert.AreEqual({code2, "50.00", "1.00", "2009-12-31"}, {t.Rows(0)(0), CDec(t.Rows(0)(1)).ToString("0.00"), CDec(t.Rows(0)(2)).ToString("0.00"), CDate(t.Rows(0)(3)).ToString("yyyy-MM-dd")})
-        Assert.AreEqual({code1, "123.45", "2.00"}, {t.Rows(1)(0), CDec(t.Rows(1)(1)).ToString("0.00"), CDec(t.Rows(1)(2)).ToString("0.00")})
+        Assert.AreEqual(3, t.Rows.Count)
+        Assert.AreEqual({code3, "30.00", "1.00"}, {t.Rows(0)(0), CDec(t.Rows(0)(1)).ToString("0.00"), CDec(t.Rows(0)(2)).ToString("0.00")})
+        Assert.AreEqual({code2, "50.00", "1.00", "2009-12-31"}, {t.Rows(1)(0), CDec(t.Rows(1)(1)).ToString("0.00"), CDec(t.Rows(1)(2)).ToString("0.00"), CDate(t.Rows(1)(3)).ToString("yyyy-MM-dd")})
+        Assert.AreEqual({code1, "123.45", "2.00"}, {t.Rows(2)(0), CDec(t.Rows(2)(1)).ToString("0.00"), CDec(t.Rows(2)(2)).ToString("0.00")})
     End Sub
 
     <Test>
