@@ -15,6 +15,7 @@ Public Class frmLabPrtocol
         Dim strTariffcode As String
 
         drv = bs_LabDistinct.Current
+        If drv Is Nothing Then Return
         dr = drv.Row
         strTariffcode = dr.tTariffCode
         ' Single quotes are doubled so a tariff code containing an apostrophe still forms a valid
