@@ -137,11 +137,10 @@ Partial Public Class frmMember
 
                 If Len(TextBox2.Text) > 0 Then
                     If Len(fSrting) = 0 Then
-                        ' The tariff value goes in unquoted, while the tooth number below is
-                        ' quoted as text.
-                        fSrting = "tTariffCode = " & TextBox2.Text
+                        ' The tariff value is quoted as text, like the tooth number below.
+                        fSrting = "tTariffCode = '" & TextBox2.Text.Replace("'", "''") & "'"
                     Else
-                        fSrting = fSrting & " AND tTariffCode = " & TextBox2.Text
+                        fSrting = fSrting & " AND tTariffCode = '" & TextBox2.Text.Replace("'", "''") & "'"
                     End If
                 End If
 
