@@ -19,7 +19,7 @@ Public Class frmSchemeLimit
 
             FillSchemeCombo()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub FillSchemeCombo()
@@ -35,17 +35,19 @@ Public Class frmSchemeLimit
         ComboBox1.DataSource = ds.Tables(0)
         ComboBox1.DisplayMember = "tSchemeName"
         ComboBox1.ValueMember = "tSchemeCode"
-        ' Needs at least two schemes, or this throws and the empty Catch in Load hides it. Setting
-        ' the index in code does not raise SelectionChangeCommitted, so the grid stays unfiltered
-        ' until the user picks a scheme.
-        ComboBox1.SelectedIndex = 1
+        ' Setting the index in code does not raise SelectionChangeCommitted, so the grid is
+        ' filtered here for the scheme shown.
+        ComboBox1.SelectedIndex = Math.Min(1, ComboBox1.Items.Count - 1)
+        If ComboBox1.SelectedIndex >= 0 Then
+            TblSchemeLimitBindingSource.Filter = "tSchemeCode = '" & CType(ComboBox1.SelectedValue, String).Replace("'", "''") & "'"
+        End If
     End Sub
 
     Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
         TblSchemeLimitBindingSource.Filter = "tSchemeCode = -1"
         Dim SchemeCode As String
         SchemeCode = CType(ComboBox1.SelectedValue, String)
-        TblSchemeLimitBindingSource.Filter = "tSchemeCode = " & SchemeCode
+        TblSchemeLimitBindingSource.Filter = "tSchemeCode = '" & SchemeCode.Replace("'", "''") & "'"
 
     End Sub
     Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
@@ -61,8 +63,7 @@ Public Class frmSchemeLimit
             Dim actDelete As MsgBoxResult
             actDelete = MsgBox("This record will be deleted.  Are you sure?", MsgBoxStyle.OkCancel)
             If actDelete = MsgBoxResult.Ok Then
-                TblSchemeLimitTableAdapter1.Update(DsSchemeLimit1.tblSchemeLimit)
-                MsgBox("Deleted")
+                ' The row is saved in UserDeletedRow once the grid has removed it.
             Else
                 DataGridView1.CurrentRow.ErrorText = "Dont delete"
 
@@ -86,7 +87,7 @@ Public Class frmSchemeLimit
 
         Dim i As Integer
         Dim strSchemeCode As String
-        strSchemeCode = DataGridView1.CurrentRow.Cells("tSchemeCode").Value
+        strSchemeCode = RenvaTro_Class.MNS(DataGridView1.CurrentRow.Cells("tSchemeCode").Value)
         Dim strFundFound As String
         strFundFound = String.Empty
         For i = 0 To ds.Tables(0).Rows.Count - 1
@@ -107,7 +108,7 @@ Public Class frmSchemeLimit
         If Not String.IsNullOrEmpty(strFundFound) Or strFundFound = "OK" Then
             strFundFound = String.Empty
             Dim strOptionCode As String
-            strOptionCode = DataGridView1.CurrentRow.Cells("OptionCode").Value
+            strOptionCode = RenvaTro_Class.MNS(DataGridView1.CurrentRow.Cells("OptionCode").Value)
             With Me.TblSchemeTableTableAdapter1
                 ' Refilled on every check. A matching option also resets FK_SchemeID, so the
                 ' parent key follows the option typed in.
@@ -136,7 +137,7 @@ Public Class frmSchemeLimit
         If Not String.IsNullOrEmpty(strFundFound) Or strFundFound = "OK" Then
             strFundFound = String.Empty
             Dim strTariffCode As String
-            strTariffCode = DataGridView1.CurrentRow.Cells("dgv_tTariffCode").Value
+            strTariffCode = RenvaTro_Class.MNS(DataGridView1.CurrentRow.Cells("dgv_tTariffCode").Value)
             LstDistinctTariffTableAdapter1.Fill(Me.DsSchemeLimit1.lstDistinctTariff)
             For i = 0 To DsSchemeLimit1.lstDistinctTariff.Rows.Count - 1
 
@@ -246,6 +247,11 @@ Public Class frmSchemeLimit
             DataGridView1.CurrentRow.ErrorText = ""
 
         End If
+    End Sub
+
+    Private Sub DataGridView1_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserDeletedRow
+        TblSchemeLimitTableAdapter1.Update(DsSchemeLimit1.tblSchemeLimit)
+        MsgBox("Deleted")
     End Sub
 
 End Class
