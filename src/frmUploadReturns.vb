@@ -144,7 +144,7 @@ Public Class frmUploadReturns
         Dim path As String = xFile
         Dim i As Integer, y As Integer
         Try
-            Dim objReader As New StreamReader(path)
+            Using objReader As New StreamReader(path)
             Do
                 xString = objReader.ReadLine
                 If xString Is Nothing Then Exit Do
@@ -167,6 +167,7 @@ Public Class frmUploadReturns
                 End If
             Loop Until xString Is Nothing = True Or xEndFileFound = True
             objReader.Close()
+            End Using
             If xEndFileFound = True Then
                 If xTotalArray(3) = xClaimTotal And y = xTotalArray(2) Then
                     xFileOK = True
@@ -181,6 +182,7 @@ Public Class frmUploadReturns
         Catch ex As Exception
             WriteErrorLog("Error in file " & xFile & " at line number " & i & " Text Reader error" & Chr(13) & Chr(10) & xString & Chr(13) & Chr(10) & ex.Message.ToString)
             dbMessage = "Text reader error - " & xString & ex.Message
+            xFileOK = False
         End Try
     End Sub
     Public Shared Sub CreateCleanFile(ByVal xString As String, ByVal xOriginalFile As String)
@@ -239,6 +241,7 @@ Public Class frmUploadReturns
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
 
 
