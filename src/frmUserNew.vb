@@ -8,13 +8,13 @@ Public Class frmUserNew
     Private prng As New System.Security.Cryptography.RNGCryptoServiceProvider() 'random number generator
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Me.Tag = "" Then
+            Dim newUser As System.Data.SqlClient.SqlConnection = Nothing
             Try
                 If Len(TextBox2.Text) = 0 Then
                     MsgBox("The password can not be blank")
                     Exit Sub
                 End If
                 Dim newGuid As System.Guid = System.Guid.NewGuid()
-                Dim newUser As System.Data.SqlClient.SqlConnection
                 newUser = New System.Data.SqlClient.SqlConnection(My.Settings.conRENVATRO)
                 Dim UserBuilder As String
                 UserBuilder = "INSERT INTO [Users] VALUES (@username, @password, @userguid, @Status, @dbServer, @NewPwd)"
@@ -48,6 +48,7 @@ Public Class frmUserNew
                 UserCommand.Parameters.AddWithValue("@Status", xStatus)
                 UserCommand.Parameters.AddWithValue("@dbServer", ComboBox2.SelectedItem.ToString)
 
+                UserCommand.Transaction = newUser.BeginTransaction()
                 UserCommand.ExecuteNonQuery()
 
                 'Now create the sql user attached to this new login
@@ -58,12 +59,15 @@ Public Class frmUserNew
                 UserCommand.Parameters.Clear()
                 UserCommand.CommandText = UserBuilder
                 UserCommand.ExecuteNonQuery()
+                UserCommand.Transaction.Commit()
                 newUser.Close()
                 MsgBox("User " & TextBox1.Text & " was created")
                 Me.Close()
             Catch ex As Exception
                 MsgBox("Could not create user " & TextBox1.Text & " because of the following error - " & ex.Message)
                 Me.Close()
+            Finally
+                If newUser IsNot Nothing Then newUser.Dispose()
             End Try
         ElseIf Me.Tag = "edit" Then
             Dim RUSConnection As New SqlConnection(My.Settings.conRENVATRO)
@@ -192,6 +196,7 @@ Public Class frmUserNew
         Dim DELETEConnectionString As New SqlConnection(My.Settings.conRENVATRO)
         Dim DELETECommand As New SqlCommand(sqlDELETE, DELETEConnectionString)
         DELETECommand.Parameters.AddWithValue("@name", cmb_Users.Text)
+        Try
         DELETEConnectionString.Open()
         DELETECommand.ExecuteNonQuery()
         Dim principalName As String = My.Computer.Name & "\" & Convert.ToString(cmb_Users.SelectedValue)
@@ -201,6 +206,9 @@ Public Class frmUserNew
         DELETECommand.CommandText = sqlDELETE
         DELETECommand.ExecuteNonQuery()
         DELETEConnectionString.Close()
+        Finally
+            DELETEConnectionString.Dispose()
+        End Try
         MsgBox("User deleted")
         LoadUsers()
     End Sub
