@@ -3,6 +3,7 @@ Public Class frmFindMember
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim x As DataGridViewRow
         x = DataGridView1.CurrentRow
+        If x Is Nothing Then Exit Sub
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' Cells(0) is the hidden id column, first in the grid's columns; reordering them changes
         ' the returned value.
