@@ -47,7 +47,20 @@ Public Class RowValidatingDataGridView
     End Function
 
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        If OnMono AndAlso e.KeyCode = Keys.Delete AndAlso AllowUserToDeleteRows AndAlso SelectedRows.Count > 0 Then Return DeleteSelectedRows()
         Return KeepNewRow() AndAlso MyBase.ProcessDataGridViewKey(e)
+    End Function
+
+    ''' <summary>Mono's Delete key removes the selected rows without raising UserDeletingRow (whose Cancel keeps the row) and UserDeletedRow: here it raises both, as Windows does.</summary>
+    Private Function DeleteSelectedRows() As Boolean
+        For Each row As DataGridViewRow In SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+            Dim ask As New DataGridViewRowCancelEventArgs(row)
+            OnUserDeletingRow(ask)
+            If ask.Cancel Then Continue For
+            BindingContext(DataSource, DataMember).RemoveAt(row.Index)
+            OnUserDeletedRow(New DataGridViewRowEventArgs(row))
+        Next
+        Return True
     End Function
 
     ''' <summary>Mono raises Enter again each time its own editing control takes or gives back the focus: once until Leave.</summary>

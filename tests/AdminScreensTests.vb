@@ -163,6 +163,21 @@ Public Class AdminScreensTests
     End Sub
 
     <Test>
+    Public Sub SchemeLimitOpensOnTheSchemeShownAndDeletesARowWithTheDeleteKey()
+        Dim scheme As String = NewSchemeLimit()
+        Using f = Open(Of frmSchemeLimit)(main.SchemeImitationManagementToolStripMenuItem)
+            Dim shown As String = CStr(f.ComboBox1.SelectedValue)
+            Assert.IsTrue(f.DataGridView1.Rows.Cast(Of DataGridViewRow).All(Function(r) r.IsNewRow OrElse CStr(r.Cells("tSchemeCode").Value) = shown), "only the limits of the scheme shown")
+        End Using
+        Using f = OpenSchemeLimit(scheme), d As New Dialogs(DialogResult.OK)
+            f.DataGridView1.Rows(0).Selected = True
+            Press(f.DataGridView1, Keys.Delete)
+            Assert.AreEqual({"This record will be deleted.  Are you sure?", "Deleted"}, d.Messages.ToArray)
+        End Using
+        Assert.AreEqual(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM tblSchemeLimit WHERE tSchemeCode = @p0", scheme)))
+    End Sub
+
+    <Test>
     Public Sub DashboardShowsMembershipUpdatesAndWhatsNewAndExportsMembership()
         Dim scheme As String = Code()
         TestDb.Exec("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tOtionName) VALUES (@p0, @p1, 'O', @p1)", scheme, "Dash " & scheme)
