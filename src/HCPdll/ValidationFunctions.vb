@@ -1,6 +1,6 @@
 Namespace Global.HCPdll
     ''' <summary>
-    ''' Field checks for the edit screens. Global because frmRuleMainGrid.3.vb reaches it through a
+    ''' Field checks for the edit screens. Global because frmRuleMainGrid.EditAndDelete.vb reaches it through a
     ''' file-level Imports HCPdll.
     ''' </summary>
     Public Class ValidationFunctions
