@@ -417,14 +417,14 @@ Public Class RenvaTro_Class
             Dim q_ServDate As Date = ds.Tables("tblPADetail").Rows(IndexP)("dServIN")
             Dim q_PAUnits As Integer = ds.Tables("tblPADetail").Rows(IndexP)("nUnits")
             Dim qTooth As String = ds.Tables("tblPADetail").Rows(IndexP)("tToothNo").ToString
-            Dim regexTest As Object = Nothing
+            Dim paTeeth As Object = Nothing
             ' PA teeth are a comma list. Each entry is trimmed, so "11, 12" matches a claim tooth
             ' of "12".
             If Not String.IsNullOrEmpty(qTooth) Then
                 'Replace Doublespace after , with single for mulitple teeth
-                regexTest = qTooth.Split(",")
-                For index As Integer = 0 To regexTest.length - 1
-                    regexTest(index) = regexTest(index).ToString.Trim
+                paTeeth = qTooth.Split(",")
+                For index As Integer = 0 To paTeeth.length - 1
+                    paTeeth(index) = paTeeth(index).ToString.Trim
                 Next
             End If
             Dim DateString As String
@@ -482,8 +482,8 @@ Public Class RenvaTro_Class
                         Dim qMT As String = String.Empty
                         For index As Integer = 0 To coll_q_Teeth.length - 1
                             qMT = String.Empty
-                            If regexTest IsNot Nothing Then
-                                For Each item As String In regexTest
+                            If paTeeth IsNot Nothing Then
+                                For Each item As String In paTeeth
                                     If item.ToString = coll_q_Teeth(index) Then
                                         qMT = item.ToString
                                     End If
