@@ -81,29 +81,29 @@ Partial Public Class frmMember
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox1.CheckedChanged
 
         xDrawLine = 0
-        Dim FilterSrting As String = String.Empty
+        Dim FilterString As String = String.Empty
         Dim newString As String = "a"
 
         If Not MyClaimHeaderDtlsBindingSource.Filter Is Nothing Then _
-            FilterSrting = MyClaimHeaderDtlsBindingSource.Filter.ToString
+            FilterString = MyClaimHeaderDtlsBindingSource.Filter.ToString
 
         If CheckBox1.Checked = True Then
             CheckBox1.Text = "Show duplications"
-            If Len(FilterSrting) > 0 Then
+            If Len(FilterString) > 0 Then
                 ' The duplicate test goes at the front so the unchecked branch can strip it
                 ' together with the " AND " that follows it.
-                FilterSrting = "bErr is null AND " & FilterSrting
+                FilterString = "bErr is null AND " & FilterString
 
             Else
-                FilterSrting = "bErr is null"
+                FilterString = "bErr is null"
             End If
-            MyClaimHeaderDtlsBindingSource.Filter = FilterSrting
+            MyClaimHeaderDtlsBindingSource.Filter = FilterString
         Else
 
             CheckBox1.Text = "Hide duplications"
-            If Len(FilterSrting) > 0 Then
+            If Len(FilterString) > 0 Then
 
-                newString = FilterSrting.Replace("bErr is null", String.Empty)
+                newString = FilterString.Replace("bErr is null", String.Empty)
                 If newString.StartsWith("tTariffCode") Or newString.StartsWith("tToothNo") Or Len(newString) = 0 Then
                     'do nothing
                 Else
@@ -114,7 +114,7 @@ Partial Public Class frmMember
 
                 End If
             Else
-                FilterSrting.Replace("bErr is null", "")
+                FilterString.Replace("bErr is null", "")
 
             End If
             MyClaimHeaderDtlsBindingSource.Filter = newString
@@ -125,7 +125,7 @@ Partial Public Class frmMember
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         xDrawLine = 0
-        Dim fSrting As String = String.Empty
+        Dim fString As String = String.Empty
 
         ' The button's caption holds the toggle state, so this text must match the caption set
         ' below character for character.
@@ -133,25 +133,25 @@ Partial Public Class frmMember
 
             Case True
                 Button5.Text = "Remove filters ----->"
-                If CheckBox1.Checked = True Then fSrting = "bErr is null"
+                If CheckBox1.Checked = True Then fString = "bErr is null"
 
                 If Len(TextBox2.Text) > 0 Then
-                    If Len(fSrting) = 0 Then
+                    If Len(fString) = 0 Then
                         ' The tariff value is quoted as text, like the tooth number below.
-                        fSrting = "tTariffCode = '" & TextBox2.Text.Replace("'", "''") & "'"
+                        fString = "tTariffCode = '" & TextBox2.Text.Replace("'", "''") & "'"
                     Else
-                        fSrting = fSrting & " AND tTariffCode = '" & TextBox2.Text.Replace("'", "''") & "'"
+                        fString = fString & " AND tTariffCode = '" & TextBox2.Text.Replace("'", "''") & "'"
                     End If
                 End If
 
                 If Len(TextBox3.Text) > 0 Then
-                    If Len(fSrting) = 0 Then
-                        fSrting = "tToothNo = '" & TextBox3.Text & "'"
+                    If Len(fString) = 0 Then
+                        fString = "tToothNo = '" & TextBox3.Text & "'"
                     Else
-                        fSrting = fSrting & " AND tToothNo = '" & TextBox3.Text & "'"
+                        fString = fString & " AND tToothNo = '" & TextBox3.Text & "'"
                     End If
                 End If
-                MyClaimHeaderDtlsBindingSource.Filter = fSrting
+                MyClaimHeaderDtlsBindingSource.Filter = fString
 
             Case False
                 Button5.Text = "Apply filters ----->"
