@@ -240,7 +240,7 @@ Public Class frmAddRule
         If rd_rwState.ToString = "Added" Or rd_rwState = DataRowState.Detached Then
             Dim aa As String = currentrow.ToString
             If dgcol Then
-                If DataGridView1.CurrentRow.ErrorText = "" AndAlso DataGridView1.CurrentRow.Cells(11).ErrorText = "" Then
+                If DataGridView1.CurrentRow.ErrorText = "" AndAlso DataGridView1.CurrentRow.Cells(DActiveDateDataGridViewTextBoxColumn.Index).ErrorText = "" Then
                     rdBindingSource.EndEdit()
                     Try
                         Dim xtbRuleCode As String = currentrow.Item("tbRuleCode")
