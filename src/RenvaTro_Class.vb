@@ -41,7 +41,7 @@ Public Class RenvaTro_Class
             Dim i_NormalResWidth, i_NormalResHeight, i_ActualResWidth, i_ActualResHeight As Integer
             Dim sin_SFX, sin_SFY As Single
 
-            'If the screen resolution is not optimal, then just leave everything as it is
+            'If the screen resolution is the design one (1280x1024), then just leave everything as it is
             If CType(allScreens(0), Screen).Bounds.Height <> 1024 Or _
                 CType(allScreens(0), Screen).Bounds.Width <> 1280 Then
 
