@@ -44,7 +44,7 @@ Public Class frmSchemeLimit
     End Sub
 
     Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
-        TblSchemeLimitBindingSource.Filter = "tSchemeCode = -1"
+        TblSchemeLimitBindingSource.Filter = "tSchemeCode = '-1'"
         Dim SchemeCode As String
         SchemeCode = CType(ComboBox1.SelectedValue, String)
         TblSchemeLimitBindingSource.Filter = "tSchemeCode = '" & SchemeCode.Replace("'", "''") & "'"

@@ -110,9 +110,10 @@ Public Class AdminScreensTests
         Assert.AreEqual("8101 3|8102 1|8103 2|8104 4", String.Join("|", t.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CInt(r(1)))))
     End Sub
 
-    ''' <summary>A scheme with one option, a tariff and two limit rows; returns the scheme code.</summary>
-    Private Function NewSchemeLimit() As String
-        Dim scheme As String = Code(), tariff As String = Code()
+    ''' <summary>A scheme (of the code given, or a new number) with one option, a tariff and two limit rows; returns the scheme code.</summary>
+    Private Function NewSchemeLimit(Optional ByVal scheme As String = Nothing) As String
+        Dim tariff As String = Code()
+        scheme = If(scheme, Code())
         TestDb.Exec("INSERT INTO tblSchemeTable (tSchemeCode, tSchemeName, tOption, tOtionName) VALUES (@p0, @p1, 'OPT1', 'Option one')", scheme, "Scheme " & scheme)
         TestDb.Exec("INSERT INTO tblTariff (tTariffCode, tTariffDesc) VALUES (@p0, 'scheme limit test')", tariff)
         TestDb.Exec("INSERT INTO tblSchemeLimit (tTariffCode, tCRType, tParm1, tParm2, tParm3, tParm4, tNormalMessage, tSchemeCode, OptionCode) " &
@@ -164,7 +165,7 @@ Public Class AdminScreensTests
 
     <Test>
     Public Sub SchemeLimitOpensOnTheSchemeShownAndDeletesARowWithTheDeleteKey()
-        Dim scheme As String = NewSchemeLimit()
+        Dim scheme As String = NewSchemeLimit("S" & Code())
         Using f = Open(Of frmSchemeLimit)(main.SchemeImitationManagementToolStripMenuItem)
             Dim shown As String = CStr(f.ComboBox1.SelectedValue)
             Assert.IsTrue(f.DataGridView1.Rows.Cast(Of DataGridViewRow).All(Function(r) r.IsNewRow OrElse CStr(r.Cells("tSchemeCode").Value) = shown), "only the limits of the scheme shown")
