@@ -35,12 +35,10 @@ Public Class frmSchemeLimit
         ComboBox1.DataSource = ds.Tables(0)
         ComboBox1.DisplayMember = "tSchemeName"
         ComboBox1.ValueMember = "tSchemeCode"
-        ' Setting the index in code does not raise SelectionChangeCommitted, so the grid is
-        ' filtered here for the scheme shown.
+        ' Setting the index in code does not raise SelectionChangeCommitted, so it is called here
+        ' to filter the grid for the scheme shown.
         ComboBox1.SelectedIndex = Math.Min(1, ComboBox1.Items.Count - 1)
-        If ComboBox1.SelectedIndex >= 0 Then
-            TblSchemeLimitBindingSource.Filter = "tSchemeCode = '" & CType(ComboBox1.SelectedValue, String).Replace("'", "''") & "'"
-        End If
+        If ComboBox1.SelectedIndex >= 0 Then ComboBox1_SelectionChangeCommitted(ComboBox1, EventArgs.Empty)
     End Sub
 
     Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
