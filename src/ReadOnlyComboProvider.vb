@@ -38,7 +38,7 @@ Public Class ReadOnlyComboProvider
             ' SetOrigDropDownStyle.
             cbo.DropDownStyle = props.OrigComboBoxStyle
         End If
-        GetControlFromHashtable(ctrl).IsReadOnly = value
+        props.IsReadOnly = value
 
     End Sub
 
