@@ -491,7 +491,6 @@ Public Class RenvaTro_Class
                             End If
                             If Len(qMT) = 0 Then xql_Insert = False
                         Next
-                        If Len(qMT) = 0 Then xql_Insert = False
                     End If
                     ' The units check happens before the claim's units are added, so a claim links
                     ' while any PA units remain. Used is set only when the running total equals
