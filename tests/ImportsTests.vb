@@ -224,7 +224,8 @@ Public Class ImportsTests
         ' Teeth: a claim whose teeth are all in the PA's list links; one with another tooth, even before a listed one, or
         ' any tooth against a PA with none, does not.
         Dim teeth As Long = PA(m(3), d0, 5, "11, 12")
-        Dim t1 = Claim(m(3), d0, 1, "12"), t2 = Claim(m(3), d0, 1, "21"), t3 = Claim(m(3), d0, 1, "21, 12")
+        Dim t1 = Claim(m(3), d0, 1, "12"), t2 = Claim(m(3), d0, 1, "21")
+        Claim(m(3), d0, 1, "21, 12")
         Dim noTooth As Long = PA(m(4), d0, 5, Nothing)
         Claim(m(4), d0, 1, "11")
         ' Ageing: a PA over 30 days old with claims but no link is OpenOld, over 120 days Stale; with no claims it stays Open.
