@@ -29,9 +29,11 @@ Public Class ClaimSummary
         Dim xDetailID As Integer
         Dim xCurDetailID As Integer
         Dim xDetailCount As Integer
-        ' This assumes the query returned at least one row; row 0 seeds the first group.
-        xHeaderID = ds.Tables("ErrTable").Rows(RecCount).Item("FK_ClaimHeaderID")
-        xDetailID = ds.Tables("ErrTable").Rows(RecCount).Item("FK_ClaimDetailID")
+        ' Row 0 seeds the first group. With no rows the loop below runs no pass.
+        If ds.Tables("ErrTable").Rows.Count > 0 Then
+            xHeaderID = ds.Tables("ErrTable").Rows(RecCount).Item("FK_ClaimHeaderID")
+            xDetailID = ds.Tables("ErrTable").Rows(RecCount).Item("FK_ClaimDetailID")
+        End If
         MsgBox("Dataset loaded with " & ds.Tables("ErrTable").Rows.Count & " records")
         For RecCount = 0 To ds.Tables("ErrTable").Rows.Count - 1
             ' xDetailCount holds the header ID here.
@@ -73,14 +75,15 @@ Public Class ClaimSummary
                 ' Set the destination table name.
                 bulkCopy.DestinationTableName = "WH.ErrorString"
 
-                ' A failed load is only written to the console, and the method still reports Done.
+                ' A failed load is shown and the method ends without reporting Done.
                 Try
 
                     ' Write from the source to the destination.
                     bulkCopy.WriteToServer(dt)
 
                 Catch ex As Exception
-                    Console.WriteLine(ex.Message)
+                    MsgBox(ex.Message)
+                    Exit Sub
 
                 Finally
                 End Try
@@ -128,11 +131,14 @@ Public Class ClaimSummary
         Dim prevHeaderID As Integer
         Dim prevDepNo As Integer
 
-        ' This assumes at least one claim in the date range.
-        prevHeaderID = ds.Tables("AllClaims").Rows(0).Item("HeaderID")
-        xCurHeaderID = ds.Tables("AllClaims").Rows(0).Item("HeaderID")
-        xCurDepNo = ds.Tables("AllClaims").Rows(0).Item("tDepNo")
-        prevDepNo = ds.Tables("AllClaims").Rows(0).Item("tDepNo")
+        ' Row 0 seeds the previous-row values. With no claims in the date range the loop below
+        ' runs no pass.
+        If ds.Tables("AllClaims").Rows.Count > 0 Then
+            prevHeaderID = ds.Tables("AllClaims").Rows(0).Item("HeaderID")
+            xCurHeaderID = ds.Tables("AllClaims").Rows(0).Item("HeaderID")
+            xCurDepNo = ds.Tables("AllClaims").Rows(0).Item("tDepNo")
+            prevDepNo = ds.Tables("AllClaims").Rows(0).Item("tDepNo")
+        End If
 
         xCurInstance = 0
         ' xCurServDate holds the start time used for the elapsed time at the end.
@@ -199,10 +205,11 @@ Public Class ClaimSummary
                 ds.Tables("ClaimSummary").Rows.Add(row)
                 ' Each row is saved as soon as it is added, so later FindNextInstance calls on
                 ' their own connection see instances written earlier in this run. A row that fails
-                ' stays Added in the table, so the next Update tries it again.
+                ' is taken out of the table, so later Updates do not try it again.
                 adapter.Update(ds, "ClaimSummary")
             Catch xsql As Exception
                 MessageBox.Show(xsql.Message)
+                row.RejectChanges()
             End Try
             ProgForm.Label1.Text = RecCounter.ToString & "of " & ds.Tables("AllClaims").Rows.Count.ToString
             ProgForm.Label1.Refresh()
@@ -215,7 +222,7 @@ Public Class ClaimSummary
         ProgForm.Refresh()
     End Sub
     ''' <summary>
-    ''' Returns the InstanceNo of the last row the reader returns, or -1 when the ClaimID has none.
+    ''' Returns the highest InstanceNo stored for the ClaimID, or -1 when the ClaimID has none.
     ''' The caller adds 1, so a new ClaimID starts at instance 0.
     ''' </summary>
     Function FindNextInstance(ByVal xInst As String) As Integer
@@ -228,7 +235,7 @@ Public Class ClaimSummary
                 Using reader = command.ExecuteReader
                     If reader.HasRows Then
                         While reader.Read
-                            FindNextInstance = reader.Item("InstanceNo")
+                            FindNextInstance = Math.Max(FindNextInstance, CInt(reader.Item("InstanceNo")))
                         End While
                     End If
                 End Using

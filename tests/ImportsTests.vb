@@ -143,6 +143,12 @@ Public Class ImportsTests
             StringAssert.StartsWith("Record 0 of ", f.Label5.Text)
             Dim codes As String = CStr(TestDb.Scalar("SELECT ErrorCodeString FROM WH.ErrorString WHERE FK_ClaimHeaderID = @p0 AND FK_ClaimDetailID = @p1", hid, ids(0)))
             Assert.IsTrue(codes = "E1|E2|" OrElse codes = "E2|E1|", codes)
+            ' A second run finds every line joined already, and a date range with no claims summarises nothing.
+            f.Button1.PerformClick()
+            Assert.AreEqual({"Dataset loaded with 0 records", "Done"}, d.Messages.Skip(d.Messages.Count - 2))
+            f.DateTimePicker1.Value = #1/1/1901# : f.DateTimePicker2.Value = #1/1/1901#
+            f.Button2.PerformClick()
+            Assert.AreEqual("Done", f.Label1.Text)
             f.DateTimePicker1.Value = day : f.DateTimePicker2.Value = day
             f.Button2.PerformClick()
             Assert.AreEqual("Done", f.Label1.Text)
@@ -150,6 +156,14 @@ Public Class ImportsTests
         Dim s = TestDb.Table("SELECT ClaimID, FK_ClaimDetailID, InstanceNo, ErrorCodes, TariffCode FROM WH.ClaimSummary WHERE FK_ClaimHeaderID = @p0 ORDER BY FK_ClaimDetailID", hid)
         Dim claimID As String = prac & mem & "-1" & day.Year & day.DayOfYear.ToString("000")
         Assert.AreEqual({claimID & " 0 8101 True", claimID & " 0 8109 False"}, s.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(2) & " " & r(4) & " " & (RenvaTro_Class.MNS(r(3)).Length = 6)).ToArray)
+        ' A later run numbers the claim's lines after its highest instance, whatever order the instances were stored in.
+        TestDb.Exec("INSERT INTO WH.ClaimSummary (ClaimID, FK_ClaimHeaderID, InstanceNo) VALUES (@p0, @p1, 2); INSERT INTO WH.ClaimSummary (ClaimID, FK_ClaimHeaderID, InstanceNo) VALUES (@p0, @p1, 1)", claimID, hid)
+        main.ClaimSummaryToolStripMenuItem.PerformClick()
+        Using f = Application.OpenForms.OfType(Of ClaimSummaryMaker).Last, d As New Dialogs(DialogResult.OK)
+            f.DateTimePicker1.Value = day : f.DateTimePicker2.Value = day
+            f.Button2.PerformClick()
+        End Using
+        Assert.AreEqual(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM WH.ClaimSummary WHERE FK_ClaimHeaderID = @p0 AND InstanceNo = 3", hid)))
     End Sub
 
     <Test>
