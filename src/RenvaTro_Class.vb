@@ -530,11 +530,12 @@ Public Class RenvaTro_Class
         Next
         Try
             ' Status changes stay in the DataSet until this single update, while the link rows
-            ' were already written one by one in the loop. Any exception here is swallowed and no
-            ' message shows.
+            ' were already written one by one in the loop. A failure here is shown in place of
+            ' the success message.
             da.Update(ds, "tblPADetail")
             MsgBox("Tables have been updated")
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         Finally
