@@ -496,9 +496,9 @@ Public Class frmMemOrthoAdd
             da.Fill(dsPublic, "Ortho")
             Dim xBatchUsed As Integer = dsPublic.Tables("Ortho").Rows.Count
 
-            ' Example: 5 unused detail rows and 4 ortho records in the batch gives 4 + 1 = 5, so
-            ' this save takes the last slot and the Add branch closes the batch.
-            If xBatchUsed + 1 = xBatchAvailable Then
+            ' BatchDetails holds only the unused detail rows, so when one is left this save takes
+            ' the last slot and the Add branch closes the batch.
+            If xBatchAvailable = 1 Then
                 xLastOne = True
             Else
                 xLastOne = False
