@@ -92,7 +92,7 @@ Partial Public Class frmClinRule
         ' User has changed focus to another control on the form, so validate that all fields are complete
         Dim iError As String = ""
 
-        If Char.IsNumber(TextBox1.Text) = False Then
+        If IsNumeric(TextBox1.Text) = False Then
             Me.ErrorProvider1.SetError(TextBox1, "The age must a numerical value")
             ' iError is rebuilt from all three error texts each time, so an error set here is not
             ' lost when a later field passes.

@@ -187,8 +187,8 @@ Partial Public Class frmClinRule
 
             TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox2.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
-                ' msgcode is not reset between panels, so when a later lookup returns no rows that
-                ' block inserts the ID found for an earlier panel, or 0.
+                ' Each later panel sets msgcode back to 0 before its lookup, so a panel whose
+                ' message is not found saves 0, not the ID found for an earlier panel.
                 msgcode = DsClinRules.tblValueList(0).ID
             End If
 
@@ -226,6 +226,7 @@ Partial Public Class frmClinRule
             End If
 
 
+            msgcode = 0
             TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox7.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
                 msgcode = DsClinRules.tblValueList(0).ID
@@ -268,6 +269,7 @@ Partial Public Class frmClinRule
             End If
 
 
+            msgcode = 0
             TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox8.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
                 msgcode = DsClinRules.tblValueList(0).ID
@@ -295,6 +297,7 @@ Partial Public Class frmClinRule
             End If
 
 
+            msgcode = 0
             TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox11.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
                 msgcode = DsClinRules.tblValueList(0).ID
@@ -320,6 +323,7 @@ Partial Public Class frmClinRule
             End If
 
 
+            msgcode = 0
             TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox13.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
                 msgcode = DsClinRules.tblValueList(0).ID
@@ -371,6 +375,7 @@ Partial Public Class frmClinRule
 
         If Panel157.Visible = True Then
 
+            msgcode = 0
             TblValueListTableAdapter.FillByErrorMsg(DsClinRules.tblValueList, TextBox20.Text, "CRNormalMsg") 'Get the normal message and if entered insert the value into the following Insert column
             If DsClinRules.tblValueList.Count > 0 Then
                 msgcode = DsClinRules.tblValueList(0).ID

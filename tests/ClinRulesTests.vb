@@ -61,16 +61,18 @@ Public Class ClinRulesTests
     <Test>
     Public Sub AgeRuleSaved()
         Dim code = NewTariff()
-        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Age Restriction")
+        Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Age Restriction", "Quantity Restrictions")
             Assert.IsTrue(f.Panel152.Visible)
             f.ComboBox1.SelectedItem = "Less Than" : f.TextBox1.Text = "12" : f.ComboBox2.SelectedItem = "Years"
             f.TextBox2.Focus()
+            ' The quantity rule saved with it is given no message.
+            f.TextBox12.Text = "2" : f.TextBox19.Text = "6" : f.ComboBox7.SelectedItem = "Months"
             f.Button2.PerformClick()
             Assert.IsFalse(f.Panel152.Visible)
-            Assert.AreEqual(1, f.DataGridView3.Rows.Count)
+            Assert.AreEqual(2, f.DataGridView3.Rows.Count)
         End Using
-        Assert.AreEqual("Age|12|<|Years||||||400", Saved(code))
-        Assert.AreEqual(MsgId("400"), TestDb.Scalar("SELECT FK_MesCodeID FROM tblClinRule WHERE tTariffCode = @p0", code))
+        Assert.AreEqual("Age|12|<|Years||||||400" & vbLf & "QtyRes|2|6|Months||||||", Saved(code))
+        Assert.AreEqual({MsgId("400"), 0L}, TestDb.Table("SELECT FK_MesCodeID FROM tblClinRule WHERE tTariffCode = @p0 ORDER BY ID", code).Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
     End Sub
 
     <Test>
@@ -174,7 +176,7 @@ Public Class ClinRulesTests
     Public Sub InvalidEntriesStopTheSave()
         Dim code = NewTariff()
         Using d As New Dialogs(DialogResult.Yes), f = AddRules(Pick(code), "Age Restriction", "Combination validations", "Other Restrictions", "TariffPerType")
-            For Each c In {Tuple.Create(Of Control, String, String)(f.TextBox1, "abc", "The age must a numerical value"),
+            For Each c In {Tuple.Create(Of Control, String, String)(f.TextBox1, "1a", "The age must a numerical value"),
                            Tuple.Create(Of Control, String, String)(f.TextBox6, "NOSUCH", "Invalid tariff code entered near tariff NOSUCH"),
                            Tuple.Create(Of Control, String, String)(f.TextBox16, "NOSUCH", "Invalid tariff code entered near tariff NOSUCH"),
                            Tuple.Create(Of Control, String, String)(f.TextBox25, "", "Value must be entered")}
