@@ -91,6 +91,8 @@ Partial Public Class frmRuleMainGrid
                     ' The three flag values come from the text boxes and are upper-cased, so "y"
                     ' is stored as "Y".
                     TblRuleDetailTableAdapter1.Insert(row("FK_RuleHeaderID"), row("tbSchemeBen"), row("tbClaimMax"), row("tbItemMax"), row("tbDepMax"), row("tbLevyPercentage"), row("tbLevyAmt"), row("tbLevyMin"), row("tbLevyMax"), row("tbDiscount"), row("tbMedDiscount"), UCase(xErrNo), row("tbErrNo"), UCase(xMot), UCase(xPro))
+                    ' Marks the row Unchanged so the next validation does not insert it again.
+                    rowv.AcceptChanges()
                 End If
 
             Else
@@ -153,11 +155,10 @@ Partial Public Class frmRuleMainGrid
             xErr = "Error"
 
         Else
-            ' Clear removes the error icons from every control on this provider, not just this
-            ' field.
-            ErrorProvider1.Clear()
+            ' xErr is rebuilt from all three flags, so an error left on another flag still stops
+            ' the save.
             ErrorProvider1.SetError(fld, "")
-            xErr = ""
+            xErr = ErrorProvider1.GetError(tbFErr) & ErrorProvider1.GetError(tbFMot) & ErrorProvider1.GetError(tbFPro)
         End If
     End Sub
 
@@ -169,9 +170,8 @@ Partial Public Class frmRuleMainGrid
             xErr = "Error"
 
         Else
-            ErrorProvider1.Clear()
             ErrorProvider1.SetError(fld, "")
-            xErr = ""
+            xErr = ErrorProvider1.GetError(tbFErr) & ErrorProvider1.GetError(tbFMot) & ErrorProvider1.GetError(tbFPro)
         End If
     End Sub
 
@@ -183,9 +183,8 @@ Partial Public Class frmRuleMainGrid
             xErr = "Error"
 
         Else
-            ErrorProvider1.Clear()
             ErrorProvider1.SetError(fld, "")
-            xErr = ""
+            xErr = ErrorProvider1.GetError(tbFErr) & ErrorProvider1.GetError(tbFMot) & ErrorProvider1.GetError(tbFPro)
         End If
     End Sub
 

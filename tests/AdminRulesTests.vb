@@ -188,6 +188,7 @@ Public Class AdminRulesTests
             Assert.AreEqual("Copied record will only be saved once errors has been corrected", d.Messages.Single)
             f.tbFMot.Focus()
             f.tbFMot.Text = "X"
+            f.tbFPro.Focus()
             g.Focus()
             Assert.AreEqual("Mandatory Field - Values allowed are only Y or N", f.ErrorProvider1.GetError(f.tbFMot))
             Assert.AreEqual("Records has errors - Can not be saved", d.Messages.Last)
