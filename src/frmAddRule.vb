@@ -198,12 +198,12 @@ Public Class frmAddRule
 
         Select Case rd_rwState.ToString
             Case "Modified"
-                ' Fields passed through MNS may be null. The others are cast directly, so a null
-                ' in them throws.
+                ' Fields passed through MNS, the scheme and the inactive date may be null. The
+                ' others are cast directly, so a null in them throws.
                 Dim xtbRuleCode As String = currentrow.Item("tbRuleCode")
-                Dim xFK_SchemeID As Integer = MNS(currentrow.Item("FK_SchemeID"))
+                Dim xFK_SchemeID As Long? = If(IsDBNull(currentrow.Item("FK_SchemeID")), Nothing, currentrow.Item("FK_SchemeID"))
                 Dim xActiveDate As DateTime = currentrow.Item("dActiveDate")
-                Dim xInActiveDate As DateTime = currentrow.Item("dInActiveDate")
+                Dim xInActiveDate As Date? = If(IsDBNull(currentrow.Item("dInActiveDate")), Nothing, currentrow.Item("dInActiveDate"))
                 Dim xtbRuleName As String = currentrow.Item("tbRuleName")
                 Dim xRulePlan As String = currentrow.Item("tbProvPlan")
                 Dim xserviceCode As String = MNS(currentrow.Item("tbServiceNo"))
@@ -244,9 +244,9 @@ Public Class frmAddRule
                     rdBindingSource.EndEdit()
                     Try
                         Dim xtbRuleCode As String = currentrow.Item("tbRuleCode")
-                        Dim xFK_SchemeID As Integer = MNS(currentrow.Item("FK_SchemeID"))
+                        Dim xFK_SchemeID As Long? = If(IsDBNull(currentrow.Item("FK_SchemeID")), Nothing, currentrow.Item("FK_SchemeID"))
                         Dim xActiveDate As DateTime = currentrow.Item("dActiveDate")
-                        Dim xInActiveDate As DateTime = currentrow.Item("dInActiveDate")
+                        Dim xInActiveDate As Date? = If(IsDBNull(currentrow.Item("dInActiveDate")), Nothing, currentrow.Item("dInActiveDate"))
                         Dim xtbRuleName As String = currentrow.Item("tbRuleName")
                         Dim xRulePlan As String = currentrow.Item("tbProvPlan")
                         Dim xserviceCode As String = MNS(currentrow.Item("tbServiceNo"))

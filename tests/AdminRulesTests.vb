@@ -113,26 +113,45 @@ Public Class AdminRulesTests
 
     <Test>
     Public Sub AddRuleThroughAddRulesForm()
-        Dim s As Long = NewScheme()
+        Dim s As Long = NewScheme(), unpicked As String = TestDb.Unique("no scheme ")
         Using f = Open(s, 0), d As New Dialogs(DialogResult.OK)
             f.ts_Add.PerformClick()
             Using a As frmAddRule = Application.OpenForms.OfType(Of frmAddRule).Single
-                a.tsmiAddNew.PerformClick()
-                Dim g = a.DataGridView1, r As Integer = g.CurrentCell.RowIndex
-                For Each kv In {"tbRuleCode=N1", "tbSubRule=1", "tbRuleName=new rule", "tbServiceNo=8101", "tbProvPlan=P", "tbServiceName=svc",
-                                "dActiveDate=2020/01/01", "dInActiveDate=2030/01/01", "tbSchemeBen=100", "tbClaimMax=50", "tbItemMax=5", "tbDepMax=5",
-                                "tbLevyPercentage=5", "tbLevyAmt=5", "tbLevyMin=5", "tbLevyMax=5", "tbDiscount=5", "tbMedDiscount=5",
-                                "tbFlagError=N", "tbErrNo=1", "tbFlagMotivation=N", "tbFlagProrata=N"}
-                    TypeIn(g, r, kv.Split("="c)(0), kv.Split("="c)(1))
+                ' Neither rule is given an inactive date, and the second no scheme.
+                For Each name As String In {"new rule", unpicked}
+                    a.tsmiAddNew.PerformClick()
+                    Dim g = a.DataGridView1, r As Integer = g.CurrentCell.RowIndex
+                    For Each kv In {"tbRuleCode=N1", "tbSubRule=1", "tbRuleName=" & name, "tbServiceNo=8101", "tbProvPlan=P", "tbServiceName=svc",
+                                    "dActiveDate=2020/01/01", "tbSchemeBen=100", "tbClaimMax=50", "tbItemMax=5", "tbDepMax=5",
+                                    "tbLevyPercentage=5", "tbLevyAmt=5", "tbLevyMin=5", "tbLevyMax=5", "tbDiscount=5", "tbMedDiscount=5",
+                                    "tbFlagError=N", "tbErrNo=1", "tbFlagMotivation=N", "tbFlagProrata=N"}
+                        TypeIn(g, r, kv.Split("="c)(0), kv.Split("="c)(1))
+                    Next
+                    If name = "new rule" Then PickScheme(a, r, s)
                 Next
-                PickScheme(a, r, s)
-                ' Moving to another row saves the row left; a second new row is one to move to.
+                ' Moving to another row saves the row left; a new row is one to move to.
                 a.tsmiAddNew.PerformClick()
-                Assert.AreEqual("Copied record saved", d.Messages.Single)
+                Assert.AreEqual({"Copied record saved", "Copied record saved"}, d.Messages)
             End Using
         End Using
         Dim row = TestDb.Table("SELECT h.tbRuleName, h.tbServiceNo, h.tbServiceName, d.tbClaimMax FROM tblRuleHeader h JOIN tblRuleDetail d ON d.FK_RuleHeaderID = h.id WHERE h.FK_SchemeId = @p0 AND h.tbRuleCode = 'N1'", s).Rows.Cast(Of DataRow).Single
         CollectionAssert.AreEqual({"new rule", "8101", "svc", "50"}, row.ItemArray.Select(Function(v) CStr(v)))
+        Assert.AreEqual(DBNull.Value, TestDb.Scalar("SELECT FK_SchemeId FROM tblRuleHeader WHERE tbRuleName LIKE @p0", unpicked))
+    End Sub
+
+    <Test>
+    Public Sub RuleWithNoInactiveDateEditedInAddRulesForm()
+        Dim s As Long = NewScheme(), r1 As Long = NewRule(s, "R1")
+        TestDb.Exec("UPDATE tblRuleHeader SET dInActiveDate = NULL WHERE id = @p0", r1)
+        Using a As New frmAddRule, d As New Dialogs(DialogResult.OK)
+            a.Show()
+            Dim g = a.DataGridView1, r As Integer = a.rdBindingSource.Find("id", r1)
+            TypeIn(g, r, "tbRuleName", "edited")
+            g.CurrentCell = g.Rows(If(r = 0, 1, 0)).Cells(a.TbRuleCodeDataGridViewTextBoxColumn.Index)
+            Assert.IsEmpty(d.Messages)
+        End Using
+        Assert.AreEqual("edited", TestDb.Scalar("SELECT tbRuleName FROM tblRuleHeader WHERE id = @p0", r1))
+        Assert.AreEqual(DBNull.Value, TestDb.Scalar("SELECT dInActiveDate FROM tblRuleHeader WHERE id = @p0", r1))
     End Sub
 
     <Test>
