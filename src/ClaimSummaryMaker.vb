@@ -30,8 +30,8 @@ Public Class ClaimSummaryMaker
         sda35.FillSchema(ds34, SchemaType.Source, "ClaimSummary")
         sda35.Fill(ds34, "ClaimSummary")
 
-        ' Rows(0) throws when WH.ClaimSummary is empty. The value is replaced on the first pass
-        ' anyway.
+        If ds34.Tables("ClaimSummary").Rows.Count = 0 Then Exit Sub
+        ' The value is replaced on the first pass anyway.
         Dim xClaimID As String = ds34.Tables("ClaimSummary").Rows(0).Item("ClaimID")
         For Each findrow As DataRow In ds34.Tables("ClaimSummary").Rows
             xClaimID = findrow.Item("ClaimID")

@@ -169,6 +169,12 @@ Public Class ImportsTests
     <Test>
     Public Sub SameClaimDuplicationsMarkARepeatOfTheSameCodesSingleAndOfOtherCodesMulti()
         Dim same As String = TestDb.Unique("C"), other As String = TestDb.Unique("C")
+        ' Marking once-off claims with no summary rows marks nothing.
+        TestDb.Exec("DELETE FROM WH.ClaimSummary")
+        main.ClaimSummaryToolStripMenuItem.PerformClick()
+        Using f = Application.OpenForms.OfType(Of ClaimSummaryMaker).Last
+            f.Button3.PerformClick()
+        End Using
         For Each r As String In {same & " 1 A", same & " 1 B", same & " 2 A", same & " 2 B", other & " 1 A", other & " 1 B", other & " 2 C", other & " 2 D"}
             TestDb.Exec("INSERT INTO WH.ClaimSummary (ClaimID, FK_ClaimHeaderID, TariffCode, InstanceNo) VALUES (@p0, @p1, @p2, 0)", r.Split(" "c)(0), CLng(r.Split(" "c)(1)), r.Split(" "c)(2))
         Next
